@@ -1,0 +1,14 @@
+''' <summary>
+''' Monthly costs chart: the twelve months of chart_monthly with the year and the total costs.
+''' Stands for the program's .rpt layout of this report: its bound table and its text fields.
+''' </summary>
+Public Class cChartMonthlyCosts
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Public Sub New()
+        AddTable("chart_monthly")
+        AddTextObject("txtChartYear")
+        AddTextObject("txtTotal")
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' Invoices profit report: the invoices of report_invoices_profit with the period and the totals.
+''' Stands for the program's .rpt layout of this report: its bound table and its text fields.
+''' </summary>
+Public Class cReportInvoicesProfit
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Public Sub New()
+        AddTable("report_invoices_profit")
+        AddTextObject("txtDescription")
+        AddTextObject("txtTotalSales")
+        AddTextObject("txtTotalPurchase")
+        AddTextObject("txtTotalProfit")
+    End Sub
+
+End Class
