@@ -257,7 +257,7 @@ Module ModDatabaseBackup
         Dim bDataFile As FileStream, SplitStr() As String
 
         'Check if we are on SQL connection or access connection
-        If dbType <> DatabaseType.MSAccess Then
+        If dbType <> DatabaseProvider.MS_ACCESS Then
             bDataFile = New FileStream(BackupLocation, FileMode.Open, FileAccess.Read)
 
             'Check for valid file
