@@ -217,6 +217,75 @@ Public NotInheritable Class SplashScreen
         Return Letters
     End Function
 
+    ''' <summary>
+    ''' Logs in with the user name and password typed on the login panel. An unknown user or a
+    ''' wrong password is refused with a message. Otherwise the session takes the user's id, name,
+    ''' admin flag and previous login time, the new login time is written, and the user's rights
+    ''' (the role code "01" or "02", or one digit per right) go to LoginUserPerm for MainForm.Login.
+    ''' </summary>
+    Private Sub btnLogin_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Len(txtUsername.Text.Trim) < 1 Then
+            txtUsername.Focus()
+            Exit Sub
+        End If
+
+        Command.Parameters.Clear()
+        Command.Parameters.AddWithValue("@Username", txtUsername.Text.Trim)
+        Dim QueryDone As Boolean = SQLQuery("SELECT * FROM users WHERE Username = ?", "users")
+        Command.Parameters.Clear()
+
+        ' Passwords are stored as the MD5 of the text as typed.
+        If QueryDone = False OrElse RecordCount("users") < 1 OrElse RecordData("PWD_Hash", "users") <> MD5(txtPassword.Text) Then
+            ShowMsg("Invalid username or password.", strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing)
+            txtPassword.Text = ""
+            txtPassword.Focus()
+            Exit Sub
+        End If
+
+        LoginUserID = CLng(RecordData("ID", "users"))
+        LoginUsername = RecordData("Username", "users")
+        LoginIsAdmin = CInt(Val(RecordData("IsAdmin", "users")))
+        ' The status bar shows the login before this one.
+        LastLogin = RecordData("LastLogin", "users")
+        Dim strPermission As String = RecordData("Permission", "users")
+        If strPermission Is Nothing Then strPermission = ""
+
+        Command.Parameters.Clear()
+        Command.Parameters.AddWithValue("@LastLogin", CStr(Now))
+        Command.Parameters.AddWithValue("@ID", LoginUserID)
+        ExecuteSQL("UPDATE users SET LastLogin = ? WHERE ID = ?")
+        Command.Parameters.Clear()
+
+        ' No right of the user logged in before carries over.
+        Permission = New UserPermission
+        If strPermission = "01" Or strPermission = "02" Then
+            ReDim LoginUserPerm(0)
+            LoginUserPerm(0) = strPermission
+            ' Full access is every right but Security, which MainForm.Login switches off; Login
+            ' itself sets no flag for this role.
+            If strPermission = "02" Then MainForm.SetAdminPermission()
+        Else
+            ' One entry per right. UpdateAccessPermission reads entries 0 to 56, so a shorter
+            ' string is padded with "0" (no right).
+            LoginUserPerm = SplitLetters(strPermission.PadRight(57, "0"c))
+        End If
+        MainForm.Login()
+        If LoginUserPerm.Length > 1 Then
+            ' UpdateAccessPermission leaves these flags alone; they follow the Add, Update and
+            ' Delete Items entries, as the item buttons do.
+            Permission.AddItems = LoginUserPerm(1)
+            Permission.UpdateItems = LoginUserPerm(2)
+            Permission.DeleteItems = LoginUserPerm(3)
+        End If
+
+        ' Disposing gives no FormClosing, so the next splash (a company switch) is told here to
+        ' load the application again.
+        SplashAction = SplashAct.LoginForm
+        DialogEffect(Me, True, 10)
+        MainForm.Show()
+        Dispose()
+    End Sub
+
 
     Private Sub PanelHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelHeader.Click
         If SplashAction = 1 Then Dispose()
@@ -226,7 +295,7 @@ Public NotInheritable Class SplashScreen
         If SplashAction = 1 Then Dispose()
     End Sub
 
-    Private Sub PanelAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PanelAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelAbout.Click
         If SplashAction = 1 Then Dispose()
     End Sub
 

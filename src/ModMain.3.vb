@@ -1,0 +1,74 @@
+Partial Module ModMain
+
+#Region "Start-up"
+
+    ''' <summary>
+    ''' What SplashScreen does when it loads, one value per case of SplashScreen_Load:
+    ''' LoginForm loads the settings, connects and logs in (the start, a company switch); About
+    ''' shows the about page; ReLogin shows only the login panel (after Logout); SplashCloseAfter2
+    ''' does nothing, because the caller drives the splash itself (FrmActivate's licence check).
+    ''' </summary>
+    Public Enum SplashAct
+        LoginForm = 0
+        About = 1
+        ReLogin = 2
+        SplashCloseAfter2 = 3
+    End Enum
+
+    ''' <summary>
+    ''' Set before SplashScreen is shown; SplashScreen_FormClosing puts it back to LoginForm.
+    ''' </summary>
+    Public SplashAction As SplashAct = SplashAct.LoginForm
+
+    ''' <summary>
+    ''' Runs once per process, from the first SplashScreen_Load, before any settings are read. The
+    ''' Data folder beside the program holds the company databases, the company lists and the
+    ''' saved layout.
+    ''' </summary>
+    Public Sub ApplicationLoad()
+        Try
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Data"))
+        Catch ex As Exception
+            ' Opening the database reports the problem.
+        End Try
+    End Sub
+#End Region
+
+#Region "Connection Settings"
+
+    ''' <summary>
+    ''' Reads the connection settings of this user from the registry. Without stored values the
+    ''' program opens the MS Access file Data\db.mdb (the Default company), or the database
+    ''' InventoryDefault on SQL Server. While a database-type change chosen in DialogOptions is
+    ''' pending (CDBType), the running session keeps its type until the program restarts.
+    ''' </summary>
+    Public Sub loadSettings()
+        If CDBType = -1 Then
+            dbType = CInt(Val(CStr(GetRegVar("dbType", DatabaseProvider.MS_ACCESS))))
+        End If
+        dbPath = CStr(GetRegVar("dbPath", Application.StartupPath & "\Data\db.mdb"))
+        dbServer = CStr(GetRegVar("dbServer", ""))
+        dbUsername = CStr(GetRegVar("dbUsername", ""))
+        dbPassword = CStr(GetRegVar("dbPassword", ""))
+        dbName = CStr(GetRegVar("dbName", DefaultDatabaseName))
+    End Sub
+
+    ''' <summary>
+    ''' Writes the connection settings to the registry. A pending database-type change (CDBType)
+    ''' is what gets stored as the type, so saving another company meanwhile does not undo it.
+    ''' </summary>
+    Public Sub SaveDBSettings()
+        If CDBType <> -1 Then
+            SetRegVar("dbType", CDBType)
+        Else
+            SetRegVar("dbType", CInt(dbType))
+        End If
+        SetRegVar("dbPath", dbPath)
+        SetRegVar("dbServer", dbServer)
+        SetRegVar("dbUsername", dbUsername)
+        SetRegVar("dbPassword", dbPassword)
+        SetRegVar("dbName", dbName)
+    End Sub
+#End Region
+
+End Module
