@@ -46,41 +46,41 @@ Partial Public Class FrmSalesInvoice
         End If
     End Sub
 
-    Private Sub ToolCustomerSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolCustomerSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolCustomerSearch.Click
         ' Opens the customer search as a modal dialog, so this form waits until it closes.
         DialogInvCustomerSearch.ShowDialog()
     End Sub
 
-    Private Sub txtBarcode_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBarcode_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBarcode.GotFocus
         ' While the barcode box has focus, pressing Enter clicks btnAddFromBarcode. LostFocus
         ' removes this so Enter does nothing special in other fields.
         Me.AcceptButton = btnAddFromBarcode
     End Sub
 
-    Private Sub txtBarcode_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBarcode_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBarcode.LostFocus
         Me.AcceptButton = Nothing
     End Sub
 
-    Private Sub txtDiscount_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtDiscount_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiscount.GotFocus
         ' Shows the bare number for editing. LostFocus puts it back into percent form and
         ' recalculates, so a discount change only counts once focus leaves the box.
         txtDiscount.Text = PercentValue(txtDiscount.Text)
     End Sub
 
-    Private Sub txtDiscount_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtDiscount_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiscount.LostFocus
         txtDiscount.Text = ToPercentage(txtDiscount)
         CalculateTotal()
         CalculateGrandTotal()
     End Sub
 
-    Private Sub txtBarcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBarcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBarcode.TextChanged
         ' Removes the WhiteSmoke error shading from a failed add as soon as the user types again.
         If Not txtBarcode.BackColor = Color.White Then
             txtBarcode.BackColor = Color.White
         End If
     End Sub
 
-    Private Sub btnAddFromBarcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddFromBarcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddFromBarcode.Click
         ' Empty and unknown barcodes get the same handling: a narrower box, grey background, focus
         ' back and the marker flashed, with the text left for correction.
         If Len(txtBarcode.Text) < 1 Then

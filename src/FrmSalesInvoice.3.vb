@@ -98,7 +98,7 @@ Partial Public Class FrmSalesInvoice
     ''' Asks for confirmation only when items are listed. It then resets the whole form to an empty
     ''' new invoice in add mode.
     ''' </summary>
-    Private Sub ToolNewInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolNewInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolNewInv.Click
 
         'Check if there were items and if user wants to clear items and create new invoice
         If ListItems.Items.Count > 0 Then
@@ -201,7 +201,7 @@ Partial Public Class FrmSalesInvoice
 #Region " Save Item "
 
 
-    Private Sub ToolSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolSave.Click
         'Save invoice
         SaveInvoice(True)
     End Sub
@@ -572,7 +572,7 @@ Partial Public Class FrmSalesInvoice
 #Region " Add Item "
 
 
-    Private Sub btnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddItem.Click
         ' The item search dialog adds the chosen item to the list.
         DialogInvItemSearch.FindItem(0)
     End Sub
@@ -586,7 +586,7 @@ Partial Public Class FrmSalesInvoice
     ''' Removes the selected line, moves the selection to the first remaining line or disables the
     ''' item buttons when the list is empty, then recalculates the totals.
     ''' </summary>
-    Private Sub btnRemoveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveItem.Click
 
         Dim SelectedItem As Integer
 
@@ -642,14 +642,14 @@ Partial Public Class FrmSalesInvoice
         ComboLocation.SelectedIndex = 0
     End Sub
 
-    Private Sub btnEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditItem.Click
         ' Editing needs a selected line, so the dialog only opens when there is one.
         If ListItems.SelectedItems.Count > 0 Then
             DialogInvEditItem.EditListedItem(0)
         End If
     End Sub
 
-    Private Sub ListItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListItems.DoubleClick
         ' Double-clicking a line opens the same editor as the edit button, with the same selection
         ' check.
         If ListItems.SelectedItems.Count > 0 Then

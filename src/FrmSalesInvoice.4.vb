@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Partial Public Class FrmSalesInvoice
     Inherits System.Windows.Forms.Form
 
-    Private Sub ListItems_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListItems_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListItems.SelectedIndexChanged
         UpdateButtons()
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class FrmSalesInvoice
 
     End Sub
 
-    Private Sub ToolAddGroupItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolAddGroupItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolAddGroupItems.Click
         DialogAddGroupItems.ShowDialog()
     End Sub
 

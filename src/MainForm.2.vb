@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub MainForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         'Recent added sales invoices
         On Error Resume Next
 
@@ -117,7 +117,7 @@ Partial Public Class MainForm
         Me.Refresh()
     End Sub
 
-    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only a close started by the user asks for confirmation; other close reasons pass through
         ' without a prompt.
         If e.CloseReason = CloseReason.UserClosing Then
@@ -132,7 +132,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If IsRegistered = False Then
             Me.Text = Me.Text & " - Free Edition"
         End If
@@ -378,7 +378,7 @@ Partial Public Class MainForm
         DialogOptions.ShowDialog()
     End Sub
 
-    Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         IsLoaded = True
         ' FirstActive is only ever set to True here, never back to False.
         If FirstActive = False Then

@@ -259,7 +259,7 @@ Partial Public Class MainForm
         Permission.ItemTaxes = True
 
     End Sub
-    Private Sub ToolSecurity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolSecurity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolSecurity.Click
         FrmUsers.ShowDialog()
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class MainForm
     ''' Each sales filter button passes its own code to SalesViewListClick. For example, Yesterday
     ''' passes 1.
     ''' </summary>
-    Private Sub btnSales_Yesterday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_Yesterday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_Yesterday.Click
         SalesViewListClick(1)
     End Sub
 
@@ -296,13 +296,13 @@ Partial Public Class MainForm
         ' checked.
         UpdateSalesInvoices()
     End Sub
-    Private Sub btnSales_Today_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_Today_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_Today.Click
         SalesViewListClick(0)
     End Sub
-    Private Sub btnSales_LastWeek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_LastWeek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_LastWeek.Click
         SalesViewListClick(2)
     End Sub
-    Private Sub btnSales_LastMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_LastMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_LastMonth.Click
         SalesViewListClick(3)
     End Sub
     ''' <summary>
@@ -310,7 +310,7 @@ Partial Public Class MainForm
     ''' FilterFrom and FilterTo hold a value afterwards; otherwise the previous choice stays checked
     ''' and the list is not refreshed.
     ''' </summary>
-    Private Sub btnSales_CustomDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_CustomDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_CustomDate.Click
         DialogCustomDate.SalesInvoice()
         If (FilterFrom <> Nothing) And (FilterTo <> Nothing) Then
             SalesViewListClick(4)
@@ -344,45 +344,45 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub TimerTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTime.Tick
         StatusTime.Text = Now
     End Sub
 
-    Private Sub btnNewSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewSalesInvoice.Click
         FrmSalesInvoice.ShowDialog()
     End Sub
-    Private Sub ToolNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolNewCustomer.Click
         DialogNewCustomer.ShowDialog()
     End Sub
     ''' <summary>
     ''' While the keyword box has focus, pressing Enter runs the customer search.
     ''' </summary>
-    Private Sub txtKeyword_Customers_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Customers_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Customers.GotFocus
         AcceptButton = btnSearch_Customers
     End Sub
     ''' <summary>
     ''' Cleared on leaving the box, so Enter elsewhere on the form does not start a customer search.
     ''' </summary>
-    Private Sub txtKeyword_Customers_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Customers_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Customers.LostFocus
         AcceptButton = Nothing
     End Sub
-    Private Sub btnNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCustomer.Click
         DialogNewCustomer.ShowDialog()
     End Sub
     ''' <summary>
     ''' The edit button and a double-click on a grid cell both open the same edit routine.
     ''' </summary>
-    Private Sub btnEditCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditCustomer.Click
         EditCustomerDetails()
     End Sub
-    Private Sub GridCustomers_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridCustomers_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridCustomers.CellDoubleClick
         EditCustomerDetails()
     End Sub
     ''' <summary>
     ''' Finds customers whose chosen field equals the keyword exactly. The grid shows the matches;
     ''' when nothing matches, the full list is reloaded and a message is shown.
     ''' </summary>
-    Private Sub btnSearch_Customers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSearch_Customers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Customers.Click
         ' An empty keyword tints the box and returns focus to it without querying.
         If txtKeyword_Customers.TextLength < 1 Then
             txtKeyword_Customers.BackColor = Color.WhiteSmoke
@@ -424,7 +424,7 @@ Partial Public Class MainForm
     ''' Deletes the selected customer after the user confirms. The buttons are then reset according
     ''' to whether any customers remain.
     ''' </summary>
-    Private Sub btnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCustomer.Click
         Dim Result As DialogResult
         Dim intID As Single
         ' When no row is selected, SelectedRows(0) throws, and the handler returns without a
@@ -468,7 +468,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Same Enter-to-search behaviour as the customer keyword box, for the vendor search.
     ''' </summary>
-    Private Sub txtKeyword_Vendors_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Vendors_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Vendors.GotFocus
         AcceptButton = btnSearch_Vendors
     End Sub
 

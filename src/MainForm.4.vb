@@ -16,11 +16,11 @@ Partial Public Class MainForm
     ''' Clearing AcceptButton means Enter no longer presses a search button once the keyword box
     ''' loses focus.
     ''' </summary>
-    Private Sub txtKeyword_Vendors_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Vendors_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Vendors.LostFocus
         AcceptButton = Nothing
     End Sub
 
-    Private Sub btnNewVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewVendor.Click
         DialogNewVendor.ShowDialog()
     End Sub
 
@@ -28,7 +28,7 @@ Partial Public Class MainForm
     ''' The vendor id comes from the first cell of the selected row. With no row selected,
     ''' SelectedRows(0) throws and the handler exits without a message.
     ''' </summary>
-    Private Sub btnDeleteVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteVendor.Click
         Dim intRecNum As Single
         Try
             intRecNum = GridVendors.Rows(GridVendors.SelectedRows(0).Index).Cells(0).Value
@@ -71,20 +71,20 @@ Partial Public Class MainForm
     ''' A click on any cell's content turns Edit and Delete back on, each gated by the matching
     ''' vendor permission.
     ''' </summary>
-    Private Sub GridVendors_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridVendors_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridVendors.CellContentClick
         btnEditVendor.Enabled = Permission.UpdateVendors
         btnDeleteVendor.Enabled = Permission.DeleteVendors
     End Sub
 
-    Private Sub GridVendors_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridVendors_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridVendors.CellDoubleClick
         EditVendorDetails()
     End Sub
 
-    Private Sub btnEditVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditVendor.Click
         EditVendorDetails()
     End Sub
 
-    Private Sub ToolNewVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolNewVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolNewVendor.Click
         DialogNewVendor.ShowDialog()
     End Sub
 
@@ -98,13 +98,13 @@ Partial Public Class MainForm
         GridItems.Visible = False
         GridSalesInvoices.Visible = False
     End Sub
-    Private Sub btnCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCustomers.Click
         HideAllGrids()
 
         GridCustomers.Visible = True
     End Sub
 
-    Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
         HideAllGrids()
 
         GridVendors.Visible = True
@@ -115,7 +115,7 @@ Partial Public Class MainForm
     ''' Works the same way as the vendor grid: clicking a cell's content enables the customer
     ''' buttons, each gated by its own permission.
     ''' </summary>
-    Private Sub GridCustomers_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridCustomers_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridCustomers.CellContentClick
         btnEditCustomer.Enabled = Permission.UpdateCustomers
         btnDeleteCustomer.Enabled = Permission.DeleteCustomers
     End Sub
@@ -123,7 +123,7 @@ Partial Public Class MainForm
     ''' An empty keyword tints the box WhiteSmoke and gives it focus. The TextChanged handler sets
     ''' it back to White as soon as the user types.
     ''' </summary>
-    Private Sub btnSearch_Vendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSearch_Vendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Vendors.Click
         If txtKeyword_Vendors.TextLength < 1 Then
             txtKeyword_Vendors.BackColor = Color.WhiteSmoke
 
@@ -175,7 +175,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Undoes the WhiteSmoke tint that an empty search sets.
     ''' </summary>
-    Private Sub txtKeyword_Vendors_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Vendors_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtKeyword_Vendors.TextChanged
 
         If txtKeyword_Vendors.BackColor <> Color.White Then
             txtKeyword_Vendors.BackColor = Color.White
@@ -183,19 +183,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub txtKeyword_Customers_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Customers_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtKeyword_Customers.TextChanged
         If txtKeyword_Customers.BackColor <> Color.White Then
             txtKeyword_Customers.BackColor = Color.White
         End If
     End Sub
 
-    Private Sub btnInventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnInventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInventory.Click
         HideAllGrids()
 
         GridItems.Visible = True
     End Sub
 
-    Private Sub btnNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewItem.Click
         ' UseWaitCursor also acts as a busy flag: EditSalesInvoice returns at once while it is
         ' True.
         UseWaitCursor = True
@@ -209,18 +209,18 @@ Partial Public Class MainForm
     ''' SplashAction is set before the splash screen opens. Here the screen is shown modally at 90%
     ''' opacity, while Logout sets a different SplashAction and shows it modelessly.
     ''' </summary>
-    Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
         SplashAction = 1
         SplashScreen.Opacity = 0.9
         SplashScreen.ShowDialog()
     End Sub
 
 
-    Private Sub btnEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditItem.Click
         EditItemDetails()
     End Sub
 
-    Private Sub GridItems_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridItems_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridItems.CellDoubleClick
         EditItemDetails()
 
     End Sub
@@ -311,7 +311,7 @@ Partial Public Class MainForm
     ''' DeleteItem returns True, and items is then queried again to decide the selection and button
     ''' state, as in the vendor delete.
     ''' </summary>
-    Private Sub btnDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteItem.Click
         Dim strItemBarcode As String
         Try
             strItemBarcode = GridItems.Rows(GridItems.SelectedRows(0).Index).Cells(1).Value
@@ -339,24 +339,24 @@ Partial Public Class MainForm
 
 
     End Sub
-    Private Sub ToolSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolSalesInv.Click
         FrmSalesInvoice.ShowDialog()
     End Sub
 
-    Private Sub btnSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalesInv.Click
         HideAllGrids()
         GridSalesInvoices.Visible = True
     End Sub
 
-    Private Sub btnEditSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditSalesInvoice.Click
         EditSalesInvoice()
     End Sub
 
-    Private Sub GridSalesInvoices_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridSalesInvoices_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridSalesInvoices.CellDoubleClick
         EditSalesInvoice()
     End Sub
 
-    Private Sub btnDeleteSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteSalesInvoice.Click
         Dim dblInvoiceNum As Double
         Try
             ' The cell value goes through a Double before CStr. DeleteSalesInvoice therefore
@@ -371,26 +371,26 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub MenuNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNewItem.Click
         DialogNewItem.ShowDialog()
     End Sub
 
-    Private Sub MenuSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuSalesInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNewSalesInv.Click
         FrmSalesInvoice.ShowDialog()
     End Sub
 
-    Private Sub MenuItemGroups_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItemGroups_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemGroups.Click
         FrmItemGroups.ShowDialog()
     End Sub
 
-    Private Sub MenuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExit.Click
         ' The form is disposed first, and then Application.Exit ends the application's message
         ' loops.
         Me.Dispose()
         Application.Exit()
     End Sub
 
-    Private Sub MenuSetNextInvNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuSetNextInvNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSetNextInvNum.Click
         Dim NewInvNum As String
 
         ' The input box opens with the stored NextSalesInvNum already filled in. An empty answer
@@ -402,37 +402,37 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btnSales_All_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSales_All_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales_All.Click
         SalesViewListClick(-1)
 
     End Sub
 
-    Private Sub ReceiveStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReceiveStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuReceiveStock.Click, ToolReceiveStock.Click
         ' Receiving and reducing stock share DialogStockLevel. Each enters it through its own
         ' method rather than through ShowDialog.
         DialogStockLevel.ReceiveStock()
     End Sub
 
-    Private Sub MenuReduceStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuReduceStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuReduceStock.Click
         DialogStockLevel.ReduceStock()
     End Sub
 
-    Private Sub MenuTransferStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuTransferStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuTransferStock.Click
         DialogTransferStock.ShowDialog()
     End Sub
 
-    Private Sub txtKeyword_Items_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Items_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Items.GotFocus
         ' While the item keyword box has focus, Enter presses btnSearch_Items. LostFocus clears
         ' this again.
         AcceptButton = btnSearch_Items
     End Sub
 
-    Private Sub txtKeyword_Items_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Items_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword_Items.LostFocus
         AcceptButton = Nothing
 
     End Sub
 
-    Private Sub txtKeyword_Items_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtKeyword_Items_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtKeyword_Items.TextChanged
         If txtKeyword_Items.BackColor <> Color.White Then txtKeyword_Items.BackColor = Color.White
 
     End Sub
@@ -441,7 +441,7 @@ Partial Public Class MainForm
     ''' Unlike the vendor search, only Qty, ItemName, Barcode and SalesPrice are selected. After
     ''' binding, the result is passed through UpdateItemsQty and UpdateItemsCurrency.
     ''' </summary>
-    Private Sub btnSearch_Items_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSearch_Items_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Items.Click
         If txtKeyword_Items.TextLength < 1 Then
             txtKeyword_Items.BackColor = Color.WhiteSmoke
             txtKeyword_Items.Focus()
@@ -496,40 +496,40 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub MenuFindCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuFindCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFindCustomer.Click
         DialogFindCustomer.ShowDialog()
     End Sub
 
-    Private Sub LinkCustomerAdvSearch_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkCustomerAdvSearch_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkCustomerAdvSearch.LinkClicked
         DialogFindCustomer.ShowDialog()
     End Sub
 
-    Private Sub MenuFindVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuFindVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFindVendor.Click
         DialogFindVendor.ShowDialog()
     End Sub
 
-    Private Sub LinkVendorAdvSearch_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkVendorAdvSearch_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkVendorAdvSearch.LinkClicked
         DialogFindVendor.ShowDialog()
     End Sub
 
-    Private Sub FindSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FindSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFindSalesInvoice.Click, MenuFindSalesInvoice2.Click
         DialogFindSalesInvoice.ShowDialog()
 
     End Sub
 
-    Private Sub ItemSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ItemSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemSearch.Click, MenuFindItem.Click
         DialogFindItem.ShowDialog()
     End Sub
 
-    Private Sub LinkItemAdvSearch_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkItemAdvSearch_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkItemAdvSearch.LinkClicked
         DialogFindItem.ShowDialog()
     End Sub
 
-    Private Sub MenuSecurity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuSecurity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSecurity.Click
         FrmUsers.ShowDialog()
     End Sub
 
-    Private Sub MenuPreferences_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuPreferences_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPreferences.Click
         DialogOptions.ShowDialog()
 
     End Sub
@@ -538,7 +538,7 @@ Partial Public Class MainForm
     ''' The first subitem of the selected entry holds the invoice number. This path opens the
     ''' invoice editor directly and neither checks nor sets UseWaitCursor, unlike the grid path.
     ''' </summary>
-    Private Sub ListRecentSalesInv_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListRecentSalesInv_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListRecentSalesInv.DoubleClick
         Dim strInvoiceNum As String
         If Not Permission.UpdateInvoices Then Exit Sub
         If ListRecentSalesInv.SelectedItems.Count < 1 Then Exit Sub
@@ -553,7 +553,7 @@ Partial Public Class MainForm
     ''' the empty Catch ignores it, so the double-click does nothing. Zero and negative numbers are
     ''' also ignored.
     ''' </summary>
-    Private Sub ListRecentCustomers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListRecentCustomers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListRecentCustomers.DoubleClick
         Dim intCustomerNum As Single
 
         Try
@@ -571,7 +571,7 @@ Partial Public Class MainForm
     ''' Follows the same pattern as the recent customers list, gated by UpdateVendors and opening
     ''' the vendor dialog.
     ''' </summary>
-    Private Sub ListRecentVendors_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListRecentVendors_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListRecentVendors.DoubleClick
         Dim intVendorNum As Single
         Try
             If Not Permission.UpdateVendors Then Exit Sub
@@ -588,7 +588,7 @@ Partial Public Class MainForm
     ''' Subitems 0, 1 and 2 of the selected log entry hold the event text, the username and the
     ''' time. They are copied into the dialog's controls before it opens.
     ''' </summary>
-    Private Sub ListLogEvents_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListLogEvents_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListLogEvents.DoubleClick
         Dim strUsername As String
 
         If ListLogEvents.SelectedItems.Count < 1 Then Exit Sub
@@ -625,31 +625,31 @@ Partial Public Class MainForm
         DialogViewLogEvent.ShowDialog()
     End Sub
 
-    Private Sub MenuNewCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuNewCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNewCompany.Click
         DialogNewCompany.ShowDialog()
     End Sub
 
-    Private Sub MenuOpenCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuOpenCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenCompany.Click
         DialogOpenCompany.ShowDialog()
     End Sub
 
-    Private Sub ToolReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolReports.Click
         FrmNewReport.ShowDialog()
     End Sub
 
-    Private Sub MenuReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuReports.Click
         FrmNewReport.ShowDialog()
     End Sub
 
-    Private Sub MenuDBBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuDBBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDBBackup.Click
         FrmDatabaseBackup.BackupWizard()
     End Sub
 
-    Private Sub MenuDBRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuDBRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDBRestore.Click
         FrmDatabaseBackup.RestoreWizard()
     End Sub
 
-    Private Sub MenuLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuLogout.Click
         Dim result As DialogResult
         result = MessageBox.Show("Are you sure you want to logout?" _
                                  , "Logout", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
@@ -669,7 +669,7 @@ Partial Public Class MainForm
         SplashScreen.Show()
     End Sub
 
-    Private Sub MenuClearLogEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuClearLogEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuClearLogEvents.Click
         Dim result As DialogResult
         result = ShowMsg("Are you sure you want to clear log events?", "", MessageBoxIcon.Question, MessageBoxButtons.OKCancel)
         If result = Windows.Forms.DialogResult.OK Then
@@ -687,15 +687,15 @@ Partial Public Class MainForm
     ''' A dock, an undock or a toolbar customization each writes the whole layout to LayoutFile at
     ''' once, so the next start restores the most recent arrangement.
     ''' </summary>
-    Private Sub DotNetBarManager_BarDock(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DotNetBarManager_BarDock(ByVal sender As Object, ByVal e As System.EventArgs) Handles DotNetBarManager.BarDock
         SaveLayout()
     End Sub
 
-    Private Sub DotNetBarManager_BarUndock(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DotNetBarManager_BarUndock(ByVal sender As Object, ByVal e As System.EventArgs) Handles DotNetBarManager.BarUndock
         SaveLayout()
     End Sub
 
-    Private Sub DotNetBarManager_UserCustomize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DotNetBarManager_UserCustomize(ByVal sender As Object, ByVal e As System.EventArgs) Handles DotNetBarManager.UserCustomize
         SaveLayout()
     End Sub
 
@@ -733,7 +733,7 @@ Partial Public Class MainForm
     ''' Once the layout file is deleted, the constructor finds nothing to load, so the next MainForm
     ''' created after the logout starts with the designer's layout.
     ''' </summary>
-    Private Sub btnResetLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnResetLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetLayout.Click
         Dim result As DialogResult
 
         result = ShowMsg("Are you sure you want to reset the layout?", "Reset Layout", MessageBoxIcon.Question, MessageBoxButtons.OKCancel)
@@ -750,7 +750,7 @@ Partial Public Class MainForm
     ''' If Shell can't start update.exe it throws, and the Catch reports this as the file being
     ''' missing.
     ''' </summary>
-    Private Sub btnLiveUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLiveUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLiveUpdate.Click
         Try
             Shell(Application.StartupPath & "\" & "update.exe", AppWinStyle.NormalFocus)
         Catch ex As Exception
@@ -758,7 +758,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub MenuToolBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuToolBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuBuyNow.Click, ToolBuyNow.Click
         BuyNow()
     End Sub
 End Class
