@@ -1924,7 +1924,6 @@ Partial Class MainForm
         Me.Controls.Add(Me.DockSite6)
         Me.Controls.Add(Me.DockSite7)
         Me.Controls.Add(Me.DockSite8)
-        Me.Enabled = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "MainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

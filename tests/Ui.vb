@@ -1,0 +1,124 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms the way the program does, on one thread (Visual Basic's default form
+''' instances belong to the thread that made them), keeps that thread's message loop turning
+''' between steps, and answers the modal dialogs the program opens.
+''' </summary>
+Public Module Ui
+
+    Private Worker As Thread
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly Handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private HandlerError As Exception
+    Private ReadOnly Answered As New List(Of Form)
+
+    ''' <summary>The text of every message box (DialogMsg) shown so far, newest last.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>
+    ''' Runs Body on the forms' thread and waits for it; an exception in Body, or in a dialog
+    ''' handler that ran meanwhile, fails the calling test.
+    ''' </summary>
+    Public Sub Run(ByVal Body As Action)
+        If Worker Is Nothing Then
+            Worker = New Thread(AddressOf PumpLoop)
+            Worker.SetApartmentState(ApartmentState.STA)
+            Worker.IsBackground = True
+            Worker.Start()
+        End If
+        Dim Done As New ManualResetEventSlim(False)
+        Dim Failure As Exception = Nothing
+        Work.Add(Sub()
+                     Try
+                         Body()
+                     Catch ex As Exception
+                         Failure = ex
+                     End Try
+                     Done.Set()
+                 End Sub)
+        If Not Done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("The program did not finish the step.")
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+        If HandlerError IsNot Nothing Then
+            Dim ex As Exception = HandlerError
+            HandlerError = Nothing
+            Throw New Exception("Dialog handler: " & ex.Message, ex)
+        End If
+    End Sub
+
+    ''' <summary>Runs Body on the forms' thread and returns its value.</summary>
+    Public Function Ask(Of T)(ByVal Body As Func(Of T)) As T
+        Dim Result As T
+        Run(Sub() Result = Body())
+        Return Result
+    End Function
+
+    ''' <summary>
+    ''' The next time a modal form of type T is open, Handler runs on it (it fills the form in and
+    ''' presses its buttons). Message boxes with no handler waiting are answered with OK.
+    ''' </summary>
+    Public Sub OnDialog(Of T As Form)(ByVal Handler As Action(Of T))
+        SyncLock Handlers
+            Handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Handler(DirectCast(f, T))))
+        End SyncLock
+    End Sub
+
+    ''' <summary>Lets the message loop turn until Condition holds (on the forms' thread).</summary>
+    Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
+        Dim Limit As Date = Now.AddSeconds(Seconds)
+        Do
+            If Ask(Condition) Then Exit Sub
+            If Now > Limit Then Throw New TimeoutException("Waited in vain.")
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Lets the message loop turn for a while.</summary>
+    Public Sub Pump(Optional ByVal Milliseconds As Integer = 300)
+        Thread.Sleep(Milliseconds)
+        Run(Sub() Application.DoEvents())
+    End Sub
+
+    Private Sub PumpLoop()
+        Dim Timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Timer.Tick, AddressOf AnswerDialogs
+        Timer.Start()
+        Do
+            Dim Item As Action = Nothing
+            If Work.TryTake(Item, 10) Then
+                Item()
+            Else
+                Application.DoEvents()
+            End If
+        Loop
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        Answered.RemoveAll(Function(f) f.IsDisposed OrElse Not f.Visible)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
+            Dim Handler As Action(Of Form) = Nothing
+            SyncLock Handlers
+                Dim i As Integer = Handlers.FindIndex(Function(h) h.Key Is f.GetType())
+                If i >= 0 Then
+                    Handler = Handlers(i).Value
+                    Handlers.RemoveAt(i)
+                End If
+            End SyncLock
+            If TypeOf f Is Inventory.DialogMsg Then
+                Messages.Add(DirectCast(f, Inventory.DialogMsg).LblMsg.Text)
+                If Handler Is Nothing Then Handler = Sub(m) DirectCast(m, Inventory.DialogMsg).OK_Button.PerformClick()
+            End If
+            If Handler Is Nothing Then Continue For
+            Answered.Add(f)
+            Try
+                Handler(f)
+            Catch ex As Exception
+                HandlerError = ex
+                f.Close()
+            End Try
+        Next
+    End Sub
+
+End Module
