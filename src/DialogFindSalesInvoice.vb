@@ -325,10 +325,12 @@ Public Class DialogFindSalesInvoice
         Catch ex As Exception
             Exit Sub
         End Try
-        ' On success, the row removed is whichever row is current in MainForm.GridSalesInvoices.
+        ' On success, the deleted invoice's row is removed from MainForm.GridSalesInvoices.
         ' This dialog's own grid keeps the deleted invoice until the next search.
         If DeleteSalesInvoice(invNumber, False) = True Then
-            MainForm.GridSalesInvoices.Rows.Remove(MainForm.GridSalesInvoices.CurrentRow)
+            For Each Row As DataGridViewRow In MainForm.GridSalesInvoices.Rows
+                If Row.Cells(0).Value = invNumber Then MainForm.GridSalesInvoices.Rows.Remove(Row) : Exit For
+            Next
         End If
     End Sub
 

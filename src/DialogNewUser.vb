@@ -175,7 +175,7 @@ Public Class DialogNewUser
     Private Sub optUser_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optUser.CheckedChanged
         LinkChangePermission.Visible = True
         If Len(TmpPermission) < 1 Then
-            For i = 0 To 41
+            For i = 0 To 56
                 TmpPermission = TmpPermission & "1"
                 Application.DoEvents()
             Next

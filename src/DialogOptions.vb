@@ -577,7 +577,7 @@ Public Class DialogOptions
         Dim result As Windows.Forms.DialogResult = ShowMsg("Are you sure you want to delete the Category?" & vbCrLf & "Category Name: " & CategoryName, "", MessageBoxIcon.Question, MessageBoxButtons.OKCancel, "", False, Nothing)
         If result = Windows.Forms.DialogResult.OK Then
             ExecuteSQL("DELETE FROM categories WHERE id = " & rID)
-            ExecuteSQL("DELETE FROM subcategories WHERE WarehouseID = " & rID)
+            ExecuteSQL("DELETE FROM subcategories WHERE CategoryID = " & rID)
             ListCategories.Items.RemoveAt(ListCategories.SelectedItems(0).Index)
         End If
     End Sub

@@ -37,7 +37,7 @@ Public Class DialogRepItemSales
 
         'Category
         If ComboCategory.SelectedIndex > 0 Then
-            Options = " CategoryID = '" & CategoryNameToID(ComboCategory.Text) & "'"
+            Options = " AND CategoryID = '" & CategoryNameToID(ComboCategory.Text) & "'"
             If ComboSubCategory.SelectedIndex > 0 Then
                 Options = Options & " AND SubCategoryID = '" & SubCategoryNameToID(ComboSubCategory.Text, ComboCategory.Text) & "'"
             End If

@@ -254,7 +254,7 @@ Partial Public Class MainForm
         GridVendors.Columns(10).Width = 150
         If RecordCount("vendors") > 0 Then
             btnEditVendor.Enabled = Permission.UpdateVendors
-            btnDeleteVendor.Enabled = Permission.UpdateVendors
+            btnDeleteVendor.Enabled = Permission.DeleteVendors
         Else
             btnEditVendor.Enabled = False
             btnDeleteVendor.Enabled = False

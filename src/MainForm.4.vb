@@ -231,7 +231,7 @@ Partial Public Class MainForm
     ''' read, so an empty selection leaves it unchanged.
     ''' </summary>
     Private Sub EditSalesInvoice()
-        If Permission.UpdateItems = False Then Exit Sub
+        If Permission.UpdateInvoices = False Then Exit Sub
 
         If UseWaitCursor = True Then Exit Sub
         Dim strInvoiceNum As String

@@ -155,10 +155,9 @@ Public Class FrmReport
                 SetReportField("txtShippingCountry", ModDatabase.RecordData3("Shipping_Country", "sales"), SalesInvoice)
                 SetReportField("txtShippingZIP", ModDatabase.RecordData3("Shipping_ZIP", "sales"), SalesInvoice)
 
-                ' Each amount is read from its column as it stands, including the column named
-                ' txtTax.
+                ' Each amount is read from its column as it stands; the tax total is SecTax.
                 SetReportField("txtSubTotal", ConvertToCurrency(ModDatabase.RecordData3("Total", "sales")), SalesInvoice)
-                SetReportField("txtTaxTotal", ConvertToCurrency(ModDatabase.RecordData3("txtTax", "sales")), SalesInvoice)
+                SetReportField("txtTaxTotal", ConvertToCurrency(ModDatabase.RecordData3("SecTax", "sales")), SalesInvoice)
                 SetReportField("txtShippingTotal", ConvertToCurrency(ModDatabase.RecordData3("Shipping", "sales")), SalesInvoice)
                 SetReportField("txtGrandTotal", ConvertToCurrency(ModDatabase.RecordData3("GrandTotal", "sales")), SalesInvoice)
 
