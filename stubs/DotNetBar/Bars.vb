@@ -19,6 +19,7 @@ Namespace DevComponents.DotNetBar
         Private _MenuBar As Boolean
         Private _Stretch As Boolean
         Private _GrabHandleStyle As eGrabHandleStyle
+        Private Filter As ShortcutFilter
 
         Public Sub New()
             _Items = New SubItemsCollection(Me)
@@ -140,11 +141,81 @@ Namespace DevComponents.DotNetBar
         Friend Sub ItemChanged(ByVal Item As BaseItem) Implements IItemHost.ItemChanged
         End Sub
 
+        ''' <summary>While the bar has a window it watches the program's key presses for its items' shortcuts.</summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If Filter Is Nothing Then
+                Filter = New ShortcutFilter(Me)
+                System.Windows.Forms.Application.AddMessageFilter(Filter)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
+            If Filter IsNot Nothing Then
+                System.Windows.Forms.Application.RemoveMessageFilter(Filter)
+                Filter = Nothing
+            End If
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        ''' <summary>
+        ''' Clicks the shown, enabled item whose shortcut is Keys, pressed in Target on the bar's
+        ''' form. A key that the bar's DotNetBarManager lists among AutoDispatchShortcuts stays with
+        ''' a focused text input (Ctrl+X on Exit must cut text there, not close the program).
+        ''' </summary>
+        Friend Function ProcessShortcut(ByVal Target As System.Windows.Forms.Control, ByVal Keys As System.Windows.Forms.Keys) As Boolean
+            If Not Visible OrElse Not Enabled Then Return False
+            Dim f As System.Windows.Forms.Form = FindForm()
+            If f Is Nothing OrElse Target.FindForm() IsNot f Then Return False
+            Dim Item As ButtonItem = FindShortcut(_Items, Keys)
+            If Item Is Nothing Then Return False
+            Dim m As DotNetBarManager = Manager
+            If m IsNot Nothing AndAlso m.AutoDispatchShortcuts.ContainsKeys(Keys) Then
+                If TypeOf Target Is System.Windows.Forms.TextBoxBase OrElse TypeOf Target Is System.Windows.Forms.ComboBox OrElse TypeOf Target Is System.Windows.Forms.UpDownBase Then Return False
+            End If
+            Item.OnStripItemClick()
+            Return True
+        End Function
+
+        ''' <summary>The first shown, enabled item (inside shown, enabled menus) with the shortcut Keys.</summary>
+        Private Shared Function FindShortcut(ByVal Items As SubItemsCollection, ByVal Keys As System.Windows.Forms.Keys) As ButtonItem
+            For Each Item As BaseItem In Items
+                If Item.Visible AndAlso Item.Enabled Then
+                    Dim b As ButtonItem = TryCast(Item, ButtonItem)
+                    If b IsNot Nothing AndAlso b.Shortcuts.ContainsKeys(Keys) Then Return b
+                    Dim Found As ButtonItem = FindShortcut(Item.SubItems, Keys)
+                    If Found IsNot Nothing Then Return Found
+                End If
+            Next
+            Return Nothing
+        End Function
+
         ''' <summary>The user showed or hid a button through the bar's CustomizeItem.</summary>
         Friend Sub OnUserCustomize()
             Dim m As DotNetBarManager = Manager
             If m IsNot Nothing Then m.OnUserCustomize(Me)
         End Sub
+    End Class
+
+    ''' <summary>Hands every key press of the program to a Bar, which carries out its items' shortcuts.</summary>
+    Friend Class ShortcutFilter
+        Implements System.Windows.Forms.IMessageFilter
+
+        Private Const WM_KEYDOWN As Integer = &H100
+        Private Const WM_SYSKEYDOWN As Integer = &H104
+        Private ReadOnly Owner As Bar
+
+        Public Sub New(ByVal Owner As Bar)
+            Me.Owner = Owner
+        End Sub
+
+        Public Function PreFilterMessage(ByRef m As System.Windows.Forms.Message) As Boolean Implements System.Windows.Forms.IMessageFilter.PreFilterMessage
+            If m.Msg <> WM_KEYDOWN AndAlso m.Msg <> WM_SYSKEYDOWN Then Return False
+            Dim Target As System.Windows.Forms.Control = System.Windows.Forms.Control.FromHandle(m.HWnd)
+            If Target Is Nothing OrElse Owner.IsDisposed Then Return False
+            Dim Keys As System.Windows.Forms.Keys = CType(m.WParam.ToInt32() And &HFFFF, System.Windows.Forms.Keys) Or System.Windows.Forms.Control.ModifierKeys
+            Return Owner.ProcessShortcut(Target, Keys)
+        End Function
     End Class
 
     ''' <summary>A side of the form where bars are docked; it simply holds them.</summary>
