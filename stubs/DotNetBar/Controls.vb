@@ -289,6 +289,22 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A progress bar.</summary>
     Public Class ProgressBarX
         Inherits ProgressBar
+
+        Public Sub New()
+            MyBase.New()
+            ' The forms' designers give some of these a transparent BackColor.
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
+        ''' <summary>A value outside Minimum..Maximum fills the bar to that end instead of failing.</summary>
+        Public Shadows Property Value As Integer
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal NewValue As Integer)
+                MyBase.Value = Math.Max(Minimum, Math.Min(Maximum, NewValue))
+            End Set
+        End Property
     End Class
 
     ''' <summary>A picture box showing its whole image.</summary>
