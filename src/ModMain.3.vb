@@ -26,13 +26,39 @@ Partial Module ModMain
     ''' saved layout.
     ''' </summary>
     Public Sub ApplicationLoad()
+        AddHandler Application.Idle, AddressOf WatchModalForms
         Try
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Data"))
         Catch ex As Exception
             ' Opening the database reports the problem.
         End Try
     End Sub
+
+    Private ReadOnly WatchedDialogs As New List(Of Form)
+
+    ''' <summary>
+    ''' Under Mono, ShowDialog disables the other open forms and enables them again only when the
+    ''' dialog raises FormClosed, which a dialog that ends with Me.Dispose() never does. While a
+    ''' dialog is open this notes the forms it disabled, and enables them when it is disposed.
+    ''' </summary>
+    Private Sub WatchModalForms(ByVal sender As Object, ByVal e As EventArgs)
+        Dim DisabledForms As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If DisabledForms Is Nothing Then Exit Sub
+        For Each Dialog As Form In Application.OpenForms
+            If Dialog.Modal AndAlso Not WatchedDialogs.Contains(Dialog) Then
+                Dim Owners As ArrayList = DisabledForms.GetValue(Dialog)
+                WatchedDialogs.Add(Dialog)
+                AddHandler Dialog.Disposed, Sub()
+                                                WatchedDialogs.Remove(Dialog)
+                                                For Each Owner As Form In Owners
+                                                    If Not Owner.IsDisposed Then Owner.Enabled = True
+                                                Next
+                                            End Sub
+            End If
+        Next
+    End Sub
 #End Region
+
 
 #Region "Connection Settings"
 
