@@ -86,10 +86,10 @@ Public Class DialogCustomDate
 
         ' The filters are written to MainForm before the dialog closes. Cancel leaves the existing
         ' filters as they were.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -204,6 +204,7 @@ Public Class DialogFindCustomer
 
         'Store customer details
         With FrmSalesInvoice
+            .InvCustomerID = rowID
             .txtFirstName.Text = RecordData("FirstName", "customers")
             .txtLastName.Text = RecordData("LastName", "customers")
             .txtBusinessName.Text = RecordData("BusinessName", "customers")

@@ -341,7 +341,7 @@ Public Class DialogFindSalesInvoice
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         'Disposes the Form and Free Resources
-        Dispose()
+        Close()
     End Sub
     'Print Invoice()
     Public Sub PrintInvoice()
@@ -372,9 +372,9 @@ Public Class DialogFindSalesInvoice
         End If
         Dim invID As String
         invID = RecordData4("id", "sales")
-        ' The dialog is disposed before PrintSalesInvoice is called, so nothing on this form is
-        ' used after this point.
-        Dispose()
+        ' The dialog closes after the printed invoice (closed before, Mono leaves the windows
+        ' under it disabled).
         PrintSalesInvoice(invID, True)
+        Close()
     End Sub
 End Class

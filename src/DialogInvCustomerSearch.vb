@@ -1,7 +1,7 @@
 Public Class DialogInvCustomerSearch
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub DialogInvCustomerSearch_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -137,7 +137,7 @@ Public Class DialogInvCustomerSearch
         FrmSalesInvoice.txtDiscount.Text = FrmSalesInvoice.txtDiscount.Text
         FrmSalesInvoice.txtDiscount.Text = ToPercentage(FrmSalesInvoice.txtDiscount)
         FrmSalesInvoice.InvCustomerID = CustomerID
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub txtKeyword_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeyword.TextChanged

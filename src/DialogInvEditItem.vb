@@ -12,7 +12,7 @@ Public Class DialogInvEditItem
     Dim FormId As Integer
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub DialogInvEditItem_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -182,7 +182,7 @@ Public Class DialogInvEditItem
         End If
 
         ' Closes the modal dialog so ShowDialog in EditListedItem returns.
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

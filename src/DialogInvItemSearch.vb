@@ -138,7 +138,7 @@ Public Class DialogInvItemSearch
         Else
             DialogNewItemGroup.AddItem(ItemID, InputQty.Value, txtPrice.Value)
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub InputQty_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputQty.GotFocus

@@ -46,7 +46,7 @@ Public Class DialogMonthlyChart
         ComboYear.Text = Now.Date.Year
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Dispose()
+        Close()
     End Sub
     ''' <summary>
     ''' Each validation failure flashes the marker beside the offending box and leaves the dialog
@@ -200,10 +200,6 @@ Public Class DialogMonthlyChart
         ReportTotalPurchase = TotalCost
         ReportTotalProfit = TotalProfit
 
-        ' The dialog is closed before the report opens. ReportType is still read below as an
-        ' ordinary field.
-        Dispose()
-
         ' All three reports read the same chart_monthly rows; only the report name passed differs.
         Select Case ReportType
             Case AvailableReports.MonthlySales
@@ -213,6 +209,9 @@ Public Class DialogMonthlyChart
             Case AvailableReports.MonthlyProfit
                 FrmNewReport.GenerateReport("MonthlyProfitChart", "SELECT * FROM chart_monthly", "chart_monthly")
         End Select
+
+        ' The dialog closes after the report (closed before, Mono leaves the windows under it disabled).
+        Close()
     End Sub
     ''' <summary>
     ''' Switching back to one year resets the year to the current one and hides every missing

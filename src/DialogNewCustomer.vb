@@ -249,7 +249,7 @@ Public Class DialogNewCustomer
         End If
         ' Refresh the main customer list before the dialog goes away.
         MainForm.UpdateCustomers()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>

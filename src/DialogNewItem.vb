@@ -130,7 +130,7 @@ Public Class DialogNewItem
                 ListQty.Items.Clear()
                 txtItemName.Focus()
             Else
-                Me.Dispose()
+                Me.Close()
             End If
         Else ' EditMode is true so we are updating an existing record.
             ' Basically the same as before, except for UPDATE instead of INSERT INTO
@@ -139,7 +139,7 @@ Public Class DialogNewItem
             AddLogEvent("Item information updated (Item name: " & txtItemName.Text.Trim() & ")", LogIcon.Information)
             UpdateQty()
             MainForm.UpdateItems()
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -169,7 +169,7 @@ Public Class DialogNewItemGroup
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -473,7 +473,7 @@ SkipRecordValidate:
 
         IsSaved = True
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

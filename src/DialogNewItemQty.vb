@@ -1,7 +1,7 @@
 Public Class DialogNewItemQty
     Dim UpdateIndex As Integer = -1
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub DialogNewItemQty_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' In update mode the loaded quantity is kept. Otherwise it is reset to zero.
@@ -51,7 +51,7 @@ Public Class DialogNewItemQty
             If Val(DialogNewItem.ListQty.Items(UpdateIndex).SubItems(2).Text) = 0 And _
                 Val(DialogNewItem.ListQty.Items(UpdateIndex).SubItems(3).Text) = 0 _
                 Then DialogNewItem.ListQty.Items(UpdateIndex).Remove()
-            Me.Dispose()
+            Me.Close()
         Else
             AddNewItem()
         End If
@@ -69,7 +69,7 @@ Public Class DialogNewItemQty
         newItem.SubItems.Add(InputQty.Value)
         newItem.SubItems.Add(InputQty.Value)
         DialogNewItem.ListQty.Items.Add(newItem)
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub DialogNewItemQty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call FillWarehouse()

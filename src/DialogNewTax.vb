@@ -40,9 +40,9 @@ Public Class DialogNewTax
             Exit Sub
         End If
 
-        ' Val reads only the leading number, so "15%" gives 15. Text with no leading number gives
-        ' 0 and is rejected like zero or negative rates.
-        If Val(txtPercentage.Text) <= 0 Then
+        ' PercentValue reads the number, so "15%" gives 15 and "7.5%" gives 7.5. Text with no
+        ' number gives 0 and is rejected like zero or negative rates.
+        If PercentValue(txtPercentage.Text) <= 0 Then
             MissingPercentage.Flash()
             txtPercentage.Focus()
             Exit Sub
@@ -78,7 +78,7 @@ SaveRecord:
             DialogOptions.UpdateTaxes()
         End If
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub txtPercentage_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPercentage.GotFocus

@@ -165,11 +165,11 @@ Public Class DialogNewUser
             ShowMsg("User account updated successfully", strUsersManagement, MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If
 
-        Dispose()
+        Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Dispose()
+        Close()
     End Sub
 
     Private Sub optUser_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optUser.CheckedChanged

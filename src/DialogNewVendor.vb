@@ -108,7 +108,7 @@ Proceed:
         ' Refreshes the main supplier list so the saved change appears there.
         MainForm.UpdateVendors()
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

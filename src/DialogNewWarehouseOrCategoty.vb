@@ -80,7 +80,7 @@ Public Class DialogNewWarehouseOrCategoty
             End If
             DialogOptions.UpdateCategories()
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
     ''' <summary>
     ''' Set IsWarehouseCreator before calling. This fills the dialog from the record with this exact

@@ -65,7 +65,10 @@ Public Class DialogOptions
         ' In connection-only mode the taxes, company details and log entry are skipped; the form
         ' is disposed and SplashScreen retries the connection with the values just saved.
         If UpdateDBMode = True Then
-            Me.Dispose()
+            ' Cleared first, so the FormClosing that Close raises does not take its
+            ' connection-only branch, which ends the application.
+            UpdateDBMode = False
+            Me.Close()
             SplashScreen.UseWaitCursor = True
             SplashScreen.ConnectToDatabase()
             Exit Sub
@@ -90,7 +93,7 @@ Public Class DialogOptions
             ShowMsg("Configuration has been successfully saved. Please restart the application to take effect.", "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If
         AddLogEvent("Configuration Updated", LogIcon.Information)
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>

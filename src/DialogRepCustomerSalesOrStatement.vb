@@ -34,7 +34,7 @@ Public Class DialogRepCustomerSalesOrStatement
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -123,10 +123,11 @@ Public Class DialogRepCustomerSalesOrStatement
         ReportCustomerName = ComboCustomer.Text
         ReportTotalSales = AccumTotalBeforePaid
 
-        ' The dialog closes first, and the report is then built from the table filled above.
-        Me.Dispose()
-
+        ' The report is built from the table filled above; the dialog closes once the viewer is closed
+        ' (closed first, Mono leaves the windows under it disabled).
         FrmNewReport.GenerateReport("CustomerStatement", "SELECT * FROM report_customer_statement", "report_customer_statement")
+
+        Me.Close()
 
     End Sub
 
@@ -213,9 +214,9 @@ Public Class DialogRepCustomerSalesOrStatement
 
         Next
 
-        Me.Dispose()
-
         FrmNewReport.GenerateReport("CustomersSales", "SELECT * FROM report_customer_sales", "report_customer_sales")
+
+        Me.Close()
 
     End Sub
 

@@ -166,7 +166,7 @@ Public Class DialogRepItemSales
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Dispose()
+        Close()
     End Sub
 
     Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
@@ -239,8 +239,8 @@ Public Class DialogRepItemSales
             ReportTotalSales = CPrice
             ReportTotalQty = totalQty
 
-            Dispose()
             FrmNewReport.GenerateReport("ItemSales", "SELECT * FROM report_items_sales", "report_items_sales")
+            Close()
         Else
             ShowMsg(strNoResult, "", 64, 0, "", False, Nothing)
         End If

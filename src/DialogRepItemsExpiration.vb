@@ -1,7 +1,7 @@
 Public Class DialogRepItemsExpiration
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub DialogRepItemsExpiration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -68,10 +68,10 @@ Public Class DialogRepItemsExpiration
                 Application.DoEvents()
             Next
 
-            Me.Dispose()
             ' Runs only after every row has been inserted, because the report reads
             ' report_items_expiration.
             FrmNewReport.GenerateReport("ItemsExpiration", "SELECT * FROM report_items_expiration", "report_items_expiration")
+            Me.Close()
         Else
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If

@@ -6,7 +6,7 @@ Public Class DialogRepStockLevel
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
@@ -56,8 +56,8 @@ Public Class DialogRepStockLevel
         End If
 
         If IsEmptyReport = False Then
-            Me.Dispose()
             FrmNewReport.GenerateReport("StockLevel", "SELECT * FROM report_stock_level", "report_stock_level")
+            Me.Close()
         Else
             ShowMsg(strNoResult, "", MessageBoxIcon.Information)
         End If

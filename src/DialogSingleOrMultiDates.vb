@@ -142,10 +142,11 @@ Public Class DialogSingleOrMultiDates
                     ' rows.
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                ' The dialog is disposed before the report is generated from the filled
-                ' report_items_profit table and the totals set above.
-                Dispose()
+                ' The report is generated from the filled report_items_profit table and the
+                ' totals set above; the dialog closes after the viewer (closed first, Mono leaves
+                ' the windows under it disabled).
                 FrmNewReport.GenerateReport("ItemsProfit", "SELECT * FROM report_items_profit", "report_items_profit")
+                Close()
 
             Case AvailableReports.InvoicesProfit
                 Dim Sql As String
@@ -195,10 +196,10 @@ Public Class DialogSingleOrMultiDates
                     ReportTotalProfit += DS3.Tables("sales").Rows(i).Item("TotalProfit")
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                ' As in the items branch, the dialog is disposed before the invoice report is
-                ' generated from report_invoices_profit.
-                Dispose()
+                ' As in the items branch, the dialog closes after the invoice report generated
+                ' from report_invoices_profit.
                 FrmNewReport.GenerateReport("InvoicesProfit", "SELECT * FROM report_invoices_profit", "report_invoices_profit")
+                Close()
 
         End Select
     End Sub

@@ -56,7 +56,7 @@ Public Class DialogUserPermission
     ''' Closing without saving leaves both the record and TmpPermission unchanged.
     ''' </summary>
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -199,7 +199,7 @@ End Sub
         Else
             TmpPermission = GetPermission()
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 End Class

@@ -85,8 +85,8 @@ Public Class FrmDatabaseBackup
                     CNN.Close()
 
                     If FileCopyWithProgress(dbPath, txtBackupLocation.Text, ProgressProcessing) Then
-                        Me.Dispose()
                         ShowMsg(strMsgBackupSuccessful, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
+                        Me.Dispose()
                     Else
                         HideAll()
                         PanelBackup_Password.Visible = True
@@ -221,8 +221,8 @@ Public Class FrmDatabaseBackup
                 CNN.Close()
                 ConnectToDB(True, False)
                 MainForm.loadData()
-                Me.Dispose()
                 ShowMsg("Database restored successfully.", "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
+                Me.Dispose()
             End If
         Else
             Try
@@ -235,8 +235,8 @@ Public Class FrmDatabaseBackup
                 ConnectToDB(True, False)
                 MainForm.loadData()
                 If Copied Then
-                    Me.Dispose()
                     ShowMsg("Database restored successfully.", "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
+                    Me.Dispose()
                 End If
             Catch ex As Exception
                 HideAll()
@@ -374,8 +374,8 @@ Public Class FrmDatabaseBackup
 
         DatabaseBackup(txtBackupLocation.Text, dbPass, ProgressProcessing, SkipTables)
         Me.UseWaitCursor = False
-        Me.Dispose()
         ShowMsg(strMsgBackupSuccessful, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
+        Me.Dispose()
     End Sub
 
     Private Sub FillSkipTablesArray(ByRef SkipTablesArray As ArrayList)

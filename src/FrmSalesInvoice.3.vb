@@ -129,6 +129,8 @@ Partial Public Class FrmSalesInvoice
         ' and run the duplicate-number check.
         EditInvNum = 0
         EditMode = False
+        ' The cleared form has no customer until one is searched for again.
+        InvCustomerID = 0
 
         'Create new form name
         Me.Text = "New Sales Invoice"
@@ -193,7 +195,7 @@ Partial Public Class FrmSalesInvoice
         End If
 
         ' Dispose closes and releases the form, and any unsaved entries are dropped.
-        Dispose()
+        Close()
     End Sub
 
 #End Region
@@ -226,6 +228,8 @@ Partial Public Class FrmSalesInvoice
 
         CalculateTotal()
         CalculateGrandTotal()
+        ' The amount owed follows the grand total, which line edits may have changed since Paid was typed.
+        LblOwning.Text = txtPaid.Value - Val(GetCurrencyValue(LblGrandTotal))
 
         'check registration
         If IsRegistered = False Then
@@ -514,7 +518,7 @@ Partial Public Class FrmSalesInvoice
 
         ' When the form stays open, SavedInvID is set so later code can find the saved record.
         If CloseAfterSave = True Then
-            Dispose()
+            Close()
         Else 'Not closing after saving (used for emailing Invoice )
 
 

@@ -102,12 +102,15 @@ Partial Public Class MainForm
         HideAllGrids()
 
         GridCustomers.Visible = True
+        ' Mono builds the columns anew when the grid first shows, dropping the headers set while it was hidden.
+        UpdateCustomers()
     End Sub
 
     Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
         HideAllGrids()
 
         GridVendors.Visible = True
+        UpdateVendors()
 
     End Sub
 
@@ -193,6 +196,8 @@ Partial Public Class MainForm
         HideAllGrids()
 
         GridItems.Visible = True
+        ' Mono builds the columns anew when the grid first shows, dropping the headers set while it was hidden.
+        UpdateItems()
     End Sub
 
     Private Sub btnNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewItem.Click
@@ -321,7 +326,8 @@ Partial Public Class MainForm
         End Try
 
         If DeleteItem(strItemBarcode) = True Then
-            GridItems.Rows.Remove(GridItems.SelectedRows(0))
+            ' Under Mono removing a row of the bound grid drops a different row; the list is read again.
+            UpdateItems()
             SQLQuery("SELECT * FROM items", "items")
 
             If RecordCount("items") > 0 Then

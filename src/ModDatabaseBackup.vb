@@ -295,6 +295,8 @@ Module ModDatabaseBackup
 
             'Find password
             SQLQuery("SELECT * FROM BackupPassword", "BackupPassword")
+            ' Back to the company's own database, so that a cancelled restore leaves it in use.
+            CNN.Close() : ConnectToDB(True, False)
             If RecordCount("BackupPassword") > 0 Then Return RecordData("PasswordHash", "BackupPassword")
         End If
 

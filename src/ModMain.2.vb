@@ -183,7 +183,9 @@ Partial Module ModMain
     ''' </summary>
     Public Function SendRequest(ByVal Command As String, ByVal ActivationCode As String, ByVal ExtraData As String) As String
         Try
-            Dim ServerAddress As String = System.Configuration.ConfigurationManager.AppSettings("LicenseServer")
+            ' Read from Inventory.exe.config itself, also when another program (a test runner) hosts
+            ' this assembly; a missing setting throws and gives "" below.
+            Dim ServerAddress As String = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Reflection.Assembly.GetExecutingAssembly().Location).AppSettings.Settings("LicenseServer").Value
             If Len(ServerAddress) < 1 Then Return ""
 
             Dim PostData As String = "command=" & Uri.EscapeDataString(If(Command, "")) & _

@@ -376,12 +376,12 @@ Module ModMain
     End Function
 
     ''' <summary>
-    ''' Runs on both GotFocus and LostFocus: a focused box shows the plain number for editing, a box
-    ''' without focus shows the percentage.
+    ''' Runs on both GotFocus and LostFocus: a focused box shows the plain number for editing (empty
+    ''' for 0, so typed digits are not put before a 0), a box without focus shows the percentage.
     ''' </summary>
     Public Sub UpdatePercent(ByVal Ctrl As Control)
         If Ctrl.Focused Then
-            Ctrl.Text = CStr(PercentValue(Ctrl.Text))
+            Ctrl.Text = If(PercentValue(Ctrl.Text) = 0, "", CStr(PercentValue(Ctrl.Text)))
         Else
             Ctrl.Text = ToPercentage(Ctrl)
         End If
@@ -589,7 +589,8 @@ Module ModMain
         If IsMainFormOpen() Then
             If UpdateMainList = True Then
                 With MainForm
-                    If .GridSalesInvoices.SelectedRows.Count > 0 Then .GridSalesInvoices.Rows.Remove(.GridSalesInvoices.SelectedRows(0))
+                    ' Reloaded rather than removing the selected row: on Mono that took another row out of the bound grid.
+                    .UpdateSalesInvoices()
                     If .GridSalesInvoices.Rows.Count > 0 Then
                         .GridSalesInvoices.Rows(0).Selected = True
                         .btnEditSalesInvoice.Enabled = Permission.UpdateInvoices

@@ -27,7 +27,7 @@ Public NotInheritable Class SplashScreen
     End Sub
 
     Private Sub SplashScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
-        If SplashAction = 1 Then Dispose()
+        If SplashAction = 1 Then Close()
     End Sub
 
     Private Sub SplashScreen_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -127,6 +127,8 @@ Public NotInheritable Class SplashScreen
         LoginUsername = "Administrator"
         ReDim LoginUserPerm(0)
         LoginUserPerm(0) = "01"
+        ' As in btnLogin_Click: after a Logout the next splash (a company switch) must load again.
+        SplashAction = SplashAct.LoginForm
         DialogEffect(Me, True, 10)
         MainForm.SetAdminPermission()
         MainForm.Show()
@@ -288,19 +290,19 @@ Public NotInheritable Class SplashScreen
 
 
     Private Sub PanelHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelHeader.Click
-        If SplashAction = 1 Then Dispose()
+        If SplashAction = 1 Then Close()
     End Sub
 
     Private Sub PanelFooter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelFooter.Click
-        If SplashAction = 1 Then Dispose()
+        If SplashAction = 1 Then Close()
     End Sub
 
     Private Sub PanelAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelAbout.Click
-        If SplashAction = 1 Then Dispose()
+        If SplashAction = 1 Then Close()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dispose()
+        Close()
     End Sub
 
     Public Sub DBConnectionError()
@@ -313,6 +315,8 @@ Public NotInheritable Class SplashScreen
             msgs(1) = "Connect to MS Access database"
         End If
         msgs(2) = "Exit"
+        ' The splash stays TopMost until it is first activated; the message must not open behind it.
+        TopMost = False
         ShowMsg("Unable to connect to " & dbTypeText & " database.", "", MessageBoxIcon.Hand, MessageBoxButtons.OK, ErrorMessage, True, msgs)
 
         Select Case MsgAction

@@ -19,9 +19,10 @@ Friend Module Session
     ''' <summary>
     ''' Closes whatever an earlier test left open, points the connection settings at a fresh copy
     ''' of Data\db.mdb and starts the program. With a user name it logs in at the login panel;
-    ''' otherwise the empty users table lets it straight in as Administrator.
+    ''' otherwise the empty users table lets it straight in as Administrator. Without Wait it returns
+    ''' once the splash screen is on its way.
     ''' </summary>
-    Public Sub Start(Optional ByVal Username As String = Nothing, Optional ByVal Password As String = "", Optional ByVal KeepDatabase As Boolean = False)
+    Public Sub Start(Optional ByVal Username As String = Nothing, Optional ByVal Password As String = "", Optional ByVal KeepDatabase As Boolean = False, Optional ByVal Wait As Boolean = True, Optional ByVal KeepSettings As Boolean = False)
         Ui.Run(Sub()
                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                        f.Dispose()
@@ -36,15 +37,20 @@ Friend Module Session
             DatabaseFile = Path.Combine(Folder, "db.mdb")
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "db.mdb"), DatabaseFile)
         End If
+        ' KeepSettings starts again on the connection settings the program saved (a restart).
+        If Not KeepSettings Then
         Using Key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Inventory")
             Key.SetValue("dbType", 0)
             Key.SetValue("dbPath", DatabaseFile)
         End Using
+        End If
         Ui.Run(Sub()
                    Forms.FrmActivate.Show()
                    Forms.FrmActivate.optEvaluate.Checked = True
                    Forms.FrmActivate.btnNext.PerformClick()
                End Sub)
+        ' Without Wait the caller follows the splash screen itself.
+        If Not Wait Then Exit Sub
         If Username Is Nothing Then
             Ui.WaitFor(Function() IsLoaded AndAlso Forms.MainForm.Visible)
         Else

@@ -38,7 +38,14 @@ Public Module Ui
                      End Try
                      Done.Set()
                  End Sub)
-        If Not Done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("The program did not finish the step.")
+        If Not Done.Wait(TimeSpan.FromSeconds(60)) Then
+            ' Dispose the dialogs left waiting so that the next test finds the forms' thread free.
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f.Modal Then f.BeginInvoke(New MethodInvoker(AddressOf f.Dispose))
+            Next
+            Done.Wait(TimeSpan.FromSeconds(20))
+            Throw New TimeoutException("The program did not finish the step.")
+        End If
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
         If HandlerError IsNot Nothing Then
             Dim ex As Exception = HandlerError
@@ -64,6 +71,19 @@ Public Module Ui
         End SyncLock
     End Sub
 
+    ''' <summary>
+    ''' The next time a Windows Forms message box (MessageBox.Show, MsgBox) is open, presses its button
+    ''' that gives Answer.
+    ''' </summary>
+    Public Sub OnMessageBox(ByVal Answer As DialogResult)
+        Dim BoxType As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
+        SyncLock Handlers
+            Handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(BoxType, Sub(f)
+                                                                                  f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()).PerformClick()
+                                                                              End Sub))
+        End SyncLock
+    End Sub
+
     ''' <summary>Lets the message loop turn until Condition holds (on the forms' thread).</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
         Dim Limit As Date = Now.AddSeconds(Seconds)
@@ -80,10 +100,17 @@ Public Module Ui
         Run(Sub() Application.DoEvents())
     End Sub
 
+    Private Ticker As Threading.Timer
+
     Private Sub PumpLoop()
         Dim Timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Timer.Tick, AddressOf AnswerDialogs
         Timer.Start()
+        ' A message now and then wakes a modal loop that waits for one to notice its dialog closed,
+        ' as a user's mouse does.
+        Dim Waker As New Control
+        Waker.CreateControl()
+        Ticker = New Threading.Timer(Sub() Waker.BeginInvoke(New MethodInvoker(AddressOf Wake)), Nothing, 100, 100)
         Do
             Dim Item As Action = Nothing
             If Work.TryTake(Item, 10) Then
@@ -94,10 +121,18 @@ Public Module Ui
         Loop
     End Sub
 
+    Private Sub Wake()
+    End Sub
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         Answered.RemoveAll(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
+            ' A form whose own code is running (a Load that turns the message loop with DoEvents,
+            ' before ShowDialog has taken it) is answered on a later tick.
+            ' Only the frames inside the innermost modal loop count: a form shown from a method of its
+            ' own (EditRecord, FindItem, ...) is waiting in ShowDialog and can be answered.
+            If New Diagnostics.StackTrace().GetFrames().TakeWhile(Function(s) s.GetMethod() Is Nothing OrElse s.GetMethod().Name <> "ShowDialog").Any(Function(s) s.GetMethod() IsNot Nothing AndAlso s.GetMethod().DeclaringType Is f.GetType()) Then Continue For
             Dim Handler As Action(Of Form) = Nothing
             SyncLock Handlers
                 Dim i As Integer = Handlers.FindIndex(Function(h) h.Key Is f.GetType())
@@ -112,12 +147,17 @@ Public Module Ui
             End If
             If Handler Is Nothing Then Continue For
             Answered.Add(f)
-            Try
-                Handler(f)
-            Catch ex As Exception
-                HandlerError = ex
-                f.Close()
-            End Try
+            ' The handler runs after this tick returns: Mono's timer does not tick again while its
+            ' handler runs, so a dialog the handler opens in turn could not be answered otherwise.
+            Dim Form As Form = f, Answer As Action(Of Form) = Handler
+            f.BeginInvoke(New MethodInvoker(Sub()
+                                                Try
+                                                    Answer(Form)
+                                                Catch ex As Exception
+                                                    HandlerError = ex
+                                                    Form.Close()
+                                                End Try
+                                            End Sub))
         Next
     End Sub
 

@@ -19,6 +19,8 @@ Namespace DevComponents.Editors
         Private _InputHorizontalAlignment As eHorizontalAlignment = eHorizontalAlignment.Left
         ''' <summary>Set while a Value, a spin button or EndInit may fill an empty box.</summary>
         Private Filling As Boolean
+        ''' <summary>Set between the designer's BeginInit and EndInit, when no ValueChanged is raised.</summary>
+        Private Initializing As Boolean
 
         Public Sub New()
             MyBase.New()
@@ -112,11 +114,18 @@ Namespace DevComponents.Editors
 
         Public Shadows Sub BeginInit() Implements ISupportInitialize.BeginInit
             MyBase.BeginInit()
+            Initializing = True
+        End Sub
+
+        ''' <summary>A MinValue set by the designer moves the number without raising ValueChanged.</summary>
+        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
+            If Not Initializing Then MyBase.OnValueChanged(e)
         End Sub
 
         ''' <summary>An input that may not be empty shows its number once the designer is done.</summary>
         Public Shadows Sub EndInit() Implements ISupportInitialize.EndInit
             MyBase.EndInit()
+            Initializing = False
             If Not AllowEmptyState AndAlso Trim(Text) = "" Then
                 Filling = True
                 UpdateEditText()
@@ -146,6 +155,8 @@ Namespace DevComponents.Editors.DateTimeAdv
             MyBase.New()
             ' Mono's drop-down calendar leaves its day grid blank unless its font is 8 points.
             CalendarFont = New Drawing.Font(CalendarFont.FontFamily, 8.0!)
+            ' The forms' designers give some of these a transparent BackColor.
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             ShowEmpty()
         End Sub
 
