@@ -26,7 +26,9 @@ Partial Module ModMain
     ''' saved layout.
     ''' </summary>
     Public Sub ApplicationLoad()
-        AddHandler Application.Idle, AddressOf WatchModalForms
+        ' A timer, not Application.Idle: Mono raises no Idle in a dialog shown from within DoEvents.
+        AddHandler ModalWatch.Tick, AddressOf WatchModalForms
+        ModalWatch.Start()
         Try
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Data"))
         Catch ex As Exception
@@ -35,11 +37,14 @@ Partial Module ModMain
     End Sub
 
     Private ReadOnly WatchedDialogs As New List(Of Form)
+    Private ReadOnly ModalWatch As New System.Windows.Forms.Timer With {.Interval = 100}
 
     ''' <summary>
     ''' Under Mono, ShowDialog disables the other open forms and enables them again only when the
-    ''' dialog raises FormClosed, which a dialog that ends with Me.Dispose() never does. While a
-    ''' dialog is open this notes the forms it disabled, and enables them when it is disposed.
+    ''' dialog raises FormClosed, which a dialog that ends with Me.Dispose() never does, and its
+    ''' modal loop waits on for a dialog whose window is gone. While a dialog is open this notes
+    ''' the forms it disabled; when it is disposed it enables them and ends the dialog's loop with
+    ''' a quit message, as a closed dialog ends it, so that ShowDialog returns.
     ''' </summary>
     Private Sub WatchModalForms(ByVal sender As Object, ByVal e As EventArgs)
         Dim DisabledForms As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -49,10 +54,12 @@ Partial Module ModMain
                 Dim Owners As ArrayList = DisabledForms.GetValue(Dialog)
                 WatchedDialogs.Add(Dialog)
                 AddHandler Dialog.Disposed, Sub()
-                                                WatchedDialogs.Remove(Dialog)
+                                                ' Disposed again (a FormClosing that disposes it once more), it has been seen to.
+                                                If Not WatchedDialogs.Remove(Dialog) Then Exit Sub
                                                 For Each Owner As Form In Owners
                                                     If Not Owner.IsDisposed Then Owner.Enabled = True
                                                 Next
+                                                If Dialog.Modal Then Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("PostQuitMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {0})
                                             End Sub
             End If
         Next

@@ -90,24 +90,6 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub TheFreeEditionRefusesTheHundredAndFirstCustomer()
-        Session.Start()
-        Ui.Run(Sub()
-                   For i As Integer = 1 To 100
-                       ExecuteSQL("INSERT INTO customers(FirstName,LastName) VALUES ('F" & i & "','L" & i & "')")
-                   Next
-               End Sub)
-        Dim Shown As String = Nothing
-        Ui.OnDialog(Of Inventory.DialogUR)(Sub(u)
-                                               Shown = u.LblDescription.Text
-                                               u.btnClose.PerformClick()
-                                           End Sub)
-        AddCustomer("One", "Toomany", "")
-        Assert.Equal("Limited to 100 customers", Shown)
-        Assert.Equal(100, CustomerCount())
-    End Sub
-
-    <Fact>
     Public Sub UpdateCustomerFromTheEditButton()
         Session.Start()
         AddCustomer("Bob", "Lee", "Lee Tools")

@@ -16,8 +16,8 @@ Public Class InvoiceTests
 
     ''' <summary>
     ''' Runs Open (which shows a modal T and waits for it) and, once T is up, Fill on it from the
-    ''' message loop, so that Fill can open further dialogs the same way. A failure in Fill closes T
-    ''' and fails the caller. Runs on the forms' thread.
+    ''' message loop, so that Fill can open further dialogs the same way, then closes T if it is still
+    ''' open. A failure in Fill closes T and fails the caller. Runs on the forms' thread.
     ''' </summary>
     Friend Shared Sub Modal(Of T As Form)(ByVal Open As Action, ByVal Fill As Action(Of T))
         Dim Failure As Exception = Nothing
@@ -29,6 +29,18 @@ Public Class InvoiceTests
                                                          Later.Dispose()
                                                          Try
                                                              Fill(f)
+                                                             ' Done with it, the user closes a window that stays open, once it is the
+                                                             ' active one again (Mono drops a Close while another dialog is active).
+                                                             Dim Closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                                             AddHandler Closer.Tick, Sub()
+                                                                                         If f.IsDisposed OrElse Not f.Visible Then
+                                                                                             Closer.Dispose()
+                                                                                         Else
+                                                                                             f.Activate()
+                                                                                             f.Close()
+                                                                                         End If
+                                                                                     End Sub
+                                                             Closer.Start()
                                                          Catch ex As Exception
                                                              Failure = ex
                                                              If Not f.IsDisposed Then f.Close()
@@ -53,7 +65,7 @@ Public Class InvoiceTests
                    SaveSetting("ApplySecTax", 1)
                    SaveSetting("SecTaxName", "City Tax")
                    SaveSetting("SecTaxPercentage", "5%")
-                   ExecuteSQL("INSERT INTO customers(FirstName,LastName,BusinessName,City,Discount) VALUES ('Ann','Lee','Lee Ltd','Springfield','0')")
+                   ExecuteSQL("INSERT INTO customers(FirstName,LastName,CustomerName,BusinessName,City,Discount) VALUES ('Ann','Lee','Ann Lee','Lee Ltd','Springfield','0')")
                    ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,ExpireDate,Qty,IsActive,ExpireDateValue) VALUES ('Widget','','1001','20','12','1','0','0','0',5,0,0,'','',1,0)")
                    ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,ExpireDate,Qty,IsActive,ExpireDateValue) VALUES ('Gadget','','2002','50','30','0','0','0','0',20,0,0,'','',1,0)")
                    ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,ExpireDate,Qty,IsActive,ExpireDateValue) VALUES ('Install','','3003','100','0','0','0','0','0',0,0,1,'','',1,0)")

@@ -38,7 +38,7 @@ Public Class ReportTests
         InvoiceTests.Modal(Of FrmReport)(Generate,
                                          Sub(r)
                                              Dim Grid As DataGridView = InvoiceTests.FindGrid(r)
-                                             Shown = r.Text & ":" & String.Join(";", Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) String.Join(",", row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))))
+                                             Shown = r.Text & ":" & String.Join(";", Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) String.Join(",", row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))))
                                              r.Close()
                                          End Sub)
         Return Shown
@@ -111,6 +111,8 @@ Public Class ReportTests
                                                                     d.btnSearch.PerformClick()
                                                                     d.InputDateFrom.Value = Now.Date.AddDays(-1)
                                                                     d.InputDateTo.Value = Now.Date
+                                                                    ' Generate first shows its query in a message box.
+                                                                    Ui.OnMessageBox(DialogResult.OK)
                                                                     ItemSales = Viewer(Sub() d.btnGenerate.PerformClick())
                                                                 End Sub)
                   End Sub)

@@ -23,6 +23,7 @@ Friend Module Session
     ''' once the splash screen is on its way.
     ''' </summary>
     Public Sub Start(Optional ByVal Username As String = Nothing, Optional ByVal Password As String = "", Optional ByVal KeepDatabase As Boolean = False, Optional ByVal Wait As Boolean = True, Optional ByVal KeepSettings As Boolean = False)
+        If Not KeepDatabase Then Ui.Forget()
         Ui.Run(Sub()
                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                        f.Dispose()

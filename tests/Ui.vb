@@ -13,6 +13,7 @@ Public Module Ui
     Private ReadOnly Handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private HandlerError As Exception
     Private ReadOnly Answered As New List(Of Form)
+    Private ReadOnly FirstSeen As New Dictionary(Of Form, Date)
 
     ''' <summary>The text of every message box (DialogMsg) shown so far, newest last.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -39,12 +40,13 @@ Public Module Ui
                      Done.Set()
                  End Sub)
         If Not Done.Wait(TimeSpan.FromSeconds(60)) Then
+            Dim Open As String = String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", "") & If(f.Visible, "", " (hidden)")))
             ' Dispose the dialogs left waiting so that the next test finds the forms' thread free.
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If f.Modal Then f.BeginInvoke(New MethodInvoker(AddressOf f.Dispose))
             Next
             Done.Wait(TimeSpan.FromSeconds(20))
-            Throw New TimeoutException("The program did not finish the step.")
+            Throw New TimeoutException("The program did not finish the step; open: " & Open)
         End If
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
         If HandlerError IsNot Nothing Then
@@ -81,6 +83,13 @@ Public Module Ui
             Handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(BoxType, Sub(f)
                                                                                   f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()).PerformClick()
                                                                               End Sub))
+        End SyncLock
+    End Sub
+
+    ''' <summary>Drops the dialog handlers an earlier test left waiting for a dialog that never came.</summary>
+    Public Sub Forget()
+        SyncLock Handlers
+            Handlers.Clear()
         End SyncLock
     End Sub
 
@@ -126,8 +135,14 @@ Public Module Ui
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         Answered.RemoveAll(Function(f) f.IsDisposed OrElse Not f.Visible)
+        For Each f As Form In FirstSeen.Keys.Where(Function(k) k.IsDisposed).ToList()
+            FirstSeen.Remove(f)
+        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
+            ' A user takes a moment before answering a dialog; by then the program has noticed it.
+            If Not FirstSeen.ContainsKey(f) Then FirstSeen(f) = Now
+            If Now < FirstSeen(f).AddMilliseconds(300) Then Continue For
             ' A form whose own code is running (a Load that turns the message loop with DoEvents,
             ' before ShowDialog has taken it) is answered on a later tick.
             ' Only the frames inside the innermost modal loop count: a form shown from a method of its

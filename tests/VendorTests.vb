@@ -74,7 +74,10 @@ Public Class VendorTests
                                                       d.btnSave.PerformClick()
                                                       d.btnCancel.PerformClick()
                                                   End Sub)
-        Ui.Run(Sub() Forms.MainForm.btnNewVendor.PerformClick())
+        Ui.Run(Sub()
+                   Press(Forms.MainForm.btnVendors)
+                   Forms.MainForm.btnNewVendor.PerformClick()
+               End Sub)
         Assert.Equal({"Enter Business Name", "Business name is already exists."}, Ui.Messages.ToArray())
         Assert.Equal(1, VendorCount())
     End Sub
@@ -92,7 +95,16 @@ Public Class VendorTests
                                                Shown = u.LblDescription.Text
                                                u.btnClose.PerformClick()
                                            End Sub)
-        AddVendor("One Too Many", "")
+        ' The notice leaves the new vendor's window open, unsaved, for the user to cancel.
+        Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(d)
+                                                      d.txtBusinessName.Text = "One Too Many"
+                                                      d.btnSave.PerformClick()
+                                                      d.btnCancel.PerformClick()
+                                                  End Sub)
+        Ui.Run(Sub()
+                   Press(Forms.MainForm.btnVendors)
+                   Forms.MainForm.btnNewVendor.PerformClick()
+               End Sub)
         Assert.Equal("Limited to 100 vendors", Shown)
         Assert.Equal(100, VendorCount())
     End Sub

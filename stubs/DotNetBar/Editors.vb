@@ -158,6 +158,9 @@ Namespace DevComponents.Editors.DateTimeAdv
             ' The forms' designers give some of these a transparent BackColor.
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             ShowEmpty()
+            ' Mono raises no CloseUp: a day picked in its calendar, even the one held underneath, is taken here.
+            Dim Calendar As MonthCalendar = TryCast(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Me), MonthCalendar)
+            If Calendar IsNot Nothing Then AddHandler Calendar.DateSelected, Sub() OnCloseUp(EventArgs.Empty)
         End Sub
 
         Public Property AllowEmptyState As Boolean = True
