@@ -31,6 +31,10 @@ Friend Module Session
                    ' A new process starts with nothing loaded.
                    IsLoaded = False
                    CDBType = -1
+                   ' The fonts the closed forms leave are freed here, while this thread waits: libgdiplus
+                   ' is not safe when the finalizer frees fonts while this thread draws (a run aborted in GdipDeleteFont).
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
                End Sub)
         If Not KeepDatabase Then
             Dim Folder As String = Path.Combine(Path.GetTempPath(), "inventory-test-" & Guid.NewGuid().ToString("N"))
