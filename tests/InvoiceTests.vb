@@ -234,7 +234,7 @@ Public Class InvoiceTests
         Assert.Equal("1", GridInvoices())
     End Sub
 
-    <Fact(Skip:="Pressing the View items from the test does not refilter the grid yet; the program does.")>
+    <Fact>
     Public Sub ListInvoicesByPeriod()
         StartWithStock()
         SaveInvoice(Now.Date, "Widget", 1)
@@ -242,15 +242,16 @@ Public Class InvoiceTests
         SaveInvoice(Now.Date.AddDays(-6), "Widget", 1)
         SaveInvoice(Now.Date.AddDays(-20), "Widget", 1)
         SaveInvoice(Now.Date.AddDays(-90), "Widget", 1)
-        Dim Shown = Function(Item As DevComponents.DotNetBar.BaseItem) As String
-                        Ui.Run(Sub() Press(Item))
+        ' The item is looked up on the forms' thread: each thread has its own default MainForm.
+        Dim Shown = Function(Item As Func(Of DevComponents.DotNetBar.BaseItem)) As String
+                        Ui.Run(Sub() Press(Item()))
                         Return GridInvoices()
                     End Function
-        Assert.Equal("1", Shown(Forms.MainForm.btnSales_Today))
-        Assert.Equal("2", Shown(Forms.MainForm.btnSales_Yesterday))
-        Assert.Equal("3,2,1", Shown(Forms.MainForm.btnSales_LastWeek))
-        Assert.Equal("4,3,2,1", Shown(Forms.MainForm.btnSales_LastMonth))
-        Assert.Equal("5,4,3,2,1", Shown(Forms.MainForm.btnSales_All))
+        Assert.Equal("1", Shown(Function() Forms.MainForm.btnSales_Today))
+        Assert.Equal("2", Shown(Function() Forms.MainForm.btnSales_Yesterday))
+        Assert.Equal("3,2,1", Shown(Function() Forms.MainForm.btnSales_LastWeek))
+        Assert.Equal("4,3,2,1", Shown(Function() Forms.MainForm.btnSales_LastMonth))
+        Assert.Equal("5,4,3,2,1", Shown(Function() Forms.MainForm.btnSales_All))
         Ui.Run(Sub() Modal(Of DialogCustomDate)(Sub() Press(Forms.MainForm.btnSales_CustomDate),
                                                  Sub(d)
                                                      d.optDateRange.Checked = True
