@@ -16,7 +16,7 @@ Public Class BackupTests
                                                         d.txtLastName.Text = Last
                                                         d.btnSave.PerformClick()
                                                     End Sub)
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.ToolNewCustomer))
+        Ui.Run(Sub() Press(Forms.MainForm.ToolNewCustomer))
     End Sub
 
     Private Shared Function Customers() As String
@@ -43,7 +43,7 @@ Public Class BackupTests
                 End If
                 w.btnNext.PerformClick()
             End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuDBBackup))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuDBBackup))
         SettingsTests.CheckPosted()
         Assert.Equal(strMsgBackupSuccessful, Ui.Messages.Last())
         Assert.True(File.Exists(FileName))
@@ -66,7 +66,7 @@ Public Class BackupTests
                 Next
                 If Not w.IsDisposed Then w.btnCancel.PerformClick()
             End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuDBRestore))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuDBRestore))
         SettingsTests.CheckPosted()
         Ui.Run(Sub() Assert.True(Forms.MainForm.Enabled))
     End Sub

@@ -24,7 +24,7 @@ Public Class CompanyTests
                 d.txtCity.Text = City
                 d.btnCreate.PerformClick()
             End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuNewCompany))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuNewCompany))
         SettingsTests.CheckPosted()
         Ui.WaitFor(AddressOf MainWindowOpen)
     End Sub
@@ -32,7 +32,7 @@ Public Class CompanyTests
     ''' <summary>File ▸ Open Company; Body picks in the list and presses the dialog's buttons.</summary>
     Friend Shared Sub OpenCompany(ByVal Body As Action(Of Inventory.DialogOpenCompany))
         Ui.OnDialog(Of Inventory.DialogOpenCompany)(SettingsTests.Posted(Body))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuOpenCompany))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuOpenCompany))
         SettingsTests.CheckPosted()
         Ui.WaitFor(AddressOf MainWindowOpen)
     End Sub
@@ -68,7 +68,7 @@ Public Class CompanyTests
                 d.txtServer.Text = Server
                 d.OK_Button.PerformClick()
             End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.ToolPreferences))
+        Ui.Run(Sub() Press(Forms.MainForm.ToolPreferences))
         SettingsTests.CheckPosted()
         Session.Start(KeepDatabase:=True, KeepSettings:=True)
         Ui.Run(Sub() Assert.Equal(CInt(DatabaseProvider.SQL_SERVER), dbType))

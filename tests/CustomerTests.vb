@@ -7,12 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class CustomerTests
 
-    ''' <summary>Clicks a toolbar, menu or navigation item the way the user does.</summary>
-    Private Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>New Customer, the fields typed in, Save.</summary>
     Private Shared Sub AddCustomer(ByVal First As String, ByVal Last As String, ByVal Business As String)
         Ui.OnDialog(Of Inventory.DialogNewCustomer)(Sub(d)

@@ -8,12 +8,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class InvoiceTests
 
-    ''' <summary>Clicks a toolbar, menu or navigation item the way the user does.</summary>
-    Friend Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Runs Open (which shows a modal T and waits for it) and, once T is up, Fill on it from the
     ''' message loop, so that Fill can open further dialogs the same way, then closes T if it is still

@@ -7,11 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class ItemGroupTests
 
-    Private Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>The stock of ItemTests with the group "Kit": 2 Hammers at 12.50.</summary>
     Private Shared Sub StartWithKit()
         ItemTests.StartWithStock()

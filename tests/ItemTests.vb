@@ -7,12 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class ItemTests
 
-    ''' <summary>Clicks a toolbar, menu or navigation item the way the user does.</summary>
-    Private Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Two warehouses with a location each and a 10% tax, then Hammer (12.50, 20 on Main Store /
     ''' Shelf A and 5 in Back Room / Bin 1), Nails (2 in stock, minimum 10) and the service Repair;

@@ -108,7 +108,7 @@ Public Class LicenceTests
                 d.btnSave.PerformClick()
                 d.btnCancel.PerformClick()
             End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.ToolNewCustomer))
+        Ui.Run(Sub() Press(Forms.MainForm.ToolNewCustomer))
         SettingsTests.CheckPosted()
         Assert.Equal("Limited to 100 customers", Shown)
         Assert.Equal(WebsiteMessage, Ui.Messages.Last())
@@ -123,8 +123,8 @@ Public Class LicenceTests
         Session.Start()
         Dim Before As Integer = Ui.Messages.Count
         Ui.Run(Sub()
-                   UserTests.Press(Forms.MainForm.MenuBuyNow)
-                   UserTests.Press(Forms.MainForm.ToolBuyNow)
+                   Press(Forms.MainForm.MenuBuyNow)
+                   Press(Forms.MainForm.ToolBuyNow)
                End Sub)
         Dim a As Inventory.FrmActivate = ShowActivation()
         Ui.Run(Sub()
@@ -137,7 +137,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub LiveUpdateSaysWhenUpdateExeIsMissing()
         Session.Start()
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.btnLiveUpdate))
+        Ui.Run(Sub() Press(Forms.MainForm.btnLiveUpdate))
         Assert.Equal("The file 'update.exe' is not found. Re-installing the application may fix this problem.", Ui.Messages.Last())
     End Sub
 

@@ -7,11 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class LogTests
 
-    Private Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>Double-clicks the first row of a list the way the user does.</summary>
     Private Shared Sub DoubleClickFirst(ByVal Tab As DevComponents.DotNetBar.TabItem, ByVal List As ListView)
         Forms.MainForm.TabRecentData.SelectedTabIndex = Forms.MainForm.TabRecentData.Tabs.IndexOf(Tab)

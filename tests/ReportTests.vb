@@ -21,7 +21,7 @@ Public Class ReportTests
 
     ''' <summary>Opens Reports from the toolbar, lets Body work in the report generator, then closes it.</summary>
     Private Shared Sub InReports(ByVal Body As Action(Of FrmNewReport))
-        Ui.Run(Sub() InvoiceTests.Modal(Of FrmNewReport)(Sub() InvoiceTests.Press(Forms.MainForm.ToolReports),
+        Ui.Run(Sub() InvoiceTests.Modal(Of FrmNewReport)(Sub() Press(Forms.MainForm.ToolReports),
                                                           Sub(n)
                                                               Body(n)
                                                               n.btnClose.PerformClick()

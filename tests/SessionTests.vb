@@ -19,7 +19,7 @@ Public Class SessionTests
     ''' <summary>File ▸ Logout, answered Yes; waits for the login panel.</summary>
     Friend Shared Sub LogOut()
         Ui.OnMessageBox(DialogResult.Yes)
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuLogout))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuLogout))
         Ui.WaitFor(Function() Splash() IsNot Nothing AndAlso Splash().PanelLogin.Visible)
     End Sub
 
@@ -30,7 +30,7 @@ Public Class SessionTests
                                                                                                       d.txtBusinessName.Text = Name
                                                                                                       d.btnCreate.PerformClick()
                                                                                                   End Sub))
-        Ui.Run(Sub() UserTests.Press(Forms.MainForm.MenuNewCompany))
+        Ui.Run(Sub() Press(Forms.MainForm.MenuNewCompany))
         SettingsTests.CheckPosted()
     End Sub
 

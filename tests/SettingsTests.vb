@@ -7,12 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class SettingsTests
 
-    ''' <summary>Clicks a toolbar or menu item the way the user does.</summary>
-    Private Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     ''' <summary>Opens Preferences from the toolbar; Handler fills it in and presses its buttons.</summary>
     Private Shared Sub Preferences(ByVal Handler As Action(Of Inventory.DialogOptions))
         Ui.OnDialog(Of Inventory.DialogOptions)(Posted(Handler))

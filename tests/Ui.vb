@@ -93,6 +93,12 @@ Public Module Ui
         End SyncLock
     End Sub
 
+    ''' <summary>Clicks a toolbar, menu or navigation item the way the user does (on the forms' thread).</summary>
+    Public Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
+        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
+        t.PerformClick()
+    End Sub
+
     ''' <summary>Lets the message loop turn until Condition holds (on the forms' thread).</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
         Dim Limit As Date = Now.AddSeconds(Seconds)

@@ -7,11 +7,6 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class UserTests
 
-    Friend Shared Sub Press(ByVal Item As DevComponents.DotNetBar.BaseItem)
-        Dim t As ToolStripItem = CType(GetType(DevComponents.DotNetBar.BaseItem).GetField("StripItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Item), ToolStripItem)
-        t.PerformClick()
-    End Sub
-
     Friend Shared Sub ClickLink(ByVal Link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Link, New Object() {New LinkLabelLinkClickedEventArgs(Nothing)})
     End Sub
