@@ -22,36 +22,16 @@ Namespace CrystalDecisions.Shared
     ''' The tables of a report, found by position or by name (any case). An unknown table throws.
     ''' </summary>
     Public Class Tables
-        Implements IEnumerable(Of Table)
+        Inherits System.Collections.ObjectModel.Collection(Of Table)
 
-        Private ReadOnly Items As New List(Of Table)
-
-        Default Public ReadOnly Property Item(ByVal Index As Integer) As Table
+        Default Public Overloads ReadOnly Property Item(ByVal Name As String) As Table
             Get
-                Return Items(Index)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal Name As String) As Table
-            Get
-                For Each T As Table In Items
+                For Each T As Table In Me
                     If String.Equals(T.Name, Name, StringComparison.OrdinalIgnoreCase) Then Return T
                 Next
                 Throw New ArgumentException("The report has no table named '" & Name & "'.", "Name")
             End Get
         End Property
-
-        Friend Sub Add(ByVal T As Table)
-            Items.Add(T)
-        End Sub
-
-        Public Function GetEnumerator() As IEnumerator(Of Table) Implements IEnumerable(Of Table).GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As Collections.IEnumerator Implements Collections.IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
 
     End Class
 

@@ -58,30 +58,16 @@ Namespace CrystalDecisions.CrystalReports.Engine
     ''' callers expect a lookup of a name the layout lacks to fail.
     ''' </summary>
     Public Class ReportObjects
-        Implements IEnumerable(Of ReportObject)
+        Inherits System.Collections.ObjectModel.Collection(Of ReportObject)
 
-        Private ReadOnly Items As New List(Of ReportObject)
-
-        Default Public ReadOnly Property Item(ByVal Name As String) As ReportObject
+        Default Public Overloads ReadOnly Property Item(ByVal Name As String) As ReportObject
             Get
-                For Each Obj As ReportObject In Items
+                For Each Obj As ReportObject In Me
                     If String.Equals(Obj.Name, Name, StringComparison.OrdinalIgnoreCase) Then Return Obj
                 Next
                 Throw New ArgumentException("The report has no object named '" & Name & "'.", "Name")
             End Get
         End Property
-
-        Friend Sub Add(ByVal Obj As ReportObject)
-            Items.Add(Obj)
-        End Sub
-
-        Public Function GetEnumerator() As IEnumerator(Of ReportObject) Implements IEnumerable(Of ReportObject).GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As Collections.IEnumerator Implements Collections.IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
 
     End Class
 
