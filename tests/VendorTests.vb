@@ -7,17 +7,22 @@ Imports Inventory.ModDatabase
 ''' </summary>
 Public Class VendorTests
 
-    ''' <summary>The Vendors panel, New Vendor, the fields typed in, Save.</summary>
-    Private Shared Sub AddVendor(ByVal Business As String, ByVal Contact As String)
-        Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(d)
-                                                      d.txtBusinessName.Text = Business
-                                                      d.txtContactName.Text = Contact
-                                                      d.btnSave.PerformClick()
-                                                  End Sub)
+    ''' <summary>The Vendors panel, New Vendor, and Fill on the dialog.</summary>
+    Private Shared Sub NewVendor(ByVal Fill As Action(Of Inventory.DialogNewVendor))
+        Ui.OnDialog(Fill)
         Ui.Run(Sub()
                    If Not Forms.MainForm.GridVendors.Visible Then Press(Forms.MainForm.btnVendors)
                    Forms.MainForm.btnNewVendor.PerformClick()
                End Sub)
+    End Sub
+
+    ''' <summary>The Vendors panel, New Vendor, the fields typed in, Save.</summary>
+    Private Shared Sub AddVendor(ByVal Business As String, ByVal Contact As String)
+        NewVendor(Sub(d)
+                      d.txtBusinessName.Text = Business
+                      d.txtContactName.Text = Contact
+                      d.btnSave.PerformClick()
+                  End Sub)
     End Sub
 
     Private Shared Function VendorCount() As Integer
@@ -62,16 +67,12 @@ Public Class VendorTests
         Session.Start()
         AddVendor("Acme", "")
         Ui.Messages.Clear()
-        Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(d)
-                                                      d.btnSave.PerformClick()
-                                                      d.txtBusinessName.Text = "Acme"
-                                                      d.btnSave.PerformClick()
-                                                      d.btnCancel.PerformClick()
-                                                  End Sub)
-        Ui.Run(Sub()
-                   Press(Forms.MainForm.btnVendors)
-                   Forms.MainForm.btnNewVendor.PerformClick()
-               End Sub)
+        NewVendor(Sub(d)
+                      d.btnSave.PerformClick()
+                      d.txtBusinessName.Text = "Acme"
+                      d.btnSave.PerformClick()
+                      d.btnCancel.PerformClick()
+                  End Sub)
         Assert.Equal({"Enter Business Name", "Business name is already exists."}, Ui.Messages.ToArray())
         Assert.Equal(1, VendorCount())
     End Sub
@@ -90,15 +91,11 @@ Public Class VendorTests
                                                u.btnClose.PerformClick()
                                            End Sub)
         ' The notice leaves the new vendor's window open, unsaved, for the user to cancel.
-        Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(d)
-                                                      d.txtBusinessName.Text = "One Too Many"
-                                                      d.btnSave.PerformClick()
-                                                      d.btnCancel.PerformClick()
-                                                  End Sub)
-        Ui.Run(Sub()
-                   Press(Forms.MainForm.btnVendors)
-                   Forms.MainForm.btnNewVendor.PerformClick()
-               End Sub)
+        NewVendor(Sub(d)
+                      d.txtBusinessName.Text = "One Too Many"
+                      d.btnSave.PerformClick()
+                      d.btnCancel.PerformClick()
+                  End Sub)
         Assert.Equal("Limited to 100 vendors", Shown)
         Assert.Equal(100, VendorCount())
     End Sub
