@@ -265,11 +265,14 @@ Public Class ItemTests
                                                        s.InputQty.Value = 7
                                                        s.btnUpdateStock.PerformClick()
                                                        Assert.Equal("32", s.GridResult.Rows(0).Cells(0).Value)
+                                                       Ui.TypeOver(s.InputQty, "3")
+                                                       s.btnUpdateStock.PerformClick()
+                                                       Assert.Equal("35", s.GridResult.Rows(0).Cells(0).Value)
                                                        s.btnClose.PerformClick()
                                                    End Sub)
         Ui.Run(Sub() Press(Forms.MainForm.ToolReceiveStock))
-        Assert.Equal("1/1=20 2/2=12", StockRows("Hammer"))
-        Ui.Run(Sub() Assert.Equal("32", GridQty("Hammer")))
+        Assert.Equal("1/1=20 2/2=15", StockRows("Hammer"))
+        Ui.Run(Sub() Assert.Equal("35", GridQty("Hammer")))
     End Sub
 
     <Fact>
@@ -284,11 +287,14 @@ Public Class ItemTests
                                                        s.InputQty.Value = 3
                                                        s.btnUpdateStock.PerformClick()
                                                        Assert.Equal("22", s.GridResult.Rows(0).Cells(0).Value)
+                                                       Ui.TypeOver(s.InputQty, "2")
+                                                       s.btnUpdateStock.PerformClick()
+                                                       Assert.Equal("20", s.GridResult.Rows(0).Cells(0).Value)
                                                        s.btnClose.PerformClick()
                                                    End Sub)
         Ui.Run(Sub() Press(Forms.MainForm.MenuReduceStock))
-        Assert.Equal("1/1=17 2/2=5", StockRows("Hammer"))
-        Ui.Run(Sub() Assert.Equal("22", GridQty("Hammer")))
+        Assert.Equal("1/1=15 2/2=5", StockRows("Hammer"))
+        Ui.Run(Sub() Assert.Equal("20", GridQty("Hammer")))
     End Sub
 
     <Fact>
@@ -308,12 +314,18 @@ Public Class ItemTests
                                                           t.InputQty.Value = 2
                                                           t.btnTransferStock.PerformClick()
                                                           Assert.Equal("2", t.GridResult.Rows(0).Cells(0).Value)
+                                                          Pick(t.ComboFromWarehouse, "Back Room")
+                                                          Pick(t.ComboFromLocation, "Bin 1")
+                                                          Pick(t.ComboToWarehouse, "Main Store")
+                                                          Pick(t.ComboToLocation, "Shelf A")
+                                                          Ui.TypeOver(t.InputQty, "2")
+                                                          t.btnTransferStock.PerformClick()
                                                           t.btnClose.PerformClick()
                                                       End Sub)
         Ui.Run(Sub() Press(Forms.MainForm.MenuTransferStock))
-        Assert.Equal({"Can't transfer to the same warehouse and location.", "Stock Transferred Successfully"}, Ui.Messages.ToArray())
-        ' Back Room had no row for Nails: the transfer makes one.
-        Assert.Equal("1/1=0 2/2=2", StockRows("Nails"))
+        Assert.Equal({"Can't transfer to the same warehouse and location.", "Stock Transferred Successfully", "Stock Transferred Successfully"}, Ui.Messages.ToArray())
+        ' Back Room had no row for Nails: the first transfer makes one, the second empties it.
+        Assert.Equal("1/1=2 2/2=0", StockRows("Nails"))
     End Sub
 
     <Fact>

@@ -99,6 +99,13 @@ Public Module Ui
         t.PerformClick()
     End Sub
 
+    ''' <summary>Selects the text of a number box and types Keys over it, as the user does (on the forms' thread).</summary>
+    Public Sub TypeOver(ByVal Box As UpDownBase, ByVal Keys As String)
+        Box.Focus()
+        Box.Select(0, Box.Text.Length)
+        SendKeys.SendWait(Keys)
+    End Sub
+
     ''' <summary>Lets the message loop turn until Condition holds (on the forms' thread).</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
         Dim Limit As Date = Now.AddSeconds(Seconds)

@@ -96,6 +96,8 @@ Namespace DevComponents.Editors
         Protected Overrides Sub UpdateEditText()
             If AllowEmptyState AndAlso Not Filling AndAlso Trim(Text) = "" Then Exit Sub
             MyBase.UpdateEditText()
+            ' Mono keeps ChangingText when the text was already shown: the user's next keystroke would not count.
+            ChangingText = False
         End Sub
 
         Public Overrides Sub UpButton()
