@@ -372,9 +372,9 @@ Public Class DialogFindSalesInvoice
         End If
         Dim invID As String
         invID = RecordData4("id", "sales")
-        ' The dialog closes after the printed invoice (closed before, Mono leaves the windows
-        ' under it disabled).
+        ' The dialog is disposed after the printed invoice (Mono ignores a Close while another
+        ' modal window is active).
         PrintSalesInvoice(invID, True)
-        Close()
+        Dispose()
     End Sub
 End Class

@@ -210,8 +210,8 @@ Public Class DialogMonthlyChart
                 FrmNewReport.GenerateReport("MonthlyProfitChart", "SELECT * FROM chart_monthly", "chart_monthly")
         End Select
 
-        ' The dialog closes after the report (closed before, Mono leaves the windows under it disabled).
-        Close()
+        ' The dialog is disposed after the report (Mono ignores a Close while another modal window is active).
+        Dispose()
     End Sub
     ''' <summary>
     ''' Switching back to one year resets the year to the current one and hides every missing

@@ -123,11 +123,11 @@ Public Class DialogRepCustomerSalesOrStatement
         ReportCustomerName = ComboCustomer.Text
         ReportTotalSales = AccumTotalBeforePaid
 
-        ' The report is built from the table filled above; the dialog closes once the viewer is closed
-        ' (closed first, Mono leaves the windows under it disabled).
+        ' The report is built from the table filled above; the dialog is disposed once the viewer is
+        ' closed (Mono ignores a Close while another modal window is active).
         FrmNewReport.GenerateReport("CustomerStatement", "SELECT * FROM report_customer_statement", "report_customer_statement")
 
-        Me.Close()
+        Me.Dispose()
 
     End Sub
 
@@ -216,7 +216,7 @@ Public Class DialogRepCustomerSalesOrStatement
 
         FrmNewReport.GenerateReport("CustomersSales", "SELECT * FROM report_customer_sales", "report_customer_sales")
 
-        Me.Close()
+        Me.Dispose()
 
     End Sub
 

@@ -240,7 +240,7 @@ Public Class DialogRepItemSales
             ReportTotalQty = totalQty
 
             FrmNewReport.GenerateReport("ItemSales", "SELECT * FROM report_items_sales", "report_items_sales")
-            Close()
+            Dispose()
         Else
             ShowMsg(strNoResult, "", 64, 0, "", False, Nothing)
         End If

@@ -71,7 +71,7 @@ Public Class DialogRepItemsExpiration
             ' Runs only after every row has been inserted, because the report reads
             ' report_items_expiration.
             FrmNewReport.GenerateReport("ItemsExpiration", "SELECT * FROM report_items_expiration", "report_items_expiration")
-            Me.Close()
+            Me.Dispose()
         Else
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If

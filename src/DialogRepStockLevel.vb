@@ -57,7 +57,7 @@ Public Class DialogRepStockLevel
 
         If IsEmptyReport = False Then
             FrmNewReport.GenerateReport("StockLevel", "SELECT * FROM report_stock_level", "report_stock_level")
-            Me.Close()
+            Me.Dispose()
         Else
             ShowMsg(strNoResult, "", MessageBoxIcon.Information)
         End If

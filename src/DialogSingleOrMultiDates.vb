@@ -143,10 +143,10 @@ Public Class DialogSingleOrMultiDates
                     System.Windows.Forms.Application.DoEvents()
                 Next
                 ' The report is generated from the filled report_items_profit table and the
-                ' totals set above; the dialog closes after the viewer (closed first, Mono leaves
-                ' the windows under it disabled).
+                ' totals set above; the dialog is disposed after the viewer (Mono ignores a Close
+                ' while another modal window is active).
                 FrmNewReport.GenerateReport("ItemsProfit", "SELECT * FROM report_items_profit", "report_items_profit")
-                Close()
+                Dispose()
 
             Case AvailableReports.InvoicesProfit
                 Dim Sql As String
@@ -196,10 +196,10 @@ Public Class DialogSingleOrMultiDates
                     ReportTotalProfit += DS3.Tables("sales").Rows(i).Item("TotalProfit")
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                ' As in the items branch, the dialog closes after the invoice report generated
+                ' As in the items branch, the dialog is disposed after the invoice report generated
                 ' from report_invoices_profit.
                 FrmNewReport.GenerateReport("InvoicesProfit", "SELECT * FROM report_invoices_profit", "report_invoices_profit")
-                Close()
+                Dispose()
 
         End Select
     End Sub

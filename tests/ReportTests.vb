@@ -31,9 +31,9 @@ Public Class ReportTests
 
     ''' <summary>
     ''' Runs Generate, which opens the report viewer, and returns its title and the rows of its
-    ''' grid ("a,b;c,d"), then closes the viewer.
+    ''' grid ("a,b;c,d"), then closes the viewer; the Dialog that generated it must be gone then.
     ''' </summary>
-    Private Shared Function Viewer(ByVal Generate As Action) As String
+    Private Shared Function Viewer(ByVal Generate As Action, Optional ByVal Dialog As Form = Nothing) As String
         Dim Shown As String = Nothing
         InvoiceTests.Modal(Of FrmReport)(Generate,
                                          Sub(r)
@@ -41,6 +41,7 @@ Public Class ReportTests
                                              Shown = r.Text & ":" & String.Join(";", Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) String.Join(",", row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))))
                                              r.Close()
                                          End Sub)
+        If Dialog IsNot Nothing Then Assert.False(Dialog.Visible, Dialog.Name & " stays open after its report")
         Return Shown
     End Function
 
@@ -52,7 +53,7 @@ Public Class ReportTests
                                                                         Sub(d)
                                                                             d.txtKeyword.Text = "1"
                                                                             d.btnSearch.PerformClick()
-                                                                            Shown = Viewer(Sub() d.btnPrint.PerformClick())
+                                                                            Shown = Viewer(Sub() d.btnPrint.PerformClick(), d)
                                                                         End Sub))
         Assert.Equal("Sales Invoice:3,Widget,VAT (10%),$20.00,$66.00;2,Gadget,None (0%),$50.00,$100.00", Shown)
     End Sub
@@ -63,11 +64,11 @@ Public Class ReportTests
         Dim Sales As String = Nothing, Statement As String = Nothing
         InReports(Sub(n)
                       InvoiceTests.Modal(Of DialogRepCustomerSalesOrStatement)(Sub() Click(n.ReportCustomerSales),
-                                                                               Sub(d) Sales = Viewer(Sub() d.btnGenerate.PerformClick()))
+                                                                               Sub(d) Sales = Viewer(Sub() d.btnGenerate.PerformClick(), d))
                       InvoiceTests.Modal(Of DialogRepCustomerSalesOrStatement)(Sub() Click(n.ReportCustomerStatement),
                                                                                Sub(d)
                                                                                    d.ComboCustomer.SelectedIndex = 0
-                                                                                   Statement = Viewer(Sub() d.btnGenerate.PerformClick())
+                                                                                   Statement = Viewer(Sub() d.btnGenerate.PerformClick(), d)
                                                                                End Sub)
                   End Sub)
         Assert.Contains("Widget", Sales)
@@ -84,13 +85,13 @@ Public Class ReportTests
                                                                       Sub(d)
                                                                           d.optSingleDate.Checked = True
                                                                           d.InputSingleDate.Value = Now.Date
-                                                                          Invoices = Viewer(Sub() d.btnGenerate.PerformClick())
+                                                                          Invoices = Viewer(Sub() d.btnGenerate.PerformClick(), d)
                                                                       End Sub)
                       InvoiceTests.Modal(Of DialogSingleOrMultiDates)(Sub() Click(n.RepItemsProfit),
                                                                       Sub(d)
                                                                           d.optSingleDate.Checked = True
                                                                           d.InputSingleDate.Value = Now.Date
-                                                                          Items = Viewer(Sub() d.btnGenerate.PerformClick())
+                                                                          Items = Viewer(Sub() d.btnGenerate.PerformClick(), d)
                                                                       End Sub)
                   End Sub)
         Assert.StartsWith("Invoices Profit Report:", Invoices)
@@ -113,7 +114,7 @@ Public Class ReportTests
                                                                     d.InputDateTo.Value = Now.Date
                                                                     ' Generate first shows its query in a message box.
                                                                     Ui.OnMessageBox(DialogResult.OK)
-                                                                    ItemSales = Viewer(Sub() d.btnGenerate.PerformClick())
+                                                                    ItemSales = Viewer(Sub() d.btnGenerate.PerformClick(), d)
                                                                 End Sub)
                   End Sub)
         Assert.Contains("Widget", Vendor)
@@ -133,7 +134,7 @@ Public Class ReportTests
                           InvoiceTests.Modal(Of DialogRepStockLevel)(Sub() Click(n.ReportStockLevel),
                                                                      Sub(d)
                                                                          Pick(d)
-                                                                         Shown.Add(Viewer(Sub() d.btnGenerate.PerformClick()))
+                                                                         Shown.Add(Viewer(Sub() d.btnGenerate.PerformClick(), d))
                                                                      End Sub)
                       Next
                   End Sub)
@@ -152,7 +153,7 @@ Public Class ReportTests
         InReports(Sub(n) InvoiceTests.Modal(Of DialogRepItemsExpiration)(Sub() Click(n.RepItemsExpiration),
                                                                           Sub(d)
                                                                               d.optAllItems.Checked = True
-                                                                              Shown = Viewer(Sub() d.btnGenerate.PerformClick())
+                                                                              Shown = Viewer(Sub() d.btnGenerate.PerformClick(), d)
                                                                           End Sub))
         Assert.Equal("Items Expiration Report:Widget,1001,47," & Now.Date.AddDays(10).ToShortDateString, Shown)
     End Sub
@@ -164,7 +165,7 @@ Public Class ReportTests
         InReports(Sub(n)
                       For Each Chart As GraphicalButton In {n.ChartMonthlySales, n.ChartMonthlyCosts, n.ChartMonthlyProfit}
                           InvoiceTests.Modal(Of DialogMonthlyChart)(Sub() Click(Chart),
-                                                                    Sub(d) Shown.Add(Viewer(Sub() d.btnGenerate.PerformClick())))
+                                                                    Sub(d) Shown.Add(Viewer(Sub() d.btnGenerate.PerformClick(), d)))
                       Next
                   End Sub)
         Dim Month As String = MonthName(Now.Month)
