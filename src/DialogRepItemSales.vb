@@ -59,7 +59,7 @@ Public Class DialogRepItemSales
         End If
 
         'Search Database
-        SQLQuery3("SELECT ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ItemName = '" & Replace(txtItemName.Text.Trim, "'", "''") & oldDescription & "' OR Barcode = '" & Replace(txtBarcode.Text, "'", "''") & "'" & Options, "items")
+        SQLQuery3("SELECT ItemName,Barcode,SalesPrice,TaxID FROM items WHERE (ItemName = '" & Replace(txtItemName.Text.Trim, "'", "''") & oldDescription & "' OR Barcode = '" & Replace(txtBarcode.Text, "'", "''") & "')" & Options, "items")
 
         If RecordCount3("items") > 0 Then
             'Get Items

@@ -103,13 +103,21 @@ Public Class ReportTests
     <Fact>
     Public Sub VendorItemAndItemSalesReports()
         StartWithSale()
-        Dim Vendor As String = Nothing, ItemSales As String = Nothing
+        ' Gadget is in the category Food, Widget in none.
+        Ui.Run(Sub()
+                   ExecuteSQL("INSERT INTO categories(Category) VALUES ('Food')")
+                   ExecuteSQL("UPDATE items SET CategoryID = '1' WHERE ItemName = 'Gadget'")
+               End Sub)
+        Dim Vendor As String = Nothing, ItemSales As String = Nothing, Found As String = Nothing
         InReports(Sub(n)
                       Vendor = Viewer(Sub() Click(n.ReportVendorItem))
                       InvoiceTests.Modal(Of DialogRepItemSales)(Sub() Click(n.RepItemSales),
                                                                 Sub(d)
                                                                     d.txtItemName.Text = "Widget"
+                                                                    d.txtBarcode.Text = "2002"
+                                                                    d.ComboCategory.Text = "Food"
                                                                     d.btnSearch.PerformClick()
+                                                                    Found = String.Join(",", d.GridResult.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value))
                                                                     d.InputDateFrom.Value = Now.Date.AddDays(-1)
                                                                     d.InputDateTo.Value = Now.Date
                                                                     ' Generate first shows its query in a message box.
@@ -119,6 +127,7 @@ Public Class ReportTests
                   End Sub)
         Assert.Contains("Widget", Vendor)
         Assert.Contains("Install", Vendor)
+        Assert.Equal("Gadget", Found)
         Assert.StartsWith("Item Sales Report:", ItemSales)
         Assert.Contains("Ann", ItemSales)
     End Sub
