@@ -44,7 +44,9 @@ Partial Module ModMain
     ''' dialog raises FormClosed, which a dialog that ends with Me.Dispose() never does, and its
     ''' modal loop waits on for a dialog whose window is gone. While a dialog is open this notes
     ''' the forms it disabled; when it is disposed it enables them and ends the dialog's loop with
-    ''' a quit message, as a closed dialog ends it, so that ShowDialog returns.
+    ''' a quit message, as a closed dialog ends it, so that ShowDialog returns. Mono also drops the
+    ''' deactivation of the forms it disables, so they would raise no Activated when the dialog
+    ''' closes (MainForm fills its recent lists then): this deactivates them, as Windows does.
     ''' </summary>
     Private Sub WatchModalForms(ByVal sender As Object, ByVal e As EventArgs)
         Dim DisabledForms As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -53,6 +55,9 @@ Partial Module ModMain
             If Dialog.Modal AndAlso Not WatchedDialogs.Contains(Dialog) Then
                 Dim Owners As ArrayList = DisabledForms.GetValue(Dialog)
                 WatchedDialogs.Add(Dialog)
+                For Each Owner As Form In Owners
+                    GetType(Form).GetProperty("IsActive", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Owner, False)
+                Next
                 AddHandler Dialog.Disposed, Sub()
                                                 ' Disposed again (a FormClosing that disposes it once more), it has been seen to.
                                                 If Not WatchedDialogs.Remove(Dialog) Then Exit Sub
