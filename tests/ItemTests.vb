@@ -316,14 +316,36 @@ Public Class ItemTests
         Assert.Equal("1/1=0 2/2=2", StockRows("Nails"))
     End Sub
 
+    ''' <summary>The Stock Level Warning tab, as "item=qty" in its order.</summary>
+    Private Shared Function StockWarning() As String
+        Return String.Join(" ", Forms.MainForm.ListStockWarning.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "=" & i.SubItems(1).Text))
+    End Function
+
     <Fact>
     Public Sub LowStockWarningListsProductsBelowTheirMinimumOnly()
         StartWithStock()
-        Ui.Run(Sub()
-                   Dim Listed = Forms.MainForm.ListStockWarning.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "=" & i.SubItems(1).Text).ToArray()
-                   ' Hammer (25, minimum 5) is above it, Repair is a service.
-                   Assert.Equal({"Nails=2"}, Listed)
-               End Sub)
+        ' Hammer (25, minimum 5) is above it, Repair is a service.
+        Ui.Run(Sub() Assert.Equal("Nails=2", StockWarning()))
+        ' The list follows each save at once: a new item below its minimum, then stock received.
+        Ui.OnDialog(Of Inventory.DialogMsg)(Sub(m) m.Cancel_Button.PerformClick())
+        Ui.OnDialog(Of Inventory.DialogNewItem)(Sub(d)
+                                                    d.txtItemName.Text = "Screws"
+                                                    d.InputMinStockLevel.Value = 5
+                                                    d.btnSave.PerformClick()
+                                                End Sub)
+        Ui.Run(Sub() Forms.MainForm.btnNewItem.PerformClick())
+        Ui.WaitFor(Function() StockWarning() = "Nails=2 Screws=0", 5)
+        Ui.OnDialog(Of Inventory.DialogStockLevel)(Sub(s)
+                                                       s.txtItemName.Text = "Nails"
+                                                       s.btnSearch.PerformClick()
+                                                       Pick(s.ComboWarehouse, "Main Store")
+                                                       Pick(s.ComboLocation, "Shelf A")
+                                                       s.InputQty.Value = 8
+                                                       s.btnUpdateStock.PerformClick()
+                                                       s.btnClose.PerformClick()
+                                                   End Sub)
+        Ui.Run(Sub() Press(Forms.MainForm.ToolReceiveStock))
+        Ui.WaitFor(Function() StockWarning() = "Screws=0", 5)
     End Sub
 
 End Class

@@ -3,7 +3,7 @@ Imports Inventory.ModDatabase
 
 ''' <summary>
 ''' Jobs 12.1–12.4: the main window's Log Events tab, one entry in DialogViewLogEvent, Tools ▸ Clear
-''' Log Events, and the recent customers and vendors tabs.
+''' Log Events, and the recent invoices, customers and vendors tabs.
 ''' </summary>
 Public Class LogTests
 
@@ -80,15 +80,32 @@ Public Class LogTests
     End Sub
 
     <Fact>
-    Public Sub TheRecentCustomersAndVendorsOpenTheirRecordOnADoubleClick()
-        Session.Start()
+    Public Sub TheRecentListsFollowEachSaveAndDeleteAndOpenTheirRecordOnADoubleClick()
+        ' Ann Lee is a customer already; each list follows a save or delete at once.
+        InvoiceTests.StartWithStock()
+        Ui.OnDialog(Of Inventory.DialogNewCustomer)(Sub(d)
+                                                        d.txtFirstName.Text = "Bob"
+                                                        d.txtLastName.Text = "Roe"
+                                                        d.btnSave.PerformClick()
+                                                    End Sub)
+        Ui.Run(Sub() Press(Forms.MainForm.ToolNewCustomer))
+        Ui.WaitFor(Function() Forms.MainForm.ListRecentCustomers.Items.Count = 2, 5)
+        Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(d)
+                                                      d.txtBusinessName.Text = "Acme Supply"
+                                                      d.btnSave.PerformClick()
+                                                  End Sub)
+        Ui.Run(Sub() Press(Forms.MainForm.ToolNewVendor))
+        Ui.WaitFor(Function() Forms.MainForm.ListRecentVendors.Items.Count = 1, 5)
+        InvoiceTests.SaveInvoice(Now.Date, "Widget", 1)
+        Ui.WaitFor(Function() Forms.MainForm.ListRecentSalesInv.Items.Count = 1, 5)
+        ' Bob, the newest, is deleted from the Customers panel.
         Ui.Run(Sub()
-                   ExecuteSQL("INSERT INTO customers(FirstName,LastName,BusinessName) VALUES ('Ann','Lee','')")
-                   ExecuteSQL("INSERT INTO vendors(BusinessName,ContactName) VALUES ('Acme Supply','Bob')")
+                   Press(Forms.MainForm.btnCustomers)
+                   Forms.MainForm.GridCustomers.ClearSelection()
+                   Forms.MainForm.GridCustomers.Rows(1).Selected = True
+                   Forms.MainForm.btnDeleteCustomer.PerformClick()
                End Sub)
-        ' The lists are refreshed when the main window is activated again.
-        Ui.Run(Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.MainForm, New Object() {EventArgs.Empty}))
-        Ui.WaitFor(Function() Forms.MainForm.ListRecentCustomers.Items.Count = 1 AndAlso Forms.MainForm.ListRecentVendors.Items.Count = 1)
+        Ui.WaitFor(Function() Forms.MainForm.ListRecentCustomers.Items.Count = 1, 5)
         Dim Opened As String = ""
         Ui.OnDialog(Of Inventory.DialogNewCustomer)(Sub(d)
                                                         Opened &= d.txtFirstName.Text
