@@ -52,10 +52,10 @@ Public Class DialogOpenCompany
         fsFile = Nothing
 
         If Len(strMsg) > 0 Then
-            ' Splitting on CR alone leaves each LF at the start of the next piece. Trim removes
-            ' it, and pieces that are empty after trimming are skipped. For example, "A" CRLF "B"
-            ' CRLF splits into "A", LF "B" and LF, which gives A and B.
-            Dim strCompanyArray() As String = strMsg.Split(ControlChars.Cr)
+            ' One piece per line, whatever ends the lines: CRLF, CR, or LF (WriteLine under Mono).
+            ' Pieces that are empty after trimming are skipped. For example, "A" CRLF "B" LF
+            ' splits into "A", "B" and "", which gives A and B.
+            Dim strCompanyArray() As String = strMsg.Split(New String() {ControlChars.CrLf, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.None)
             Dim i As Integer
             Dim strDBPath As String
 

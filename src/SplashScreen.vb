@@ -163,9 +163,9 @@ Public NotInheritable Class SplashScreen
         fs = Nothing
 
         If Len(dbStr) > 0 Then
-            ' Split on CR alone, so with CRLF endings each later entry keeps a leading LF.
-            ' Comparisons and file names therefore use Trim.
-            Dim sTmp() As String = dbStr.Split(Chr(13))
+            ' One entry per line, whatever ends the lines: CRLF, CR, or LF (WriteLine under Mono).
+            ' Comparisons and file names use Trim.
+            Dim sTmp() As String = dbStr.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
             If sTmp.Length > 0 Then
                 Dim i As Integer
                 Dim dbFilename1 As String

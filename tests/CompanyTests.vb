@@ -131,9 +131,12 @@ Public Class CompanyTests
     <Fact>
     Public Sub OpenCompanySwitchesToTheChosenCompany()
         Dim Name As String = "Beta " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim Other As String = "Gamma " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Session.Start()
         Try
+            ' A second company after it: the list must still show the first.
             NewCompany(Name, "Ogdenville", False)
+            NewCompany(Other, "Brockway", False)
             Ui.Run(Sub() Assert.Equal(Session.DatabaseFile, dbPath))
             OpenCompany(Sub(d)
                             Choose(d, Name)
@@ -145,7 +148,7 @@ Public Class CompanyTests
                    End Sub)
             Assert.Equal(DataFolder() & Name & ".mdb", CStr(Ui.Ask(Function() GetRegVar("dbPath"))))
         Finally
-            RemoveCompanies(Name)
+            RemoveCompanies(Name, Other)
         End Try
     End Sub
 

@@ -34,16 +34,6 @@ Public Class SessionTests
         SettingsTests.CheckPosted()
     End Sub
 
-    ''' <summary>Takes the company out of the list file and deletes its database.</summary>
-    Private Shared Sub RemoveCompany(ByVal Name As String)
-        Ui.Run(Sub()
-                   CNN.Close()
-                   ' The program reads the list split at CR, so the lines keep their CRLF endings.
-                   File.WriteAllText(COMPANIES_LIST_ACCESS, String.Concat(File.ReadAllLines(COMPANIES_LIST_ACCESS).Where(Function(l) l.Trim <> Name).Select(Function(l) l & vbCrLf)))
-                   File.Delete(Application.StartupPath & "\Data\" & Name & ".mdb")
-               End Sub)
-    End Sub
-
     ''' <summary>Picks the company in the login panel's list.</summary>
     Private Shared Sub PickCompany(ByVal Name As String)
         Ui.WaitFor(Function() Splash() IsNot Nothing AndAlso Splash().PanelLogin.Visible)
@@ -145,8 +135,11 @@ Public Class SessionTests
     <Fact>
     Public Sub PickingACompanyAtLoginOpensIt()
         Dim Company As String = "Branch" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim Other As String = "Annex" & Guid.NewGuid().ToString("N").Substring(0, 8)
         UserTests.StartWithBoss()
+        ' A second company after it: the list must still show the first.
         NewCompany(Company)
+        NewCompany(Other)
         Try
             Session.Start(KeepDatabase:=True, Wait:=False)
             PickCompany(Company)
@@ -158,7 +151,7 @@ Public Class SessionTests
                        Assert.Equal(dbPath, CStr(GetRegVar("dbPath")))
                    End Sub)
         Finally
-            RemoveCompany(Company)
+            CompanyTests.RemoveCompanies(Company, Other)
         End Try
     End Sub
 
