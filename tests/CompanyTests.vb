@@ -110,8 +110,9 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub NewCompanyInSqlServerModeIsCreatedAndOpened()
-        Dim Name As String = "Acme" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Public Sub NewCompanyInSqlServerModeIsCreatedOpenedAndDeleted()
+        ' A name with a space must be bracketed in every statement that names the database.
+        Dim Name As String = "Acme " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim Server As String = StartInSqlServerMode()
         Try
             NewCompany(Name, "Shelbyville", True)
@@ -122,6 +123,11 @@ Public Class CompanyTests
                        Assert.True(IsDBExisted(Name))
                    End Sub)
             Assert.Contains(Name, File.ReadAllLines(COMPANIES_LIST))
+            OpenCompany(Sub(d) d.btnDelete.PerformClick())
+            Ui.Run(Sub()
+                       Assert.Equal(DefaultDatabaseName, dbName)
+                       Assert.False(IsDBExisted(Name))
+                   End Sub)
         Finally
             RemoveCompanies(Name)
             LeaveSqlServerMode(Server)
