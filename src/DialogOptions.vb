@@ -63,14 +63,15 @@ Public Class DialogOptions
         End If
 
         ' In connection-only mode the taxes, company details and log entry are skipped; the form
-        ' is disposed and SplashScreen retries the connection with the values just saved.
+        ' is disposed and SplashScreen retries the connection with the values just saved, once
+        ' this dialog's loop has ended (a second failure shows its message in a loop of its own).
         If UpdateDBMode = True Then
             ' Cleared first, so the FormClosing that Close raises does not take its
             ' connection-only branch, which ends the application.
             UpdateDBMode = False
             Me.Close()
             SplashScreen.UseWaitCursor = True
-            SplashScreen.ConnectToDatabase()
+            SplashScreen.BeginInvoke(New MethodInvoker(AddressOf SplashScreen.ConnectToDatabase))
             Exit Sub
         End If
 

@@ -45,11 +45,16 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ''' <summary>Starts on a database file that is not there; Choose answers the connection message.</summary>
-    Private Shared Sub StartWithoutDatabase(ByVal Choose As Integer)
+    ''' <summary>
+    ''' Starts on a database file that is not there; Choose answers the connection message, Tries
+    ''' times. Settings saves the missing file again until the last time, then the good one.
+    ''' </summary>
+    Private Shared Sub StartWithoutDatabase(ByVal Choose As Integer, Optional ByVal Tries As Integer = 1)
         Session.Start()
         Dim Good As String = Session.DatabaseFile
         Session.DatabaseFile = Good & ".missing"
+        For n As Integer = 1 To Tries
+            Dim Saved As String = If(n < Tries, Session.DatabaseFile, Good)
         Ui.OnDialog(Of Inventory.DialogMsg)(Sub(m)
                                                 Assert.Equal("Settings|Connect to SQL Server database|Exit", String.Join("|", m.ListAction.Items.Cast(Of Object)().Select(Function(i) i.ToString)))
                                                 m.ListAction.SelectedIndex = Choose
@@ -57,9 +62,10 @@ Public Class SessionTests
                                             End Sub)
         Ui.OnDialog(Of Inventory.DialogOptions)(SettingsTests.Posted(Of Inventory.DialogOptions)(Sub(d)
                                                                                                    Assert.Equal(Session.DatabaseFile, d.txtDatabasePath.Text)
-                                                                                                   d.txtDatabasePath.Text = Good
+                                                                                                   d.txtDatabasePath.Text = Saved
                                                                                                    d.OK_Button.PerformClick()
                                                                                                End Sub))
+        Next
         Session.Start(KeepDatabase:=True, Wait:=False)
         Ui.WaitFor(Function() MainWindowOpen() OrElse (Splash() IsNot Nothing AndAlso Splash().PanelLogin.Visible))
         SettingsTests.CheckPosted()
@@ -68,7 +74,8 @@ Public Class SessionTests
 
     <Fact>
     Public Sub AFailedConnectionOffersTheSettingsWhereTheDatabaseIsSetRight()
-        StartWithoutDatabase(0)
+        ' Settings saved with a file that is missing too fails again and offers the same choices.
+        StartWithoutDatabase(0, 2)
         Ui.Run(Sub()
                    Assert.True(MainWindowOpen())
                    Assert.Equal(Path.GetFullPath(Session.DatabaseFile.Replace(".missing", "")), Path.GetFullPath(CStr(GetRegVar("dbPath"))))
