@@ -667,10 +667,11 @@ Partial Public Class MainForm
     ''' <summary>
     ''' SplashAction is set before this form is disposed, and the splash screen is then shown
     ''' modelessly, so it stays open after the main window is gone. Resetting the layout also ends
-    ''' here.
+    ''' here; the built-in Administrator (no users), who can't log in at the login panel, comes back
+    ''' in as at the start.
     ''' </summary>
     Private Sub Logout()
-        SplashAction = 2
+        SplashAction = If(LoginUserID > 0, SplashAct.ReLogin, SplashAct.LoginForm)
         Dispose()
         SplashScreen.Show()
     End Sub

@@ -56,13 +56,15 @@ Public Class LayoutTests
                        Assert.True(Forms.MainForm.ToolNewVendor.Visible)
                        ToggleToolbarButton("New Vendor")
                    End Sub)
-            ' Tools > Reset Layout deletes the file and logs out to the login panel.
+            ' Tools > Reset Layout deletes the file and, with no users, comes back in as Administrator.
             Ui.Run(Sub() Strip(Forms.MainForm.btnResetLayout).PerformClick())
             Assert.Contains("Are you sure you want to reset the layout?", Ui.Messages)
             Assert.False(File.Exists(LayoutFile))
-            Ui.WaitFor(Function() Application.OpenForms.OfType(Of Inventory.SplashScreen)().Any(Function(s) s.PanelLogin.Visible))
-            Session.Start(KeepDatabase:=True)
-            Ui.Run(Sub() Assert.True(Forms.MainForm.ToolNewVendor.Visible))
+            Ui.WaitFor(Function() Application.OpenForms.OfType(Of Inventory.MainForm)().Any(Function(f) f.Visible))
+            Ui.Run(Sub()
+                       Assert.Equal("Username: Administrator", Forms.MainForm.StatusUsername.Text)
+                       Assert.True(Forms.MainForm.ToolNewVendor.Visible)
+                   End Sub)
         Finally
             DeleteFile(LayoutFile)
         End Try
