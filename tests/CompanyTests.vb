@@ -110,8 +110,9 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub NewCompanyInSqlServerModeIsCreatedAndOpened()
-        Dim Name As String = "Acme" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Public Sub NewCompanyInSqlServerModeIsCreatedOpenedAndDeleted()
+        ' A name with a space must be bracketed in every statement that names the database.
+        Dim Name As String = "Acme " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim Server As String = StartInSqlServerMode()
         Try
             NewCompany(Name, "Shelbyville", True)
@@ -122,6 +123,11 @@ Public Class CompanyTests
                        Assert.True(IsDBExisted(Name))
                    End Sub)
             Assert.Contains(Name, File.ReadAllLines(COMPANIES_LIST))
+            OpenCompany(Sub(d) d.btnDelete.PerformClick())
+            Ui.Run(Sub()
+                       Assert.Equal(DefaultDatabaseName, dbName)
+                       Assert.False(IsDBExisted(Name))
+                   End Sub)
         Finally
             RemoveCompanies(Name)
             LeaveSqlServerMode(Server)
@@ -131,9 +137,12 @@ Public Class CompanyTests
     <Fact>
     Public Sub OpenCompanySwitchesToTheChosenCompany()
         Dim Name As String = "Beta " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim Other As String = "Gamma " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Session.Start()
         Try
+            ' A second company after it: the list must still show the first.
             NewCompany(Name, "Ogdenville", False)
+            NewCompany(Other, "Brockway", False)
             Ui.Run(Sub() Assert.Equal(Session.DatabaseFile, dbPath))
             OpenCompany(Sub(d)
                             Choose(d, Name)
@@ -145,7 +154,7 @@ Public Class CompanyTests
                    End Sub)
             Assert.Equal(DataFolder() & Name & ".mdb", CStr(Ui.Ask(Function() GetRegVar("dbPath"))))
         Finally
-            RemoveCompanies(Name)
+            RemoveCompanies(Name, Other)
         End Try
     End Sub
 

@@ -34,16 +34,6 @@ Public Class SessionTests
         SettingsTests.CheckPosted()
     End Sub
 
-    ''' <summary>Takes the company out of the list file and deletes its database.</summary>
-    Private Shared Sub RemoveCompany(ByVal Name As String)
-        Ui.Run(Sub()
-                   CNN.Close()
-                   ' The program reads the list split at CR, so the lines keep their CRLF endings.
-                   File.WriteAllText(COMPANIES_LIST_ACCESS, String.Concat(File.ReadAllLines(COMPANIES_LIST_ACCESS).Where(Function(l) l.Trim <> Name).Select(Function(l) l & vbCrLf)))
-                   File.Delete(Application.StartupPath & "\Data\" & Name & ".mdb")
-               End Sub)
-    End Sub
-
     ''' <summary>Picks the company in the login panel's list.</summary>
     Private Shared Sub PickCompany(ByVal Name As String)
         Ui.WaitFor(Function() Splash() IsNot Nothing AndAlso Splash().PanelLogin.Visible)
@@ -55,11 +45,16 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ''' <summary>Starts on a database file that is not there; Choose answers the connection message.</summary>
-    Private Shared Sub StartWithoutDatabase(ByVal Choose As Integer)
+    ''' <summary>
+    ''' Starts on a database file that is not there; Choose answers the connection message, Tries
+    ''' times. Settings saves the missing file again until the last time, then the good one.
+    ''' </summary>
+    Private Shared Sub StartWithoutDatabase(ByVal Choose As Integer, Optional ByVal Tries As Integer = 1)
         Session.Start()
         Dim Good As String = Session.DatabaseFile
         Session.DatabaseFile = Good & ".missing"
+        For n As Integer = 1 To Tries
+            Dim Saved As String = If(n < Tries, Session.DatabaseFile, Good)
         Ui.OnDialog(Of Inventory.DialogMsg)(Sub(m)
                                                 Assert.Equal("Settings|Connect to SQL Server database|Exit", String.Join("|", m.ListAction.Items.Cast(Of Object)().Select(Function(i) i.ToString)))
                                                 m.ListAction.SelectedIndex = Choose
@@ -67,9 +62,10 @@ Public Class SessionTests
                                             End Sub)
         Ui.OnDialog(Of Inventory.DialogOptions)(SettingsTests.Posted(Of Inventory.DialogOptions)(Sub(d)
                                                                                                    Assert.Equal(Session.DatabaseFile, d.txtDatabasePath.Text)
-                                                                                                   d.txtDatabasePath.Text = Good
+                                                                                                   d.txtDatabasePath.Text = Saved
                                                                                                    d.OK_Button.PerformClick()
                                                                                                End Sub))
+        Next
         Session.Start(KeepDatabase:=True, Wait:=False)
         Ui.WaitFor(Function() MainWindowOpen() OrElse (Splash() IsNot Nothing AndAlso Splash().PanelLogin.Visible))
         SettingsTests.CheckPosted()
@@ -78,7 +74,8 @@ Public Class SessionTests
 
     <Fact>
     Public Sub AFailedConnectionOffersTheSettingsWhereTheDatabaseIsSetRight()
-        StartWithoutDatabase(0)
+        ' Settings saved with a file that is missing too fails again and offers the same choices.
+        StartWithoutDatabase(0, 2)
         Ui.Run(Sub()
                    Assert.True(MainWindowOpen())
                    Assert.Equal(Path.GetFullPath(Session.DatabaseFile.Replace(".missing", "")), Path.GetFullPath(CStr(GetRegVar("dbPath"))))
@@ -145,8 +142,11 @@ Public Class SessionTests
     <Fact>
     Public Sub PickingACompanyAtLoginOpensIt()
         Dim Company As String = "Branch" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim Other As String = "Annex" & Guid.NewGuid().ToString("N").Substring(0, 8)
         UserTests.StartWithBoss()
+        ' A second company after it: the list must still show the first.
         NewCompany(Company)
+        NewCompany(Other)
         Try
             Session.Start(KeepDatabase:=True, Wait:=False)
             PickCompany(Company)
@@ -158,7 +158,7 @@ Public Class SessionTests
                        Assert.Equal(dbPath, CStr(GetRegVar("dbPath")))
                    End Sub)
         Finally
-            RemoveCompany(Company)
+            CompanyTests.RemoveCompanies(Company, Other)
         End Try
     End Sub
 
