@@ -281,8 +281,8 @@ Public Class DialogFindCustomer
             'Delete from database
             ExecuteSQL("DELETE FROM customers WHERE id = " & rowID)
 
-            'Update grid
-            GridResult.Rows.Remove(GridResult.SelectedRows(0))
+            'Update grid (through the row's data: under Mono removing a row of the bound grid drops a different row)
+            DirectCast(GridResult.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             If GridResult.Rows.Count < 1 Then
                 PanelFunctions.Enabled = False
                 LblCount.Visible = False

@@ -157,7 +157,8 @@ Public Class DialogFindVendor
 
         If Result = Windows.Forms.DialogResult.OK Then
             ExecuteSQL("DELETE FROM vendors WHERE id = " & vendorID)
-            GridResult.Rows.Remove(GridResult.SelectedRows.Item(0))
+            ' Through the row's data: under Mono removing a row of the bound grid drops a different row.
+            DirectCast(GridResult.SelectedRows.Item(0).DataBoundItem, DataRowView).Delete()
             If GridResult.Rows.Count < 1 Then PanelFunctions.Enabled = False : LblCount.Visible = False
             MainForm.UpdateVendors()
         End If

@@ -448,8 +448,8 @@ Partial Public Class MainForm
         Result = ShowMsg("Are you sure you want to delete the customer?" & vbCrLf & RecordData("FirstName", "customers") & Space(1) & RecordData("LastName", "customers"), , vbQuestion, MsgBoxStyle.OkCancel)
         If Result = MsgBoxResult.Ok Then
             ExecuteSQL("DELETE FROM customers WHERE id = " & intID)
-            ' The row is removed from the grid directly instead of reloading the grid.
-            GridCustomers.Rows.Remove(GridCustomers.SelectedRows(0))
+            ' Under Mono removing a row of the bound grid drops a different row; the list is read again.
+            UpdateCustomers()
             ' The full table is queried only to count the customers left.
             SQLQuery("SELECT * FROM customers", "customers")
             ' If customers remain, the first row is selected and the edit and delete buttons

@@ -48,10 +48,10 @@ Partial Public Class MainForm
         Dim result As DialogResult = ShowMsg("Are you sure you want to delete the vendor?" & ControlChars.NewLine & "Business Name: " & RecordData("BusinessName", "vendors"), "", MessageBoxIcon.Question, MessageBoxButtons.OKCancel)
         If result = Windows.Forms.DialogResult.OK Then
             ExecuteSQL("DELETE FROM vendors WHERE id = " & intRecNum)
-            ' The row is taken out of the grid directly rather than rebinding it. The vendors
-            ' table is queried again only to count what remains, which decides the selection and
-            ' the button state.
-            GridVendors.Rows.Remove(GridVendors.SelectedRows(0))
+            ' Under Mono removing a row of the bound grid drops a different row; the list is read
+            ' again. The vendors table is queried again only to count what remains, which decides
+            ' the selection and the button state.
+            UpdateVendors()
             SQLQuery("SELECT * FROM vendors", "vendors")
             ' If vendors remain, the first row is selected and Edit and Delete follow the user's
             ' permissions. If none remain, both buttons are disabled because there is nothing left

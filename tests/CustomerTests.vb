@@ -109,6 +109,7 @@ Public Class CustomerTests
         Session.Start()
         AddCustomer("Ann", "Lee", "")
         AddCustomer("Bob", "Ray", "")
+        AddCustomer("Cid", "Roy", "")
         Ui.Messages.Clear()
         Ui.OnDialog(Of Inventory.DialogMsg)(Sub(m) m.Cancel_Button.PerformClick())
         Ui.Run(Sub()
@@ -117,18 +118,14 @@ Public Class CustomerTests
                    Forms.MainForm.btnDeleteCustomer.PerformClick()
                End Sub)
         Assert.Equal("Are you sure you want to delete the customer?" & vbCrLf & "Bob Ray", Ui.Messages(0))
-        Assert.Equal(2, CustomerCount())
+        Assert.Equal(3, CustomerCount())
         Ui.Run(Sub()
                    Forms.MainForm.GridCustomers.ClearSelection()
                    Forms.MainForm.GridCustomers.Rows(1).Selected = True
                    Forms.MainForm.btnDeleteCustomer.PerformClick()
                End Sub)
-        Assert.Equal(1, CustomerCount())
-        Ui.Run(Sub()
-                   Assert.Equal(1, Forms.MainForm.GridCustomers.Rows.Count)
-                   SQLQuery("SELECT * FROM customers", "customers")
-                   Assert.Equal("Ann", RecordData("FirstName", "customers"))
-               End Sub)
+        Assert.Equal(2, CustomerCount())
+        Ui.Run(Sub() Assert.Equal("Ann,Cid", Ui.Listed(Forms.MainForm.GridCustomers, 1)))
     End Sub
 
     <Fact>
@@ -183,7 +180,10 @@ Public Class CustomerTests
     Public Sub AdvancedSearchUpdatesAndDeletesTheFoundCustomer()
         Session.Start()
         AddCustomer("Ann", "Lee", "")
+        AddCustomer("Bob", "Lee", "")
+        AddCustomer("Cid", "Lee", "")
         Dim NoResultFlagged As Boolean
+        Dim Left As String = Nothing
         Ui.OnDialog(Of Inventory.DialogNewCustomer)(Sub(n)
                                                         n.txtFirstName.Text = "Anne"
                                                         n.btnSave.PerformClick()
@@ -196,17 +196,21 @@ Public Class CustomerTests
                                                          d.txtKeyword.Text = "Lee"
                                                          d.btnSearch.PerformClick()
                                                          d.btnUpdateDetails.PerformClick()
+                                                         d.GridResult.ClearSelection()
+                                                         d.GridResult.Rows(1).Selected = True
                                                          d.btnDeleteCustomer.PerformClick()
+                                                         Left = Ui.Listed(d.GridResult, 0)
                                                          d.btnCancel.PerformClick()
                                                      End Sub)
         Ui.Messages.Clear()
         Ui.Run(Sub() Press(Forms.MainForm.MenuFindCustomer))
         Assert.True(NoResultFlagged)
-        Assert.Equal("Are you sure you want to delete the customer?" & vbCrLf & "Anne Lee", Ui.Messages(0))
-        Assert.Equal(0, CustomerCount())
+        Assert.Equal("Are you sure you want to delete the customer?" & vbCrLf & "Bob Lee", Ui.Messages(0))
+        Assert.Equal("1,3", Left)
+        Assert.Equal(2, CustomerCount())
         Ui.Run(Sub()
                    Assert.True(Forms.MainForm.Enabled)
-                   Assert.Equal(0, Forms.MainForm.GridCustomers.Rows.Count)
+                   Assert.Equal("Anne,Cid", Ui.Listed(Forms.MainForm.GridCustomers, 1))
                End Sub)
     End Sub
 

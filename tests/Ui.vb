@@ -99,6 +99,11 @@ Public Module Ui
         t.PerformClick()
     End Sub
 
+    ''' <summary>The values a grid shows in one column, row by row, joined with commas (on the forms' thread).</summary>
+    Public Function Listed(ByVal Grid As DataGridView, ByVal Column As Integer) As String
+        Return String.Join(",", Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(Column).Value)))
+    End Function
+
     ''' <summary>Lets the message loop turn until Condition holds (on the forms' thread).</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
         Dim Limit As Date = Now.AddSeconds(Seconds)

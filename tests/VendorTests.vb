@@ -125,6 +125,7 @@ Public Class VendorTests
         Session.Start()
         AddVendor("Acme", "")
         AddVendor("Best Parts", "")
+        AddVendor("Core Supply", "")
         Ui.Messages.Clear()
         Ui.OnDialog(Of Inventory.DialogMsg)(Sub(m) m.Cancel_Button.PerformClick())
         Ui.Run(Sub()
@@ -133,14 +134,14 @@ Public Class VendorTests
                    Forms.MainForm.btnDeleteVendor.PerformClick()
                End Sub)
         Assert.Equal("Are you sure you want to delete the vendor?" & vbCrLf & "Business Name: Best Parts", Ui.Messages(0))
-        Assert.Equal(2, VendorCount())
+        Assert.Equal(3, VendorCount())
         Ui.Run(Sub()
                    Forms.MainForm.GridVendors.ClearSelection()
                    Forms.MainForm.GridVendors.Rows(1).Selected = True
                    Forms.MainForm.btnDeleteVendor.PerformClick()
                End Sub)
-        Assert.Equal(1, VendorCount())
-        Ui.Run(Sub() Assert.Equal(1, Forms.MainForm.GridVendors.Rows.Count))
+        Assert.Equal(2, VendorCount())
+        Ui.Run(Sub() Assert.Equal("Acme,Core Supply", Ui.Listed(Forms.MainForm.GridVendors, 1)))
     End Sub
 
     <Fact>
@@ -168,7 +169,10 @@ Public Class VendorTests
     Public Sub AdvancedSearchFindsUpdatesAndDeletesTheVendor()
         Session.Start()
         AddVendor("Acme", "Carl Diaz")
+        AddVendor("Best Parts", "Carl Diaz")
+        AddVendor("Core Supply", "Carl Diaz")
         Dim Found As String = Nothing
+        Dim Left As String = Nothing
         Ui.OnDialog(Of Inventory.DialogNewVendor)(Sub(n)
                                                       n.txtBusinessName.Text = "Acme Ltd"
                                                       n.btnSave.PerformClick()
@@ -179,17 +183,21 @@ Public Class VendorTests
                                                        d.btnSearch.PerformClick()
                                                        Found = d.LblCount.Text
                                                        d.btnUpdateDetails.PerformClick()
+                                                       d.GridResult.ClearSelection()
+                                                       d.GridResult.Rows(1).Selected = True
                                                        d.btnDeleteVendor.PerformClick()
+                                                       Left = Ui.Listed(d.GridResult, 0)
                                                        d.btnCancel.PerformClick()
                                                    End Sub)
         Ui.Messages.Clear()
         Ui.Run(Sub() Press(Forms.MainForm.MenuFindVendor))
-        Assert.Equal("Found  Vendors: 1", Found)
-        Assert.Equal("Are you sure you want to delete the vendor?" & vbCrLf & "Acme Ltd", Ui.Messages(0))
-        Assert.Equal(0, VendorCount())
+        Assert.Equal("Found  Vendors: 3", Found)
+        Assert.Equal("Are you sure you want to delete the vendor?" & vbCrLf & "Best Parts", Ui.Messages(0))
+        Assert.Equal("1,3", Left)
+        Assert.Equal(2, VendorCount())
         Ui.Run(Sub()
                    Assert.True(Forms.MainForm.Enabled)
-                   Assert.Equal(0, Forms.MainForm.GridVendors.Rows.Count)
+                   Assert.Equal("Acme Ltd,Core Supply", Ui.Listed(Forms.MainForm.GridVendors, 1))
                End Sub)
     End Sub
 
