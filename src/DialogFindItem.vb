@@ -181,7 +181,8 @@ Public Class DialogFindItem
         End Try
 
         If ModMain.DeleteItem(strItemName) = True Then
-            GridResult.Rows.Remove(GridResult.SelectedRows(0))
+            ' Through the row's data: under Mono removing a row of the bound grid drops a different row.
+            DirectCast(GridResult.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             ModDatabase.SQLQuery("SELECT * FROM items", "items")
             If ModDatabase.RecordCount("items") > 0 AndAlso GridResult.Rows.Count > 0 Then
                 GridResult.Rows(0).Selected = True

@@ -241,16 +241,21 @@ Public Class ItemTests
                                                      Assert.Equal("Found Items: 1", f.LblResultCount.Text)
                                                      f.btnEditItem.PerformClick()
                                                      Assert.True(f.Enabled)
+                                                     ' Barcode 222 or minimum stock 5: Claw Hammer, Nails and Repair.
+                                                     f.txtBarcode.Text = "222"
+                                                     f.InputMinStockLevel.Value = 5
                                                      f.btnSearch.PerformClick()
-                                                     Assert.Equal("Claw Hammer", f.GridResult.Rows(0).Cells(1).Value)
+                                                     Assert.Equal("Claw Hammer,Nails,Repair", Ui.Listed(f.GridResult, 1))
+                                                     f.GridResult.ClearSelection()
+                                                     f.GridResult.Rows(1).Selected = True
                                                      f.btnDeleteItem.PerformClick()
-                                                     Assert.Equal(0, f.GridResult.Rows.Count)
+                                                     Assert.Equal("Claw Hammer,Repair", Ui.Listed(f.GridResult, 1))
                                                      f.btnClose.PerformClick()
                                                  End Sub)
         Ui.Run(Sub() Press(Forms.MainForm.MenuFindItem))
         Assert.Equal(2, ItemCount())
-        Assert.Equal("", StockRows("Claw Hammer"))
-        Ui.Run(Sub() Assert.Null(GridQty("Claw Hammer")))
+        Assert.Equal("", StockRows("Nails"))
+        Ui.Run(Sub() Assert.Null(GridQty("Nails")))
     End Sub
 
     <Fact>
