@@ -136,11 +136,10 @@ Public Class FrmUsers
             ' Delete the user
             ExecuteSQL("DELETE FROM users WHERE id = " & UserID)
 
-            ' Refresh the table
-            GridUsers.Rows.Remove(DirectCast(GridUsers.SelectedRows.Item(0), DataGridViewRow))
+            ' Refresh the table (read again: under Mono removing a row of the bound grid drops a different row)
+            UpdateTable()
 
-            ' The row is removed from the grid directly instead of reloading, so the buttons are
-            ' re-evaluated here the same way UpdateTable does.
+            ' The buttons are re-evaluated here the same way UpdateTable does.
             If GridUsers.Rows.Count > 0 Then
                 btnEdit.Enabled = True
                 btnDelete.Enabled = True
