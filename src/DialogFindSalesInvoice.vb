@@ -325,13 +325,9 @@ Public Class DialogFindSalesInvoice
         Catch ex As Exception
             Exit Sub
         End Try
-        ' On success, the deleted invoice's row is removed from MainForm.GridSalesInvoices.
-        ' This dialog's own grid keeps the deleted invoice until the next search.
-        If DeleteSalesInvoice(invNumber, False) = True Then
-            For Each Row As DataGridViewRow In MainForm.GridSalesInvoices.Rows
-                If Row.Cells(0).Value = invNumber Then MainForm.GridSalesInvoices.Rows.Remove(Row) : Exit For
-            Next
-        End If
+        ' On success, MainForm.GridSalesInvoices is read again (under Mono removing its row took
+        ' out another). This dialog's own grid keeps the deleted invoice until the next search.
+        DeleteSalesInvoice(invNumber, True)
     End Sub
 
     Private Sub DialogFindSalesInv_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -261,6 +261,8 @@ Public Class InvoiceTests
     Public Sub FindInvoiceByCustomerAndEditOrDeleteIt()
         StartWithStock()
         SaveInvoice(Now.Date, "Widget", 2)
+        SaveInvoice(Now.Date, "Widget", 3)
+        SaveInvoice(Now.Date, "Widget", 4)
         Ui.Run(Sub() Modal(Of DialogFindSalesInvoice)(Sub() Press(Forms.MainForm.MenuFindSalesInvoice),
                                                        Sub(d)
                                                            d.optFirstName.Checked = True
@@ -269,18 +271,20 @@ Public Class InvoiceTests
                                                            Assert.Equal("Found Invoices: 0", d.LblCount.Text)
                                                            d.txtKeyword.Text = "Ann"
                                                            d.btnSearch.PerformClick()
-                                                           Assert.Equal("Found Invoices: 1", d.LblCount.Text)
+                                                           Assert.Equal("Found Invoices: 3", d.LblCount.Text)
                                                            Modal(Of FrmSalesInvoice)(Sub() d.btnEditInvoice.PerformClick(),
                                                                                      Sub(f)
                                                                                          Assert.Equal("Update Invoice #1", f.Text)
                                                                                          Press(f.ToolClose)
                                                                                      End Sub)
+                                                           d.GridResult.ClearSelection()
+                                                           d.GridResult.Rows(1).Selected = True
                                                            d.btnDeleteInvoice.PerformClick()
                                                            d.btnClose.PerformClick()
                                                        End Sub))
-        Assert.Equal("", Query("SELECT InvNum FROM sales"))
-        Assert.Equal("50", Stock("Widget"))
-        Assert.Equal("", GridInvoices())
+        Assert.Equal("1;3", Query("SELECT InvNum FROM sales"))
+        Assert.Equal("44", Stock("Widget"))
+        Assert.Equal("3,1", GridInvoices())
     End Sub
 
     <Fact>
