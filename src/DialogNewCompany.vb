@@ -179,7 +179,7 @@ Public Class DialogNewCompany
         End If
     End Sub
 
-    Private Function QuoteName(ByVal name As String) As String
+    Friend Shared Function QuoteName(ByVal name As String) As String
         ' Doubles every "]" before bracketing. For example, "A]B" becomes "[A]]B]".
         Return "[" & name.Replace("]", "]]") & "]"
     End Function

@@ -222,7 +222,7 @@ Public Class DialogOpenCompany
                     ' A new connection is opened for DROP DATABASE, which takes its name from the
                     ' selection before RemoveAt removes that entry.
                     ConnectToDB(False, False)
-                    ExecuteSQL("DROP DATABASE [" & Me.ListCompany.Text.Trim.Replace("]", "]]") & "]")
+                    ExecuteSQL("DROP DATABASE " & DialogNewCompany.QuoteName(Me.ListCompany.Text.Trim))
                     ListCompany.Items.RemoveAt(ListCompany.SelectedIndex)
                     UpdateListFile(COMPANIES_LIST)
                     dbName = "InventoryDefault"

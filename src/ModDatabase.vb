@@ -82,13 +82,13 @@ Module ModDatabase
                     Try
                         ' A failing USE is what tells the code that the database is missing.
                         ' ExecuteSQL has no Try, so the error reaches this Catch.
-                        ExecuteSQL("USE [" & dbName.Trim.Replace("]", "]]") & "]")
+                        ExecuteSQL("USE " & DialogNewCompany.QuoteName(dbName.Trim))
                     Catch ex As Exception
                         CreateDatabase()
                         ' The new database has to be selected before CreateTables runs,
                         ' otherwise the tables would be created in the server's current
                         ' database.
-                        ExecuteSQL("USE [" & dbName.Trim.Replace("]", "]]") & "]")
+                        ExecuteSQL("USE " & DialogNewCompany.QuoteName(dbName.Trim))
                         'Create tables
                         CreateTables()
                         ' Defaults are inserted only right after the database has been
@@ -117,7 +117,7 @@ Module ModDatabase
     End Function
     'SQL ONLY
     Private Sub CreateDatabase()
-        ExecuteSQL("CREATE DATABASE [" & dbName.Trim.Replace("]", "]]") & "]")
+        ExecuteSQL("CREATE DATABASE " & DialogNewCompany.QuoteName(dbName.Trim))
     End Sub
     'SQL and Access
     Sub CreateTables()
@@ -353,8 +353,8 @@ Module ModDatabase
         Try
             ' If DatabaseName does not exist, this throws and the current database stays as it
             ' was. If it does exist, the next line switches back to dbName.
-            ExecuteSQL("USE [" & DatabaseName.Trim.Replace("]", "]]") & "]")
-            ExecuteSQL("USE [" & dbName.Trim.Replace("]", "]]") & "]")
+            ExecuteSQL("USE " & DialogNewCompany.QuoteName(DatabaseName.Trim))
+            ExecuteSQL("USE " & DialogNewCompany.QuoteName(dbName.Trim))
             Return True
         Catch ex As Exception
             Return False
