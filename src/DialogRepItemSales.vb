@@ -248,28 +248,28 @@ Public Class DialogRepItemSales
 
     Private Sub AddToReport(ByVal FirstName As String, ByVal LastName As String, ByVal BusinessName As String, ByVal Qty As Double, ByVal Price As String)
         'Add to Report
-        SQLQuery4("SELECT * FROM report_items_sales WHERE FirstName = '" & Replace(FirstName, "'", "''") & "' AND LastName = '" & Replace(LastName, "'", "''") & "' AND BusinessName = '" & Replace(BusinessName, "'", "''") & "'", "report_items_sales")
+        Dim rFirstName As String
+        Dim rLastName As String
+        Dim rBusinessName As String
+        rFirstName = FirstName
+        rLastName = LastName
+        rBusinessName = BusinessName
+
+        If Len(rFirstName) < 1 Then rFirstName = "-"
+        If Len(rLastName) < 1 Then rLastName = "-"
+        If Len(rBusinessName) < 1 Then rBusinessName = "N/A"
+
+        SQLQuery4("SELECT * FROM report_items_sales WHERE FirstName = '" & Replace(rFirstName, "'", "''") & "' AND LastName = '" & Replace(rLastName, "'", "''") & "' AND BusinessName = '" & Replace(rBusinessName, "'", "''") & "'", "report_items_sales")
 
         If RecordCount4("report_items_sales") < 1 Then
             'Add New
-            Dim rFirstName As String
-            Dim rLastName As String
-            Dim rBusinessName As String
-            rFirstName = FirstName
-            rLastName = LastName
-            rBusinessName = BusinessName
-
-            If Len(rFirstName) < 1 Then rFirstName = "-"
-            If Len(rLastName) < 1 Then rLastName = "-"
-            If Len(rBusinessName) < 1 Then rBusinessName = "N/A"
-
             ExecuteSQL("INSERT INTO report_items_sales(FirstName,LastName,BusinessName,TotalQty,TotalPrice) VALUES ('" & Replace(rFirstName, "'", "''") & "','" & Replace(rLastName, "'", "''") & "','" & Replace(rBusinessName, "'", "''") & "'," & Qty & ",'" & ConvertToCurrency(Price) & "')")
         Else
             'Update
             Dim aTotalQty As Double = RecordData4("TotalQty", "report_items_sales") + Qty
             Dim aTotalPrice As String = ConvertToCurrency(Val(GetCurrencyValue(RecordData4("TotalPrice", "report_items_sales").ToString)) + Val(Price))
 
-            ExecuteSQL("UPDATE report_items_sales SET TotalQty = " & aTotalQty & ", TotalPrice = '" & aTotalPrice & "' WHERE FirstName = '" & Replace(FirstName, "'", "''") & "' AND LastName = '" & Replace(LastName, "'", "''") & "' AND BusinessName = '" & Replace(BusinessName, "'", "''") & "'")
+            ExecuteSQL("UPDATE report_items_sales SET TotalQty = " & aTotalQty & ", TotalPrice = '" & aTotalPrice & "' WHERE FirstName = '" & Replace(rFirstName, "'", "''") & "' AND LastName = '" & Replace(rLastName, "'", "''") & "' AND BusinessName = '" & Replace(rBusinessName, "'", "''") & "'")
         End If
     End Sub
 End Class

@@ -285,7 +285,9 @@ Partial Public Class FrmSalesInvoice
     Public Function IsAvailable(ByVal ItemID As Single, ByVal Qty As String) As Boolean
         ' One items_qty row for this item, warehouse and location with Qty at least the requested
         ' amount is enough. Warehouse and location are resolved from the combo texts, and the
-        ' numbered query set leaves the items result that AddItem reads from untouched.
+        ' numbered query set leaves the items result that AddItem reads from untouched. A service
+        ' has no stock rows and is always available.
+        If QueryTable("SELECT ID FROM items WHERE ID = ? AND IsService = 1", "items", ItemID).Rows.Count > 0 Then Return True
         SQLQuery4("SELECT * FROM items_qty WHERE ItemID = " & ItemID _
                  & " AND WarehouseID = " & WarehouseNameToID(ComboWarehouse.Text) _
                  & " AND LocationID = " & LocationNameToID(ComboLocation.Text, ComboWarehouse.Text) _

@@ -131,7 +131,7 @@ Module ModMain
     ''' Runs a SELECT and returns its rows in a new DataSet of its own, so a table returned earlier
     ''' stays valid while another query runs.
     ''' </summary>
-    Private Function QueryTable(ByVal StrSQL As String, ByVal TableName As String, ByVal ParamArray Values() As Object) As DataTable
+    Friend Function QueryTable(ByVal StrSQL As String, ByVal TableName As String, ByVal ParamArray Values() As Object) As DataTable
         Dim MainDS As New DataSet
         PrepareCommand(StrSQL, Values)
         MainDA.SelectCommand = MainCommand

@@ -136,15 +136,18 @@ Public Class InvoiceTests
                                                        d.InputQty.Value = 2
                                                        d.btnOK.PerformClick()
                                                    End Sub)
+                       ' A service has no stock and goes on the invoice all the same.
+                       AddLine(f, "Install", 1)
                        Assert.Equal("Lee Ltd", f.txtBusinessName.Text)
                        Assert.Equal("$66.00", f.ListItems.Items(0).SubItems(5).Text)
                        Assert.Equal("2", f.ListItems.Items(1).SubItems(0).Text)
                        Press(f.ToolSave)
                    End Sub)
         Assert.Equal("1,Ann Lee,1", Query("SELECT InvNum,CustomerName,CustomerID FROM sales"))
-        Assert.Equal("1,3,66;2,2,100", Query("SELECT ItemID,Qty,Total FROM sales_items ORDER BY ItemID"))
+        Assert.Equal("1,3,66;2,2,100;3,1,100", Query("SELECT ItemID,Qty,Total FROM sales_items ORDER BY ItemID"))
         Assert.Equal("47", Stock("Widget"))
         Assert.Equal("8", Stock("Gadget"))
+        Assert.Equal("", Query("SELECT * FROM items_qty WHERE ItemID = 3"))
         Assert.Equal("1", GridInvoices())
         Assert.Equal("2", Ui.Ask(Function() GetSetting("NextSalesInvNum")))
     End Sub

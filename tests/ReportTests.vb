@@ -107,7 +107,11 @@ Public Class ReportTests
         Ui.Run(Sub()
                    ExecuteSQL("INSERT INTO categories(Category) VALUES ('Food')")
                    ExecuteSQL("UPDATE items SET CategoryID = '1' WHERE ItemName = 'Gadget'")
+                   ' Ann, with no business name now, buys 1 Gadget on each of two more invoices.
+                   ExecuteSQL("UPDATE customers SET BusinessName = ''")
                End Sub)
+        InvoiceTests.SaveInvoice(Now.Date, "Gadget", 1)
+        InvoiceTests.SaveInvoice(Now.Date, "Gadget", 1)
         Dim Vendor As String = Nothing, ItemSales As String = Nothing, Found As String = Nothing
         InReports(Sub(n)
                       Vendor = Viewer(Sub() Click(n.ReportVendorItem))
@@ -128,8 +132,8 @@ Public Class ReportTests
         Assert.Contains("Widget", Vendor)
         Assert.Contains("Install", Vendor)
         Assert.Equal("Gadget", Found)
-        Assert.StartsWith("Item Sales Report:", ItemSales)
-        Assert.Contains("Ann", ItemSales)
+        ' One row a customer and business name, with the quantities and totals added up.
+        Assert.Equal("Item Sales Report:,Ann,Lee,Lee Ltd,2,$100.00;,Ann,Lee,N/A,2,$100.00", ItemSales)
     End Sub
 
     <Fact>
