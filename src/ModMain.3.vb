@@ -47,10 +47,22 @@ Partial Module ModMain
     ''' a quit message, as a closed dialog ends it, so that ShowDialog returns. Mono also drops the
     ''' deactivation of the forms it disables, so they would raise no Activated when the dialog
     ''' closes (MainForm fills its recent lists then): this deactivates them, as Windows does.
+    ''' A DoEvents that runs before the disposed dialog's loop takes that quit message instead, so
+    ''' while the innermost loop is still a disposed dialog's, this posts it again.
     ''' </summary>
     Private Sub WatchModalForms(ByVal sender As Object, ByVal e As EventArgs)
         Dim DisabledForms As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         If DisabledForms Is Nothing Then Exit Sub
+        Dim FormsThread As Object = Type.GetType("System.Windows.Forms.Application+MWFThread, System.Windows.Forms").GetProperty("Current").GetValue(Nothing)
+        Dim LoopContext As Reflection.PropertyInfo = FormsThread.GetType().GetProperty("Context")
+        Dim Context As ApplicationContext = LoopContext.GetValue(FormsThread)
+        If Context IsNot Nothing AndAlso Context.MainForm IsNot Nothing AndAlso Context.MainForm.IsDisposed AndAlso Context.MainForm.Modal Then
+            ' Sent to the disposed dialog's window, whose handle is gone, it would be dropped; with no
+            ' loop context it goes to the thread's own window.
+            LoopContext.SetValue(FormsThread, Nothing)
+            PostQuitMessage()
+            LoopContext.SetValue(FormsThread, Context)
+        End If
         For Each Dialog As Form In Application.OpenForms
             If Dialog.Modal AndAlso Not WatchedDialogs.Contains(Dialog) Then
                 Dim Owners As ArrayList = DisabledForms.GetValue(Dialog)
@@ -64,10 +76,15 @@ Partial Module ModMain
                                                 For Each Owner As Form In Owners
                                                     If Not Owner.IsDisposed Then Owner.Enabled = True
                                                 Next
-                                                If Dialog.Modal Then Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("PostQuitMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {0})
+                                                If Dialog.Modal Then PostQuitMessage()
                                             End Sub
             End If
         Next
+    End Sub
+
+    ''' <summary>Ends the innermost message loop, as a closed dialog ends its own.</summary>
+    Private Sub PostQuitMessage()
+        Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("PostQuitMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {0})
     End Sub
 #End Region
 

@@ -201,4 +201,17 @@ Public Class VendorTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AdvancedSearchCancelledWhileTheProgramTurnsTheMessageLoopGivesTheMainWindowBack()
+        Session.Start()
+        ' The program turns the message loop with DoEvents in many places (the main window's recent
+        ' lists); a Cancel that is handled there must still end the dialog.
+        Ui.OnDialog(Of Inventory.DialogFindVendor)(Sub(d)
+                                                       d.BeginInvoke(New MethodInvoker(AddressOf d.btnCancel.PerformClick))
+                                                       Application.DoEvents()
+                                                   End Sub)
+        Ui.Run(Sub() Press(Forms.MainForm.MenuFindVendor))
+        Assert.True(Ui.Ask(Function() Forms.MainForm.Enabled))
+    End Sub
+
 End Class
