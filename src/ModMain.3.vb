@@ -29,6 +29,7 @@ Partial Module ModMain
         ' A timer, not Application.Idle: Mono raises no Idle in a dialog shown from within DoEvents.
         AddHandler ModalWatch.Tick, AddressOf WatchModalForms
         ModalWatch.Start()
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Application.AddMessageFilter(New EnterClicksAcceptButton)
         Try
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Data"))
         Catch ex As Exception
@@ -81,6 +82,33 @@ Partial Module ModMain
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Under Mono, Enter first moves the focus to the form's AcceptButton and clicks it only if it is
+    ''' still the AcceptButton; a box that clears AcceptButton when it loses the focus (the search
+    ''' and barcode boxes) so gets no click. This clicks it as Windows does, with the focus kept in
+    ''' the box. On a button, in a multiline box or a box with a KeyDown handler of its form's own,
+    ''' or where the form has no AcceptButton, Enter goes on as before.
+    ''' </summary>
+    Private Class EnterClicksAcceptButton
+        Implements IMessageFilter
+
+        Private Const WM_KEYDOWN As Integer = &H100
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg <> WM_KEYDOWN OrElse m.WParam.ToInt32() <> Keys.Enter OrElse Control.ModifierKeys <> Keys.None Then Return False
+            Dim Box As Control = Control.FromHandle(m.HWnd)
+            If Box Is Nothing OrElse TypeOf Box Is IButtonControl Then Return False
+            If TypeOf Box Is TextBoxBase AndAlso DirectCast(Box, TextBoxBase).Multiline Then Return False
+            Dim Owner As Form = Box.FindForm()
+            If Owner Is Nothing OrElse Owner.AcceptButton Is Nothing Then Return False
+            Dim Events As System.ComponentModel.EventHandlerList = GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)
+            Dim KeyDown As [Delegate] = Events(GetType(Control).GetField("KeyDownEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+            If KeyDown IsNot Nothing AndAlso KeyDown.GetInvocationList().Any(Function(h) h.Target Is Owner) Then Return False
+            Owner.AcceptButton.PerformClick()
+            Return True
+        End Function
+    End Class
 
     ''' <summary>Ends the innermost message loop, as a closed dialog ends its own.</summary>
     Private Sub PostQuitMessage()

@@ -128,8 +128,14 @@ Public Class InvoiceTests
         NewInvoice(Sub(f)
                        PickCustomer(f, "Ann")
                        AddLine(f, "Widget", 3)
-                       f.txtBarcode.Text = "2002"
-                       f.btnAddFromBarcode.PerformClick()
+                       ' A scanner types the barcode and Enter into the box, which keeps the focus for the next.
+                       f.txtBarcode.Focus()
+                       ' (Mono's SendKeys queues all its keys before the characters they make, so Enter goes apart.)
+                       SendKeys.SendWait("2002")
+                       SendKeys.SendWait("{ENTER}")
+                       Assert.Equal("Gadget", f.ListItems.Items(1).SubItems(1).Text)
+                       Assert.Equal("", f.txtBarcode.Text)
+                       Assert.True(f.txtBarcode.Focused)
                        f.ListItems.Items(1).Selected = True
                        Modal(Of DialogInvEditItem)(Sub() f.btnEditItem.PerformClick(),
                                                    Sub(d)
