@@ -68,21 +68,21 @@ Public Class DialogFindItem
 
         If Len(txtDescription.Text) > 0 Then
             DescriptionQuery = _
-                            "' AND Description = '" & _
-                            txtDescription.Text.Replace("'", "''")
+                            " AND Description = '" & _
+                            txtDescription.Text.Replace("'", "''") & "'"
         Else
             DescriptionQuery = Nothing
         End If
 
         If Len(txtBarcode.Text.Trim) > 0 Then
             CategoryQuery = CategoryQuery & _
-                        " OR Barcode = '" & _
+                        " AND Barcode = '" & _
                         txtBarcode.Text.Trim.Replace("'", "''") & "'"
         End If
 
         If Not InputMinStockLevel.IsEmpty Then
             CategoryQuery = CategoryQuery & _
-                            " OR MinStockLevel = " & _
+                            " AND MinStockLevel = " & _
                             InputMinStockLevel.Value
         End If
 
@@ -93,9 +93,10 @@ Public Class DialogFindItem
         End If
 
         ModDatabase.SQLQuery3( _
-        "SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ItemName = '" & _
-                            txtItemName.Text.Trim.Replace("'", "''") & _
-                            DescriptionQuery & "'" & _
+        "SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ('" & _
+                            txtItemName.Text.Trim.Replace("'", "''") & "' = '' OR ItemName = '" & _
+                            txtItemName.Text.Trim.Replace("'", "''") & "')" & _
+                            DescriptionQuery & _
                             CategoryQuery _
                             , "items")
 
@@ -167,6 +168,7 @@ Public Class DialogFindItem
         End Try
 
         My.Forms.DialogNewItem.EditRecord(strItemName)
+        Me.UseWaitCursor = False
     End Sub
 
     Private Sub btnDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteItem.Click

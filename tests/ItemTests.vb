@@ -241,9 +241,14 @@ Public Class ItemTests
                                                      Assert.Equal("Found Items: 1", f.LblResultCount.Text)
                                                      f.btnEditItem.PerformClick()
                                                      Assert.True(f.Enabled)
-                                                     ' Barcode 222 or minimum stock 5: Claw Hammer, Nails and Repair.
+                                                     ' Barcode 222 and minimum stock 5: no item has both.
                                                      f.txtBarcode.Text = "222"
                                                      f.InputMinStockLevel.Value = 5
+                                                     f.btnSearch.PerformClick()
+                                                     Assert.Equal("Found Items: 0", f.LblResultCount.Text)
+                                                     ' Every box empty: all three items.
+                                                     f.txtBarcode.Text = ""
+                                                     f.InputMinStockLevel.Text = ""
                                                      f.btnSearch.PerformClick()
                                                      Assert.Equal("Claw Hammer,Nails,Repair", Ui.Listed(f.GridResult, 1))
                                                      f.GridResult.ClearSelection()
