@@ -275,11 +275,12 @@ Public Class DialogFindSalesInvoice
             LblCount.Text = "Found Invoices: " & RecordCount("sales")
             txtKeyword.BackColor = Color.White
         Else
-            ' This no-result path leaves LblCount, PanelFunctions and the keyword box as the
-            ' previous search left them.
+            ' This no-result path leaves the keyword box as the previous search left it.
             Me.GridResult.Columns.Clear()
             GridResult.DataSource = Nothing
             UpdateGridHeader()
+            PanelFunctions.Enabled = False
+            LblCount.Text = "Found Invoices: 0"
             Exit Sub
         End If
     End Sub
