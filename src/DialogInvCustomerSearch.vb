@@ -100,7 +100,7 @@ Public Class DialogInvCustomerSearch
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim CustomerID As Single
+        Dim CustomerID As Long
         Try
             CustomerID = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value
         Catch ex As Exception
