@@ -58,14 +58,14 @@ Public Class DialogInvItemSearch
         End If
 
         If Len(txtDescription.Text) > 0 Then
-            DescriptionSQL = "' AND Description = '" & Replace(txtDescription.Text, "'", "''")
+            DescriptionSQL = " AND Description = '" & Replace(txtDescription.Text, "'", "''") & "'"
         Else
             DescriptionSQL = Nothing
         End If
 
-        If Len(txtBarcode.Text.Trim()) > 0 Then CatSQL = CatSQL & " OR Barcode = '" & Replace(txtBarcode.Text.Trim(), "'", "''") & "'"
+        If Len(txtBarcode.Text.Trim()) > 0 Then CatSQL = CatSQL & " AND Barcode = '" & Replace(txtBarcode.Text.Trim(), "'", "''") & "'"
 
-        SQLQuery3("SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ItemName = '" & Replace(txtItemName.Text.Trim(), "'", "''") & DescriptionSQL & "'" & CatSQL, "items")
+        SQLQuery3("SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ('" & Replace(txtItemName.Text.Trim(), "'", "''") & "' = '' OR ItemName = '" & Replace(txtItemName.Text.Trim(), "'", "''") & "')" & DescriptionSQL & CatSQL, "items")
 
         '---------------------
         If RecordCount3("items") > 0 Then
