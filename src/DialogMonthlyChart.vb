@@ -114,6 +114,7 @@ Public Class DialogMonthlyChart
 
         ' Months are bucketed without regard to year. For a 2020 to 2021 range, March sales from
         ' both years add into index 2.
+        btnGenerate.Enabled = False
         For n = 0 To RecCount - 1
             InvMonth = DS4.Tables("sales").Rows(n).Item("InvDateMonth")
             Sales = DS4.Tables("sales").Rows(n).Item("GrandTotal")
@@ -134,6 +135,10 @@ Public Class DialogMonthlyChart
 
             Application.DoEvents()
         Next
+        btnGenerate.Enabled = True
+
+        Dim PrevCulture As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.InvariantCulture
 
         ' After a successful run the table holds exactly twelve rows, January to December in
         ' order. Months with no sales are stored as 0.
@@ -187,6 +192,7 @@ Public Class DialogMonthlyChart
                    "VALUES ('December'," & TotalSalesMonthly(11) & "," & _
                    TotalCostMonthly(11) & "," & _
                    TotalProfitMonthly(11) & ")")
+        System.Threading.Thread.CurrentThread.CurrentCulture = PrevCulture
 
         ' The header text is the raw combo text for a single year, or "From: 2020, To: 2021" style
         ' text for a range.
