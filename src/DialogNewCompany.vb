@@ -224,6 +224,7 @@ Public Class DialogNewCompany
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        MainForm.Enabled = True
         Dispose()
     End Sub
 End Class
