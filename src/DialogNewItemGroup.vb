@@ -402,7 +402,7 @@ Public Class DialogNewItemGroup
             If txtGroupName.Text.Trim = EditGroupName Then GoTo SkipRecordValidate
         End If
 
-        SQLQuery("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(txtGroupName.Text, "'", "''") & "'", "itemgroups")
+        SQLQuery("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(txtGroupName.Text.Trim, "'", "''") & "'", "itemgroups")
 
         If RecordCount("itemgroups") > 0 Then
             ShowMsg("Group name is already exists.", "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
