@@ -1,14 +1,16 @@
 Public Class DialogNewItemQty
     Dim UpdateIndex As Integer = -1
+    Dim QtyReset As Boolean = False
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.Close()
     End Sub
     Private Sub DialogNewItemQty_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' In update mode the loaded quantity is kept. Otherwise it is reset to zero.
+        ' In update mode the loaded quantity is kept. Otherwise it is reset to zero on the first activation.
         If UpdateIndex >= 0 Then
             InputQty.Focus()
-        Else
+        ElseIf Not QtyReset Then
             InputQty.Value = 0
+            QtyReset = True
         End If
     End Sub
     Private Sub DialogNewItemQty_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
