@@ -62,10 +62,10 @@ Public Class DialogNewTax
             Exit Sub
         End If
 
+SaveRecord:
         ' Strips every percent sign and appends one, so "15" and "15%" both become "15%".
         txtPercentage.Text = txtPercentage.Text.Replace("%", "")
         txtPercentage.Text &= "%"
-SaveRecord:
         If Not EditMode Then
             ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('" & SqlText(txtName.Text) & "','" & SqlText(txtPercentage.Text) & "')")
             Dim LItems As New ListViewItem(txtName.Text)
