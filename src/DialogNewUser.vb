@@ -33,7 +33,7 @@ Public Class DialogNewUser
         If RecordData("IsAdmin", "users") = 1 Then
             optFullAccess.Enabled = False
             optUser.Enabled = False
-
+            IsFirstAccount = True
         End If
 
         txtPassword.Enabled = False
@@ -59,7 +59,7 @@ Public Class DialogNewUser
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         'Insure that all fields are filled up
         UseWaitCursor = True
-        If Len(txtUsername.Text) < 1 Then
+        If Len(txtUsername.Text.Trim) < 1 Then
             txtUsername.Width = 295
             txtUsername.BackColor = Color.WhiteSmoke
             txtUsername.Focus()
