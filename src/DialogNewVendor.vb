@@ -45,7 +45,7 @@ Public Class DialogNewVendor
 
                 ' An unchanged name skips the duplicate lookup, because the lookup would find this
                 ' same record and reject the save.
-                If txtBusinessName.Text = EditBusinessName Then
+                If txtBusinessName.Text.Trim = EditBusinessName Then
 
                     GoTo Proceed
 
@@ -53,7 +53,7 @@ Public Class DialogNewVendor
 
             End If
 
-            SQLQuery("SELECT * FROM vendors WHERE BusinessName = '" & SqlText(txtBusinessName.Text) & "'", "vendors")
+            SQLQuery("SELECT * FROM vendors WHERE BusinessName = '" & SqlText(txtBusinessName.Text.Trim) & "'", "vendors")
 
             If RecordCount("vendors") > 0 Then
 
