@@ -43,7 +43,7 @@ Public Class DialogNewWarehouseOrCategoty
             If EditMode = False Then
                 ' The new id is read back by name, so this relies on the name just inserted
                 ' finding that row.
-                SQLQuery("SELECT * FROM warehouses WHERE WarehouseName = '" & Replace(txtName.Text, "'", "''") & "'", "warehouses")
+                SQLQuery("SELECT * FROM warehouses WHERE WarehouseName = '" & Replace(txtName.Text, "'", "''") & "' ORDER BY id DESC", "warehouses")
                 WarehouseID = RecordData("id", "warehouses")
             Else
                 WarehouseID = EditID
@@ -66,7 +66,7 @@ Public Class DialogNewWarehouseOrCategoty
                 ExecuteSQL("UPDATE categories SET Category = '" & Replace(txtName.Text, "'", "''") & "' WHERE id = " & EditID)
             End If
             If EditMode = False Then
-                SQLQuery("SELECT * FROM categories WHERE Category = '" & Replace(txtName.Text, "'", "''") & "'", "categories")
+                SQLQuery("SELECT * FROM categories WHERE Category = '" & Replace(txtName.Text, "'", "''") & "' ORDER BY id DESC", "categories")
                 CategoryID = RecordData("id", "categories")
             Else
                 CategoryID = EditID
@@ -189,9 +189,11 @@ Public Class DialogNewWarehouseOrCategoty
     Private Sub DialogNewWarehouse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The designer texts and icon are set for warehouses, so only category mode changes them.
         If IsWarehouseCreator = True Then Exit Sub
-        LblTitle.Text = "Category"
-        LblDescription.Text = "Add new Category"
-        Me.Text = LblTitle.Text
+        If EditMode = False Then
+            LblTitle.Text = "Category"
+            LblDescription.Text = "Add new Category"
+            Me.Text = LblTitle.Text
+        End If
         LblName.Text = "Category Name :"
         LblItems.Text = "Sub-Categories :"
         ' The hidden PicCategory only holds the category icon for the header.
