@@ -30,8 +30,8 @@ Public Class DialogOpenCompany
 
         MainForm.Enabled = False
 
-        ' The default company always takes index 0, so file entry i is selected at list index i +
-        ' 1 below.
+        ' The default company always takes index 0, so each file entry is selected below at the
+        ' list index it was added at.
         ListCompany.Items.Add("Default")
         ListCompany.SelectedIndex = 0
         CurrentCompany = "default"
@@ -68,13 +68,13 @@ Public Class DialogOpenCompany
                             ' StartupPath\Data\Shop.mdb.
                             strDBPath = Application.StartupPath & "\Data\" & strCompanyArray(i).Trim & ".mdb"
                             If dbPath = strDBPath Then
-                                ListCompany.SelectedIndex = i + 1
+                                ListCompany.SelectedIndex = ListCompany.Items.Count - 1
                                 CurrentCompany = strCompanyArray(i).Trim
                             End If
                         Else
                             ' For a server database, the company name is the database name itself.
                             If dbName = strCompanyArray(i).Trim Then
-                                ListCompany.SelectedIndex = i + 1
+                                ListCompany.SelectedIndex = ListCompany.Items.Count - 1
                                 CurrentCompany = strCompanyArray(i).Trim
                             End If
                         End If
@@ -113,11 +113,11 @@ Public Class DialogOpenCompany
                 'Restart the program
                 SplashScreen.Show()
             Else
-                Me.Dispose()
+                Me.Close()
             End If
         Else
             If Me.ListCompany.Text.Trim.ToLower = dbName.ToLower Then
-                Me.Dispose()
+                Me.Close()
                 Exit Sub
             End If
             If ListCompany.SelectedIndex = 0 Then
@@ -141,7 +141,7 @@ Public Class DialogOpenCompany
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub ListCompany_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListCompany.SelectedIndexChanged
