@@ -56,6 +56,7 @@ Public Class DialogRepItemsExpiration
         NumRows = RecordCount("items")
 
         If NumRows > 0 Then
+            Me.Enabled = False
             For i As Double = 0 To NumRows - 1
                 strItemName = DS.Tables("items").Rows(i)("ItemName")
                 strBC = DS.Tables("items").Rows(i)("Barcode")
