@@ -83,7 +83,7 @@ Public Class DialogRepStockLevel
             strVendorName = VendorIDToName(RecordData3("VendorID", "items"))
             ' Doubling single quotes keeps apostrophes in names inside the string literals. Qty
             ' and MinStockLevel go in unquoted.
-            ExecuteSQL("INSERT INTO report_stock_level(ItemName,Barcode,Qty,MinStockLevel,VendorName) VALUES ('" & Replace(strItemName, "'", "''") & "','" & Replace(lngItemBarcode, "'", "''") & "'," & lngQty & "," & lngMinStockLevel & ",'" & Replace(strVendorName, "'", "''") & "')")
+            ExecuteSQL("INSERT INTO report_stock_level(ItemName,Barcode,Qty,MinStockLevel,VendorName) VALUES ('" & Replace(strItemName, "'", "''") & "','" & Replace(lngItemBarcode, "'", "''") & "'," & lngQty & "," & Str(Val(lngMinStockLevel)) & ",'" & Replace(strVendorName, "'", "''") & "')")
             IsEmptyReport = False
         End If
     End Sub
