@@ -110,6 +110,7 @@ Public Class DialogSingleOrMultiDates
                 End If
                 ' Clearing the staging table after the empty check makes the report hold only this
                 ' run's rows, not rows appended to earlier runs.
+                btnGenerate.Enabled = False
                 ExecuteSQL("DELETE FROM report_items_profit")
                 '****
                 'Set globals to zero
@@ -170,6 +171,7 @@ Public Class DialogSingleOrMultiDates
                     ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
                     Exit Sub
                 End If
+                btnGenerate.Enabled = False
                 ExecuteSQL("DELETE FROM report_invoices_profit")
                 '****
                 'Set globals to zero
