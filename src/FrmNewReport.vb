@@ -101,6 +101,8 @@ Public Class FrmNewReport
         DialogRepStockLevel.ShowDialog()
     End Sub
 
+    Private vendorItemBusy As Boolean
+
     ''' <summary>
     ''' Rebuilds report_vendor_item with one row per item, then shows the VendorItem report from it.
     ''' </summary>
@@ -115,6 +117,9 @@ Public Class FrmNewReport
         Dim purchasePrice As String
 
 
+        If vendorItemBusy Then Exit Sub
+        vendorItemBusy = True
+
         ReportVendorItem.UseWaitCursor = True
         Me.UseWaitCursor = True
         Me.Refresh()
@@ -125,6 +130,7 @@ Public Class FrmNewReport
 
         If itemCount < 1 Then
             Me.UseWaitCursor = False
+            vendorItemBusy = False
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
             Exit Sub
         End If
@@ -163,6 +169,7 @@ Public Class FrmNewReport
 
         ReportVendorItem.UseWaitCursor = False
         Me.UseWaitCursor = False
+        vendorItemBusy = False
 
     End Sub
 
