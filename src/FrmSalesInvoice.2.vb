@@ -216,6 +216,7 @@ Partial Public Class FrmSalesInvoice
 
             item.SubItems.Add(ConvertToCurrency(ItemPrice))
             item.SubItems.Add(ConvertToCurrency(ItemTotalPrice))
+            item.Tag = ItemPrice
 
             ListItems.Items.Add(item)
             UpdateButtons()
@@ -254,12 +255,17 @@ Partial Public Class FrmSalesInvoice
             End If
 
             If NewPrice = 0 Then
-                'Current sales price
-                ItemPrice2 = RecordData("SalesPrice", "items")
+                'Current row price, else current sales price
+                If TypeOf ListItems.Items(ItemInList).Tag Is Double Then
+                    ItemPrice2 = CDbl(ListItems.Items(ItemInList).Tag)
+                Else
+                    ItemPrice2 = RecordData("SalesPrice", "items")
+                End If
             Else
                 'New price
                 ItemPrice2 = NewPrice
             End If
+            ListItems.Items(ItemInList).Tag = ItemPrice2
             ItemTax2 = ItemPrice2 * PercentValue(TaxPercentage2) / 100
             ' The line total is rebuilt from the new unit price times the full row quantity, so a
             ' NewPrice given on a later add also reprices the units added earlier.
