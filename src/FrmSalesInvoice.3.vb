@@ -595,7 +595,7 @@ Partial Public Class FrmSalesInvoice
         Dim SelectedItem As Integer
 
         'Check there is an item selected
-        If ListItems.Items.Count > 0 Then
+        If ListItems.SelectedItems.Count > 0 Then
 
             ' TabStop on the payment combo is turned off while the line is removed and the totals
             ' are recalculated, then turned back on.
