@@ -92,7 +92,11 @@ Public Class GraphicalButton
     ''' </summary>
     Private Sub OnObjClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelBG.Click, PicItemImage.Click, LblTitle.Click, LblDescription.Click
         ObjUseWaitCursor(True)
-        RaiseEvent Click(sender, e)
+        Try
+            RaiseEvent Click(sender, e)
+        Finally
+            ObjUseWaitCursor(False)
+        End Try
     End Sub
 
     Private Sub ObjUseWaitCursor(ByVal Value As Boolean)
