@@ -426,7 +426,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub btnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCustomer.Click
         Dim Result As DialogResult
-        Dim intID As Single
+        Dim intID As Long
         ' When no row is selected, SelectedRows(0) throws, and the handler returns without a
         ' message.
         Try
