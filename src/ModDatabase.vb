@@ -57,7 +57,7 @@ Module ModDatabase
                         dbTypeText = "MS Access"
                     Case DatabaseProvider.SQL_SERVER
                         ConnectionString = "Provider=SQLOLEDB;Server=" & dbServer & ";UID=" & dbUsername _
-                                                 & ";Password=" & dbPassword & ";Integrated Security=SSPI;Timeout=10"
+                                                 & ";Password=" & dbPassword & ";Timeout=10"
                         dbTypeText = "SQL Server"
                     ' An unrecognised dbType is reset to MS Access and the loop runs again.
                     ' This is the only path that repeats the While, because every other path
