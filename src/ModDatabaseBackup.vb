@@ -78,7 +78,7 @@ Module ModDatabaseBackup
 
         'Save to file
         str = New BinaryWriter(bDataFile)
-        Value1 = Encoding.ASCII.GetBytes(ReturnStr)
+        Value1 = Encoding.UTF8.GetBytes(ReturnStr)
         str.Write(Value1)
         bDataFile.Flush()
         bDataFile.Close()
@@ -119,7 +119,7 @@ Module ModDatabaseBackup
                     ColData = "'"
                 End If
             End If
-            ReturnStr &= ColData & Replace(DS.Tables(0).Rows(Row).Item(Values(i).Split(";")(1)).ToString, "'", "''") & ColData & ","
+            ReturnStr &= If(IsDBNull(DS.Tables(0).Rows(Row).Item(Values(i).Split(";")(1))), "NULL", ColData & Replace(DS.Tables(0).Rows(Row).Item(Values(i).Split(";")(1)).ToString, "'", "''") & ColData) & ","
             Application.DoEvents()
         Next
         ReturnStr = Mid(ReturnStr, 1, Len(ReturnStr) - 1)
@@ -148,7 +148,7 @@ Module ModDatabaseBackup
         Dim bDataFile As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
         Dim str As New BinaryReader(bDataFile)
         Dim Filedata As Byte() = str.ReadBytes(bDataFile.Length)
-        Dim DBString As String = Encoding.ASCII.GetString(Filedata)
+        Dim DBString As String = Encoding.UTF8.GetString(Filedata)
 
         Dim strRow As String, tblNames As String, SplitStr() As String, TblName As String
         Dim RowStr As Long
@@ -158,7 +158,7 @@ Module ModDatabaseBackup
 
         '(Header;VersionNo;password;table1,table2;SQL)
         'Split array for valid databases
-        SplitStr = Split(DecryptBackup(DBString), ";")
+        SplitStr = SplitOutsideQuotes(DecryptBackup(DBString))
         If SplitStr(0) <> BackupFilePrefix Then
             'Invalid backup file.
             FrmDatabaseBackup.EnableButtons()
@@ -251,6 +251,23 @@ Module ModDatabaseBackup
 
     End Function
 
+    Private Function SplitOutsideQuotes(ByVal Text As String) As String()
+
+        'Split on semicolons that are not inside a quoted value
+        Dim Parts As New List(Of String), Start As Integer = 0, InQuote As Boolean = False
+        For Pos As Integer = 0 To Text.Length - 1
+            If Text.Chars(Pos) = "'"c Then
+                InQuote = Not InQuote
+            ElseIf Text.Chars(Pos) = ";"c AndAlso Not InQuote Then
+                Parts.Add(Text.Substring(Start, Pos - Start))
+                Start = Pos + 1
+            End If
+        Next
+        Parts.Add(Text.Substring(Start))
+        Return Parts.ToArray()
+
+    End Function
+
     Public Function GetBackupPassword(ByVal BackupLocation As String) As String
 
         'General information
@@ -263,7 +280,7 @@ Module ModDatabaseBackup
             'Check for valid file
             Dim str As BinaryReader = New BinaryReader(bDataFile)
             Dim Filedata As Byte() = str.ReadBytes(bDataFile.Length)
-            Dim DBString As String = Encoding.ASCII.GetString(Filedata)
+            Dim DBString As String = Encoding.UTF8.GetString(Filedata)
 
             'Close stream
             bDataFile.Close()
