@@ -15,6 +15,7 @@ Module ModFieldsConverter
             DA.SelectCommand = Command : DA.Fill(ConverterDS, TableName)
             Return True
         Catch ex As Exception
+            ConverterDS = New DataSet : ConverterDS.Tables.Add(TableName)
             Return False
         End Try
 
@@ -38,7 +39,7 @@ Module ModFieldsConverter
 
         'Find data from user
         SQLQuery0("SELECT * FROM users WHERE Username = '" & Replace(Username, "'", "''") & "'", "users")
-        If RecordCount0("users") > 0 Then UsernameToID = RecordData0("id", "users") Else UsernameToID = ""
+        If RecordCount0("users") > 0 Then UsernameToID = RecordData0("id", "users") Else UsernameToID = -1
 
     End Function
 
@@ -101,7 +102,7 @@ Module ModFieldsConverter
 
         'Find location warehouses
         If LocationName = "N/A" Then Return 0
-        Dim tmpValue As Single = WarehouseNameToID(WarehouseName)
+        Dim tmpValue As String = WarehouseNameToID(WarehouseName)
         SQLQuery0("SELECT * FROM warehouse_locations WHERE Location = '" & Replace(LocationName, "'", "''") & "' AND WarehouseID = " & CStr(tmpValue), "warehouse_locations")
         If RecordCount0("warehouse_locations") > 0 Then LocationNameToID = RecordData0("id", "warehouse_locations") Else LocationNameToID = ""
 
