@@ -177,13 +177,13 @@ Public NotInheritable Class SplashScreen
                             ' "<StartupPath>\Data\Shop.mdb".
                             dbFilename1 = Application.StartupPath & "\Data\" & sTmp(i).Trim & ".mdb"
                             If dbPath = dbFilename1 Then
-                                ' Plus one because index 0 holds the Default entry.
-                                ComboCompany.SelectedIndex = i + 1 'init selected dropdown list
+                                ' The entry just added is the last item in the list.
+                                ComboCompany.SelectedIndex = ComboCompany.Items.Count - 1 'init selected dropdown list
                                 CurrentCompany = sTmp(i).Trim
                             End If
                         Else
                             If dbName = sTmp(i).Trim Then
-                                ComboCompany.SelectedIndex = i + 1 'init selected dropdown list
+                                ComboCompany.SelectedIndex = ComboCompany.Items.Count - 1 'init selected dropdown list
                                 CurrentCompany = dbName
                             End If
                         End If
@@ -375,6 +375,7 @@ Public NotInheritable Class SplashScreen
                 End If
                 ' Dir returns an empty string for a missing file; dbPath then keeps its old value.
                 If Len(Dir(dbFilename.Trim)) < 1 Then
+                    CurrentCompany = ""
                     Me.UseWaitCursor = False
                     ShowMsg(strUnableToLoadCompany, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing)
                     ComboCompany.Focus()
@@ -405,6 +406,7 @@ Public NotInheritable Class SplashScreen
                     Me.UseWaitCursor = False
                 End If
             Else
+                CurrentCompany = ""
                 Me.UseWaitCursor = False
                 ShowMsg(strUnableToLoadCompany, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing)
                 ComboCompany.Focus()
