@@ -177,12 +177,11 @@ Public Class DialogNewCustomer
             ShowMsg("Enter last name.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing)
             txtLastName.Focus()
             Exit Sub
-        ElseIf EditMode = True AndAlso txtBusinessName.Text = EditBusinessName Then
+        ElseIf EditMode = True AndAlso txtBusinessName.Text.Trim = EditBusinessName Then
             ' Edit Mode: allow save with no change
-        ElseIf Len(txtBusinessName.Text) > 0 Then
+        ElseIf Len(txtBusinessName.Text.Trim) > 0 Then
             ' An empty business name skips this lookup, so any number of customers may have none.
-            ' The name is matched as typed, before the trim applied when saving.
-            SQLQuery("SELECT * FROM customers WHERE BusinessName = '" & SqlText(txtBusinessName.Text) & "'", "customers")
+            SQLQuery("SELECT * FROM customers WHERE BusinessName = '" & SqlText(txtBusinessName.Text.Trim) & "'", "customers")
             If RecordCount("customers") > 0 Then
                 ShowMsg("Business name is already exists.", "Customers", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing)
                 Exit Sub

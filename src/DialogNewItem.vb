@@ -36,12 +36,12 @@ Public Class DialogNewItem
         If Len(txtItemName.Text.Trim) < 1 Then ItemNameError() : Exit Sub
 
         If (EditMode = False) Then ' If EditMode is false, that means there is no record to update, so we try to add it as a new record. 
-            SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text, "'", "''") & "'", "items")
+            SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text.Trim, "'", "''") & "'", "items")
             If RecordCount("items") > 0 Then ' if the ItemName already exists in the database, abort saving and show a message.
                 ShowMsg("Item name is already exists.", , MessageBoxIcon.Warning) : ItemNameError() : Exit Sub
             End If
-        ElseIf (EditMode = True And Not txtItemName.Text = EditItemName) Then ' If EditMode is true, that means we are editing information on a record, so we have to check if the new name doesn't already exists in the database for other records.
-            SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text, "'", "''") & "'", "items")
+        ElseIf (EditMode = True And Not txtItemName.Text.Trim = EditItemName) Then ' If EditMode is true, that means we are editing information on a record, so we have to check if the new name doesn't already exists in the database for other records.
+            SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text.Trim, "'", "''") & "'", "items")
             If RecordCount("items") > 0 Then ' if the ItemName already exists in the database, abort saving and show a message.
                 ShowMsg("Item name is already exists.", , MessageBoxIcon.Warning) : ItemNameError() : Exit Sub
             End If
@@ -150,7 +150,7 @@ Public Class DialogNewItem
         Dim OpenQty As Double
         Dim Qty As Double
 
-        SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text, "'", "''") & "'", "items")
+        SQLQuery("SELECT * FROM items WHERE ItemName = '" & Replace(txtItemName.Text.Trim, "'", "''") & "'", "items")
         ItemID = RecordData("id", "items")
         ExecuteSQL("DELETE FROM items_qty WHERE ItemID = " & ItemID)
         If ListQty.Items.Count > 0 Then
