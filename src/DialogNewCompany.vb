@@ -175,6 +175,7 @@ Public Class DialogNewCompany
             MainForm.Dispose()
             SplashScreen.Show()
         Else
+            MainForm.Enabled = True
             Dispose()
         End If
     End Sub
