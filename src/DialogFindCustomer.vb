@@ -183,7 +183,7 @@ Public Class DialogFindCustomer
     End Sub
 
     Private Sub btnNewInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewInvoice.Click
-        Dim rowID As Single
+        Dim rowID As Long
 
         'Get Selected Invoce ID
         Try
@@ -236,7 +236,7 @@ Public Class DialogFindCustomer
 
 
     Private Sub btnUpdateDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateDetails.Click
-        Dim rowID As Single
+        Dim rowID As Long
 
         'Get Selected ID
         Try
@@ -252,7 +252,7 @@ Public Class DialogFindCustomer
 
     Private Sub btnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCustomer.Click
         Dim Result As DialogResult
-        Dim rowID As Single
+        Dim rowID As Long
 
         Try
             rowID = Me.GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value

@@ -3,7 +3,7 @@ Public Class DialogNewCustomer
     ' Edit Variables 
     ''''''''''''''''
     Dim EditMode As Boolean
-    Dim EditCustomerID As Single
+    Dim EditCustomerID As Long
     Dim EditBusinessName As String
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
@@ -107,7 +107,7 @@ Public Class DialogNewCustomer
     ''' Use this instead of ShowDialog to edit; it loads the record and then shows the form modally.
     ''' If no row matches, the form is disposed without being shown.
     ''' </summary>
-    Public Sub EditRecord(ByVal CustomerID As Single)
+    Public Sub EditRecord(ByVal CustomerID As Long)
         ' Query the Database
         SQLQuery("SELECT * FROM customers WHERE id = " & CustomerID, "customers")
         If RecordCount("customers") < 1 Then
