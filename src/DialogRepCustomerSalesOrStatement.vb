@@ -91,6 +91,7 @@ Public Class DialogRepCustomerSalesOrStatement
         If i < 1 Then ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing) : Exit Sub
 
         ' Clearing first means the report table holds only this run's invoices.
+        btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_customer_statement")
 
         Dim InvDate As String
@@ -174,6 +175,7 @@ Public Class DialogRepCustomerSalesOrStatement
         SalesTempTable = RecordCount2("sales")
         If SalesTempTable < 1 Then ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing) : Exit Sub
 
+        btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_customer_sales")
 
         Dim SalesItemsTempTable As Double

@@ -214,6 +214,7 @@ Public Class DialogRepItemSales
             Dim CPrice As Double
             Dim Price As String
 
+            btnGenerate.Enabled = False
             For i As Double = 0 To RCount - 1
                 'Read data
                 aInvID = DS2.Tables("sales_items").Rows(i).Item("InvID")

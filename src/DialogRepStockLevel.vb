@@ -27,6 +27,7 @@ Public Class DialogRepStockLevel
         ' inserted.
         IsEmptyReport = True
 
+        btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_stock_level")
 
         For i = 0 To RecCount - 1
@@ -46,6 +47,7 @@ Public Class DialogRepStockLevel
             End If
             Application.DoEvents()
         Next
+        btnGenerate.Enabled = True
 
         If optAllItems.Checked = True Then
             ReportDetails = Nothing
