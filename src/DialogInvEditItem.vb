@@ -169,6 +169,7 @@ Public Class DialogInvEditItem
         If FormId = 0 Then
             FrmSalesInvoice.ListItems.Items(SelectedIndex).SubItems(4).Text() = ConvertToCurrency(ItemPrice)
             FrmSalesInvoice.ListItems.Items(SelectedIndex).SubItems(5).Text() = ConvertToCurrency(TotalItemsValue)
+            FrmSalesInvoice.ListItems.Items(SelectedIndex).Tag = ItemPrice
 
             ' Invoice totals are recomputed only after the row is updated. The group path calls
             ' only CalculateTotal.
