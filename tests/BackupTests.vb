@@ -122,14 +122,16 @@ Public Class BackupTests
         Dim Server As String = CompanyTests.StartInSqlServerMode()
         Try
             AddCustomer("Cy", "Young")
+            ' A letter outside ASCII and a semicolon in the name come back as typed.
+            AddCustomer("Zoë", "Young; Jr")
             Backup(FileName, "pw2")
             AddCustomer("Dee", "Dog")
-            Assert.Equal("Cy,Dee", Customers())
+            Assert.Equal("Cy,Zoë,Dee", Customers())
 
             Restore(FileName, "nope", "pw2")
             Assert.Contains(strMsgBackupInvalidPassword, Ui.Messages)
             Assert.Equal("Database restored successfully.", Ui.Messages.Last())
-            Assert.Equal("Cy", Customers())
+            Assert.Equal("Cy,Zoë", Customers())
             Ui.Run(Sub() Assert.Equal("1", CStr(GetSetting("NextSalesInvNum"))))
         Finally
             CompanyTests.LeaveSqlServerMode(Server)
