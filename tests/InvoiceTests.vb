@@ -159,6 +159,35 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AScanOfAListedItemKeepsThePriceGivenToItsLine()
+        StartWithStock()
+        NewInvoice(Sub(f)
+                       Modal(Of DialogInvItemSearch)(Sub() f.btnAddItem.PerformClick(),
+                                                     Sub(d)
+                                                         d.txtItemName.Text = "Gadget"
+                                                         d.btnSearch.PerformClick()
+                                                         d.txtPrice.Value = 45
+                                                         d.btnAdd.PerformClick()
+                                                     End Sub)
+                       f.txtBarcode.Focus()
+                       SendKeys.SendWait("2002")
+                       SendKeys.SendWait("{ENTER}")
+                       Assert.Equal("$90.00", f.ListItems.Items(0).SubItems(5).Text)
+                       f.ListItems.Items(0).Selected = True
+                       Modal(Of DialogInvEditItem)(Sub() f.btnEditItem.PerformClick(),
+                                                   Sub(d)
+                                                       d.txtPrice.Value = 40
+                                                       d.btnOK.PerformClick()
+                                                   End Sub)
+                       f.txtBarcode.Focus()
+                       SendKeys.SendWait("2002")
+                       SendKeys.SendWait("{ENTER}")
+                       Assert.Equal("3", f.ListItems.Items(0).SubItems(0).Text)
+                       Assert.Equal("$120.00", f.ListItems.Items(0).SubItems(5).Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TotalsTakeDiscountShippingPaidItemTaxAndSecondaryTax()
         StartWithStock()
         NewInvoice(Sub(f)
