@@ -87,6 +87,26 @@ Public Class ItemGroupTests
     End Sub
 
     <Fact>
+    Public Sub AGroupNameInUseIsRefusedWithASpaceBeforeIt()
+        StartWithKit()
+        QueueAddItem("Nails", 5)
+        Ui.Messages.Clear()
+        Ui.OnDialog(Of Inventory.DialogNewItemGroup)(Sub(g)
+                                                         g.txtGroupName.Text = " Kit"
+                                                         g.btnAddItem.PerformClick()
+                                                         g.btnSave.PerformClick()
+                                                         g.btnCancel.PerformClick()
+                                                     End Sub)
+        Ui.OnDialog(Of Inventory.FrmItemGroups)(Sub(f)
+                                                    f.bntNew.PerformClick()
+                                                    f.btnClose.PerformClick()
+                                                End Sub)
+        Ui.Run(Sub() Press(Forms.MainForm.MenuItemGroups))
+        Assert.Contains("Group name is already exists.", Ui.Messages)
+        Assert.Equal("Kit 27.5: 2x1@12.5", Groups())
+    End Sub
+
+    <Fact>
     Public Sub UpdateAGroupRenamesItAndRewritesItsItems()
         StartWithKit()
         QueueAddItem("Nails", 5)
