@@ -175,6 +175,7 @@ Public Class DialogNewCompany
             MainForm.Dispose()
             SplashScreen.Show()
         Else
+            MainForm.Enabled = True
             Dispose()
         End If
     End Sub
@@ -224,6 +225,7 @@ Public Class DialogNewCompany
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        MainForm.Enabled = True
         Dispose()
     End Sub
 End Class

@@ -3,7 +3,7 @@ Public Class DialogNewCustomer
     ' Edit Variables 
     ''''''''''''''''
     Dim EditMode As Boolean
-    Dim EditCustomerID As Single
+    Dim EditCustomerID As Long
     Dim EditBusinessName As String
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
@@ -107,7 +107,7 @@ Public Class DialogNewCustomer
     ''' Use this instead of ShowDialog to edit; it loads the record and then shows the form modally.
     ''' If no row matches, the form is disposed without being shown.
     ''' </summary>
-    Public Sub EditRecord(ByVal CustomerID As Single)
+    Public Sub EditRecord(ByVal CustomerID As Long)
         ' Query the Database
         SQLQuery("SELECT * FROM customers WHERE id = " & CustomerID, "customers")
         If RecordCount("customers") < 1 Then
@@ -177,12 +177,11 @@ Public Class DialogNewCustomer
             ShowMsg("Enter last name.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing)
             txtLastName.Focus()
             Exit Sub
-        ElseIf EditMode = True AndAlso txtBusinessName.Text = EditBusinessName Then
+        ElseIf EditMode = True AndAlso txtBusinessName.Text.Trim = EditBusinessName Then
             ' Edit Mode: allow save with no change
-        ElseIf Len(txtBusinessName.Text) > 0 Then
+        ElseIf Len(txtBusinessName.Text.Trim) > 0 Then
             ' An empty business name skips this lookup, so any number of customers may have none.
-            ' The name is matched as typed, before the trim applied when saving.
-            SQLQuery("SELECT * FROM customers WHERE BusinessName = '" & SqlText(txtBusinessName.Text) & "'", "customers")
+            SQLQuery("SELECT * FROM customers WHERE BusinessName = '" & SqlText(txtBusinessName.Text.Trim) & "'", "customers")
             If RecordCount("customers") > 0 Then
                 ShowMsg("Business name is already exists.", "Customers", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing)
                 Exit Sub

@@ -27,6 +27,7 @@ Public Class DialogRepStockLevel
         ' inserted.
         IsEmptyReport = True
 
+        btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_stock_level")
 
         For i = 0 To RecCount - 1
@@ -46,6 +47,7 @@ Public Class DialogRepStockLevel
             End If
             Application.DoEvents()
         Next
+        btnGenerate.Enabled = True
 
         If optAllItems.Checked = True Then
             ReportDetails = Nothing
@@ -83,7 +85,7 @@ Public Class DialogRepStockLevel
             strVendorName = VendorIDToName(RecordData3("VendorID", "items"))
             ' Doubling single quotes keeps apostrophes in names inside the string literals. Qty
             ' and MinStockLevel go in unquoted.
-            ExecuteSQL("INSERT INTO report_stock_level(ItemName,Barcode,Qty,MinStockLevel,VendorName) VALUES ('" & Replace(strItemName, "'", "''") & "','" & Replace(lngItemBarcode, "'", "''") & "'," & lngQty & "," & lngMinStockLevel & ",'" & Replace(strVendorName, "'", "''") & "')")
+            ExecuteSQL("INSERT INTO report_stock_level(ItemName,Barcode,Qty,MinStockLevel,VendorName) VALUES ('" & Replace(strItemName, "'", "''") & "','" & Replace(lngItemBarcode, "'", "''") & "'," & lngQty & "," & Str(Val(lngMinStockLevel)) & ",'" & Replace(strVendorName, "'", "''") & "')")
             IsEmptyReport = False
         End If
     End Sub
