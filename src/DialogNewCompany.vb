@@ -30,7 +30,7 @@ Public Class DialogNewCompany
         'Check for default alternative
         If txtBusinessName.Text.Trim.ToLower = "default" Then
             ' The match ignores case and outer spaces, so " Default " is refused too.
-            ShowMsg("Can't use the business name '" & txtBusinessName.Text.Trim & "', Please use another business name.", "", 48, 0, "")
+            ShowMsg("Can't use the business name '" & txtBusinessName.Text.Trim & "', Please use another business name.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "")
             BusinessNameError()
             Exit Sub
         End If
@@ -52,7 +52,7 @@ Public Class DialogNewCompany
             Catch ex As Exception
             End Try
         Catch ex As Exception
-            ShowMsg("Please enter a valid business name.", "", 48, 0, "")
+            ShowMsg("Please enter a valid business name.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "")
             BusinessNameError()
             Exit Sub
         End Try
@@ -61,7 +61,7 @@ Public Class DialogNewCompany
         If DBProvider() = DatabaseProvider.MS_ACCESS Then
             ' The Access path copies the db_null template, so nothing is created without it.
             If Len(Dir(Application.StartupPath & "\Data\db_null", FileAttribute.Normal)) < 1 Then
-                ShowMsg(strMissingDBNull, strError, 16, 0, "")
+                ShowMsg(strMissingDBNull, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "")
                 Exit Sub
             End If
             ' The new database file is the trimmed name plus ".mdb". An existing file of that name
@@ -69,7 +69,7 @@ Public Class DialogNewCompany
             strPath = Application.StartupPath & "\Data\" & txtBusinessName.Text.Trim & ".mdb"
             'Check for database existence
             If Len(Dir(strPath, FileAttribute.Normal)) > 0 Then
-                ShowMsg("Business name is already exists.", "", 48)
+                ShowMsg("Business name is already exists.", "", MessageBoxIcon.Exclamation)
                 BusinessNameError()
                 Exit Sub
             End If
@@ -83,7 +83,7 @@ Public Class DialogNewCompany
             Catch ex As Exception
                 ProgressLoading.Visible = False
                 ProgressLoading.Value = 0
-                ShowMsg(strUnableToCopyDB, strError, 16, 0)
+                ShowMsg(strUnableToCopyDB, strError, MessageBoxIcon.Error, MessageBoxButtons.OK)
                 Exit Sub
             End Try
 
@@ -118,7 +118,7 @@ Public Class DialogNewCompany
         Else
             'SQL SERVER
             If IsDBExisted(txtBusinessName.Text.Trim) = True Then
-                ShowMsg("Business name is already exists.", "", 48)
+                ShowMsg("Business name is already exists.", "", MessageBoxIcon.Exclamation)
                 BusinessNameError()
                 Exit Sub
             End If
@@ -129,7 +129,7 @@ Public Class DialogNewCompany
                 ' one identifier.
                 ExecuteSQL("CREATE DATABASE " & QuoteName(txtBusinessName.Text.Trim))
             Catch ex As Exception
-                ShowMsg("Please enter a valid business name.", "", 48)
+                ShowMsg("Please enter a valid business name.", "", MessageBoxIcon.Exclamation)
                 BusinessNameError()
                 Exit Sub
             End Try
@@ -162,7 +162,7 @@ Public Class DialogNewCompany
 
         ' OK makes the new company current: its path or name is saved as the database setting.
         ' Then this dialog and MainForm are disposed and SplashScreen is shown.
-        Dim R As DialogResult = ShowMsg("Company created successfully." & vbNewLine & "Would you like to switch to the new company?", "", 64, 1)
+        Dim R As DialogResult = ShowMsg("Company created successfully." & vbNewLine & "Would you like to switch to the new company?", "", MessageBoxIcon.Information, MessageBoxButtons.OKCancel)
         If R = Windows.Forms.DialogResult.OK Then
             If DBProvider() = DatabaseProvider.MS_ACCESS Then
                 dbPath = strPath

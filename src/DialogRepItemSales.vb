@@ -74,7 +74,7 @@ Public Class DialogRepItemSales
             UpdateGridHeader()
             AcceptButton = btnSearch
             btnGenerate.Enabled = False
-            ShowMsg(strNoResult, "", 64, 0, "", False, Nothing)
+            ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If
     End Sub
 
@@ -175,7 +175,7 @@ Public Class DialogRepItemSales
             ItemName = GridResult.Rows.Item(GridResult.SelectedRows(0).Index).Cells(0).Value
         Catch ex As Exception
             UseWaitCursor = False
-            ShowMsg("Please Select Item.", "", 48, 0, "", False, Nothing)
+            ShowMsg("Please Select Item.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing)
             Exit Sub
         End Try
 
@@ -243,7 +243,7 @@ Public Class DialogRepItemSales
             FrmNewReport.GenerateReport("ItemSales", "SELECT * FROM report_items_sales", "report_items_sales")
             Dispose()
         Else
-            ShowMsg(strNoResult, "", 64, 0, "", False, Nothing)
+            ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing)
         End If
     End Sub
 
