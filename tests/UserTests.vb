@@ -207,6 +207,27 @@ Public Class UserTests
     End Sub
 
     <Fact>
+    Public Sub InvoiceEditAndVendorDeleteFollowTheirOwnRights()
+        InvoiceTests.StartWithStock()
+        InvoiceTests.SaveInvoice(Now.Date, "Widget", 1)
+        Security(Sub(u)
+                     NewUser(u, "boss", "s3cret", "01")
+                     NewUser(u, "clerk", "pw1", "", Function(p) New DevComponents.AdvTree.Node() {p.chkItemsUpdate, p.chkVendorsDelete})
+                 End Sub)
+        Session.Start("clerk", "pw1", KeepDatabase:=True)
+        VendorTests.AddVendor("Acme", "Ann")
+        Dim Title As String = Nothing
+        Ui.Run(Sub()
+                   Assert.True(Forms.MainForm.btnEditVendor.Enabled)
+                   Assert.False(Forms.MainForm.btnDeleteVendor.Enabled)
+                   Press(Forms.MainForm.btnSalesInv)
+                   Forms.MainForm.GridSalesInvoices.Rows(0).Selected = True
+                   InvoiceTests.Modal(Of Inventory.FrmSalesInvoice)(Sub() Forms.MainForm.btnEditSalesInvoice.PerformClick(), Sub(f) Title = f.Text)
+               End Sub)
+        Assert.Equal("Update Invoice #1", Title)
+    End Sub
+
+    <Fact>
     Public Sub FullAccessGetsEveryRightButSecurityAndNoRightCarriesOverAfterLogout()
         StartWithBoss()
         Security(Sub(u)

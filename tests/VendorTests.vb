@@ -17,7 +17,7 @@ Public Class VendorTests
     End Sub
 
     ''' <summary>The Vendors panel, New Vendor, the fields typed in, Save.</summary>
-    Private Shared Sub AddVendor(ByVal Business As String, ByVal Contact As String)
+    Friend Shared Sub AddVendor(ByVal Business As String, ByVal Contact As String)
         NewVendor(Sub(d)
                       d.txtBusinessName.Text = Business
                       d.txtContactName.Text = Contact
